@@ -1,0 +1,1682 @@
+Namespace ASP
+Partial Public Class billing_billing_aspx
+    Inherits Global.BL_Billing
+
+    '''<summary>
+    '''__BuildControl__control3 builder method.
+    '''</summary>
+    '''<remarks>
+    '''Do not modify the contents of this method. It is auto-generated.
+    '''</remarks>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Sub __BuildControl__control3(ByVal __ctrl As Global.System.Web.UI.Control)
+
+        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "            <div id=""SummaryDiv"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                <div id=""divMessage"" class=""divNormalMessage"" style=""display: none"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    </div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hidOpnKey As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhidOpnKey()
+
+        __parser.AddParsedSubObject(hidOpnKey)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hidDecimal As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhidDecimal()
+
+        __parser.AddParsedSubObject(hidDecimal)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hidpkcode As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhidpkcode()
+
+        __parser.AddParsedSubObject(hidpkcode)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hidMode As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhidMode()
+
+        __parser.AddParsedSubObject(hidMode)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hideditrights As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhideditrights()
+
+        __parser.AddParsedSubObject(hideditrights)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hiddelright As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhiddelright()
+
+        __parser.AddParsedSubObject(hiddelright)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hidrateeditrights As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhidrateeditrights()
+
+        __parser.AddParsedSubObject(hidrateeditrights)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hfDiscountEditable As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfDiscountEditable()
+
+        __parser.AddParsedSubObject(hfDiscountEditable)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hidBmnSlno As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhidBmnSlno()
+
+        __parser.AddParsedSubObject(hidBmnSlno)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hidPayroll As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhidPayroll()
+
+        __parser.AddParsedSubObject(hidPayroll)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hidStaffCust As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhidStaffCust()
+
+        __parser.AddParsedSubObject(hidStaffCust)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hidStaffCucode As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhidStaffCucode()
+
+        __parser.AddParsedSubObject(hidStaffCucode)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hidTaxOnNet As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhidTaxOnNet()
+
+        __parser.AddParsedSubObject(hidTaxOnNet)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(" " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hidMhcGst As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhidMhcGst()
+
+        __parser.AddParsedSubObject(hidMhcGst)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(" " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hidTaxReqd As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhidTaxReqd()
+
+        __parser.AddParsedSubObject(hidTaxReqd)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(" " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hidTaxchange As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhidTaxchange()
+
+        __parser.AddParsedSubObject(hidTaxchange)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hdnRadAccepted As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhdnRadAccepted()
+
+        __parser.AddParsedSubObject(hdnRadAccepted)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hidDuplication As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhidDuplication()
+
+        __parser.AddParsedSubObject(hidDuplication)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hidLock As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhidLock()
+
+        __parser.AddParsedSubObject(hidLock)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hidInhouse As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhidInhouse()
+
+        __parser.AddParsedSubObject(hidInhouse)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hidCustBalance As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhidCustBalance()
+
+        __parser.AddParsedSubObject(hidCustBalance)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hidPtBalance As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhidPtBalance()
+
+        __parser.AddParsedSubObject(hidPtBalance)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hidPrevCredit As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhidPrevCredit()
+
+        __parser.AddParsedSubObject(hidPrevCredit)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hdnDiscRound As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhdnDiscRound()
+
+        __parser.AddParsedSubObject(hdnDiscRound)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hdnDeleteHoldBills As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhdnDeleteHoldBills()
+
+        __parser.AddParsedSubObject(hdnDeleteHoldBills)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hdncancelRights As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhdncancelRights()
+
+        __parser.AddParsedSubObject(hdncancelRights)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hdnDigitalPrint As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhdnDigitalPrint()
+
+        __parser.AddParsedSubObject(hdnDigitalPrint)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hfActiveUniqueNo As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfActiveUniqueNo()
+
+        __parser.AddParsedSubObject(hfActiveUniqueNo)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hfInNo As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfInNo()
+
+        __parser.AddParsedSubObject(hfInNo)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hfActiveCustomer As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfActiveCustomer()
+
+        __parser.AddParsedSubObject(hfActiveCustomer)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hdnDiagnosticCenter As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhdnDiagnosticCenter()
+
+        __parser.AddParsedSubObject(hdnDiagnosticCenter)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hdnLabToken As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhdnLabToken()
+
+        __parser.AddParsedSubObject(hdnLabToken)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hdnCounterwiseLabToken As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhdnCounterwiseLabToken()
+
+        __parser.AddParsedSubObject(hdnCounterwiseLabToken)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hdnEnableScheme As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhdnEnableScheme()
+
+        __parser.AddParsedSubObject(hdnEnableScheme)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hdnBillnoPrefix As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhdnBillnoPrefix()
+
+        __parser.AddParsedSubObject(hdnBillnoPrefix)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hidPaymentBasedOn As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhidPaymentBasedOn()
+
+        __parser.AddParsedSubObject(hidPaymentBasedOn)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hdnDeleteRequest As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhdnDeleteRequest()
+
+        __parser.AddParsedSubObject(hdnDeleteRequest)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hidSepvisitconfirmation As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhidSepvisitconfirmation()
+
+        __parser.AddParsedSubObject(hidSepvisitconfirmation)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim Title As Global.System.Web.UI.HtmlControls.HtmlGenericControl = Me.__BuildControlTitle()
+
+        __parser.AddParsedSubObject(Title)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        <!-- Billing Informations !--->" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        <div id=""TopBillInfoDiv"" class=""LGBorder"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            Bill Type" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim ddlBill As Global.System.Web.UI.WebControls.DropDownList = Me.__BuildControlddlBill()
+
+        __parser.AddParsedSubObject(ddlBill)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            Patient ID" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim lblBillMode As Global.System.Web.UI.HtmlControls.HtmlGenericControl = Me.__BuildControllblBillMode()
+
+        __parser.AddParsedSubObject(lblBillMode)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+
+        Dim hdnipop As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhdnipop()
+
+        __parser.AddParsedSubObject(hdnipop)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+
+        Dim hdipno As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhdipno()
+
+        __parser.AddParsedSubObject(hdipno)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+
+        Dim hdptype As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhdptype()
+
+        __parser.AddParsedSubObject(hdptype)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+
+        Dim hdptno As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhdptno()
+
+        __parser.AddParsedSubObject(hdptno)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+
+        Dim txtPatientID As Global.System.Web.UI.HtmlControls.HtmlInputText = Me.__BuildControltxtPatientID()
+
+        __parser.AddParsedSubObject(txtPatientID)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+
+        Dim hidPatientID As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhidPatientID()
+
+        __parser.AddParsedSubObject(hidPatientID)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+
+        Dim btSearch As Global.System.Web.UI.HtmlControls.HtmlInputButton = Me.__BuildControlbtSearch()
+
+        __parser.AddParsedSubObject(btSearch)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+
+        Dim srchregbtn As Global.System.Web.UI.HtmlControls.HtmlImage = Me.__BuildControlsrchregbtn()
+
+        __parser.AddParsedSubObject(srchregbtn)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+
+        Dim pateditbtn As Global.System.Web.UI.HtmlControls.HtmlImage = Me.__BuildControlpateditbtn()
+
+        __parser.AddParsedSubObject(pateditbtn)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            Bill #" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim lblBillNo As Global.System.Web.UI.HtmlControls.HtmlGenericControl = Me.__BuildControllblBillNo()
+
+        __parser.AddParsedSubObject(lblBillNo)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+
+        Dim hdbmcslno As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhdbmcslno()
+
+        __parser.AddParsedSubObject(hdbmcslno)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+
+        Dim hdfrom As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhdfrom()
+
+        __parser.AddParsedSubObject(hdfrom)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+
+        Dim hdvisitslno As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhdvisitslno()
+
+        __parser.AddParsedSubObject(hdvisitslno)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+
+        Dim hdnopcslno As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhdnopcslno()
+
+        __parser.AddParsedSubObject(hdnopcslno)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+
+        Dim hdnopno As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhdnopno()
+
+        __parser.AddParsedSubObject(hdnopno)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+
+        Dim hdnconsoleedit As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhdnconsoleedit()
+
+        __parser.AddParsedSubObject(hdnconsoleedit)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+
+        Dim hdnupdated As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhdnupdated()
+
+        __parser.AddParsedSubObject(hdnupdated)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+
+        Dim hdnarcancel As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhdnarcancel()
+
+        __parser.AddParsedSubObject(hdnarcancel)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+
+        Dim hdnDonor As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhdnDonor()
+
+        __parser.AddParsedSubObject(hdnDonor)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            Date :" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim lblBillDate As Global.System.Web.UI.HtmlControls.HtmlGenericControl = Me.__BuildControllblBillDate()
+
+        __parser.AddParsedSubObject(lblBillDate)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+
+        Dim lblLabToken As Global.System.Web.UI.HtmlControls.HtmlGenericControl = Me.__BuildControllblLabToken()
+
+        __parser.AddParsedSubObject(lblLabToken)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+
+        Dim hfindex As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfindex()
+
+        __parser.AddParsedSubObject(hfindex)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+
+        Dim hidCtrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhidCtrl()
+
+        __parser.AddParsedSubObject(hidCtrl)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+
+        Dim hidStopSave As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhidStopSave()
+
+        __parser.AddParsedSubObject(hidStopSave)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+
+        Dim hidFromSave As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhidFromSave()
+
+        __parser.AddParsedSubObject(hidFromSave)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+
+        Dim hidFrom As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhidFrom()
+
+        __parser.AddParsedSubObject(hidFrom)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+
+        Dim hfCounter As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfCounter()
+
+        __parser.AddParsedSubObject(hfCounter)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+
+        Dim hdnScrolltop As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhdnScrolltop()
+
+        __parser.AddParsedSubObject(hdnScrolltop)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+
+        Dim lblMLC As Global.System.Web.UI.WebControls.Label = Me.__BuildControllblMLC()
+
+        __parser.AddParsedSubObject(lblMLC)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+
+        Dim lblCancel As Global.System.Web.UI.WebControls.Label = Me.__BuildControllblCancel()
+
+        __parser.AddParsedSubObject(lblCancel)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <div id=""TopButtonsDiv"" display=""none"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                "))
+
+        Dim btnIPPackage As Global.System.Web.UI.HtmlControls.HtmlGenericControl = Me.__BuildControlbtnIPPackage()
+
+        __parser.AddParsedSubObject(btnIPPackage)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                <div id=""TopRightDiv"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    "))
+
+        Dim btnAdvance As Global.System.Web.UI.HtmlControls.HtmlButton = Me.__BuildControlbtnAdvance()
+
+        __parser.AddParsedSubObject(btnAdvance)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("                           " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    "))
+
+        Dim btnAdvanceSplit As Global.System.Web.UI.HtmlControls.HtmlInputButton = Me.__BuildControlbtnAdvanceSplit()
+
+        __parser.AddParsedSubObject(btnAdvanceSplit)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    "))
+
+        Dim btnDiscount As Global.System.Web.UI.HtmlControls.HtmlButton = Me.__BuildControlbtnDiscount()
+
+        __parser.AddParsedSubObject(btnDiscount)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    "))
+
+        Dim btnCommonProcedure As Global.System.Web.UI.HtmlControls.HtmlButton = Me.__BuildControlbtnCommonProcedure()
+
+        __parser.AddParsedSubObject(btnCommonProcedure)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                </div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                <!--Apply Discount -->" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                "))
+
+        Dim hdnMode As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhdnMode()
+
+        __parser.AddParsedSubObject(hdnMode)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                "))
+
+        Dim HidPrevReqNo As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlHidPrevReqNo()
+
+        __parser.AddParsedSubObject(HidPrevReqNo)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                "))
+
+        Dim hdnErx As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhdnErx()
+
+        __parser.AddParsedSubObject(hdnErx)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                "))
+
+        Dim hdnInpatNo As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhdnInpatNo()
+
+        __parser.AddParsedSubObject(hdnInpatNo)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                "))
+
+        Dim hfoucode As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfoucode()
+
+        __parser.AddParsedSubObject(hfoucode)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                "))
+
+        Dim hfmhcode As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfmhcode()
+
+        __parser.AddParsedSubObject(hfmhcode)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                "))
+
+        Dim hidnetamt As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhidnetamt()
+
+        __parser.AddParsedSubObject(hidnetamt)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                "))
+
+        Dim hiddiscamt As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhiddiscamt()
+
+        __parser.AddParsedSubObject(hiddiscamt)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                "))
+
+        Dim hiddeduct As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhiddeduct()
+
+        __parser.AddParsedSubObject(hiddeduct)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                "))
+
+        Dim hidcopayamt As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhidcopayamt()
+
+        __parser.AddParsedSubObject(hidcopayamt)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                "))
+
+        Dim hidadvance As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhidadvance()
+
+        __parser.AddParsedSubObject(hidadvance)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                "))
+
+        Dim hidOrgAdvance As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhidOrgAdvance()
+
+        __parser.AddParsedSubObject(hidOrgAdvance)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                "))
+
+        Dim hidpatientpayment As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhidpatientpayment()
+
+        __parser.AddParsedSubObject(hidpatientpayment)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                "))
+
+        Dim hidOrgPtpay As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhidOrgPtpay()
+
+        __parser.AddParsedSubObject(hidOrgPtpay)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                "))
+
+        Dim hidcredit As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhidcredit()
+
+        __parser.AddParsedSubObject(hidcredit)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                "))
+
+        Dim hidgross As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhidgross()
+
+        __parser.AddParsedSubObject(hidgross)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                "))
+
+        Dim hidnoninsured As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhidnoninsured()
+
+        __parser.AddParsedSubObject(hidnoninsured)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                "))
+
+        Dim hfProSlNo As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfProSlNo()
+
+        __parser.AddParsedSubObject(hfProSlNo)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                "))
+
+        Dim hfProCode As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfProCode()
+
+        __parser.AddParsedSubObject(hfProCode)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                "))
+
+        Dim hfSchemeCode As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfSchemeCode()
+
+        __parser.AddParsedSubObject(hfSchemeCode)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                "))
+
+        Dim hfSlNo As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfSlNo()
+
+        __parser.AddParsedSubObject(hfSlNo)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                "))
+
+        Dim hfinsslno As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfinsslno()
+
+        __parser.AddParsedSubObject(hfinsslno)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                "))
+
+        Dim hfrccode As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfrccode()
+
+        __parser.AddParsedSubObject(hfrccode)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                "))
+
+        Dim hfapprovalreqd As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfapprovalreqd()
+
+        __parser.AddParsedSubObject(hfapprovalreqd)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                "))
+
+        Dim hfbdcode As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfbdcode()
+
+        __parser.AddParsedSubObject(hfbdcode)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                "))
+
+        Dim hfCashType As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfCashType()
+
+        __parser.AddParsedSubObject(hfCashType)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                "))
+
+        Dim hfIpcredittype As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfIpcredittype()
+
+        __parser.AddParsedSubObject(hfIpcredittype)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                "))
+
+        Dim hfCompliType As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfCompliType()
+
+        __parser.AddParsedSubObject(hfCompliType)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                "))
+
+        Dim hfOpCredit As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfOpCredit()
+
+        __parser.AddParsedSubObject(hfOpCredit)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                "))
+
+        Dim hfCreditType As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfCreditType()
+
+        __parser.AddParsedSubObject(hfCreditType)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                "))
+
+        Dim hidPrslno As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhidPrslno()
+
+        __parser.AddParsedSubObject(hidPrslno)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                "))
+
+        Dim hdnMaxView As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhdnMaxView()
+
+        __parser.AddParsedSubObject(hdnMaxView)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("   " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                 "))
+
+        Dim hdnBlockIPCreditBL As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhdnBlockIPCreditBL()
+
+        __parser.AddParsedSubObject(hdnBlockIPCreditBL)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(" " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                "))
+
+        Dim ApplyDiscountDiv As Global.System.Web.UI.HtmlControls.HtmlGenericControl = Me.__BuildControlApplyDiscountDiv()
+
+        __parser.AddParsedSubObject(ApplyDiscountDiv)
+
+        __parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(9174, 4384, True))
+
+        Dim Div2 As Global.System.Web.UI.HtmlControls.HtmlGenericControl = Me.__BuildControlDiv2()
+
+        __parser.AddParsedSubObject(Div2)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                </div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                <!--Department and doctor for package       -->" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                "))
+
+        Dim divPkDoctor As Global.System.Web.UI.HtmlControls.HtmlGenericControl = Me.__BuildControldivPkDoctor()
+
+        __parser.AddParsedSubObject(divPkDoctor)
+
+        __parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(13558, 596, True))
+
+        Dim txtCommonProcedures As Global.System.Web.UI.HtmlControls.HtmlInputText = Me.__BuildControltxtCommonProcedures()
+
+        __parser.AddParsedSubObject(txtCommonProcedures)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    "))
+
+        Dim hidProced As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhidProced()
+
+        __parser.AddParsedSubObject(hidProced)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    <div style=""width:100%;background-color: #DEDEDE;text-align: right;margin-top: 17px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    "))
+
+        Dim btnCommon As Global.System.Web.UI.HtmlControls.HtmlInputButton = Me.__BuildControlbtnCommon()
+
+        __parser.AddParsedSubObject(btnCommon)
+
+        __parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(14154, 440, True))
+
+        Dim tblCustumData As Global.System.Web.UI.HtmlControls.HtmlTable = Me.__BuildControltblCustumData()
+
+        __parser.AddParsedSubObject(tblCustumData)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            </div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <!-- Patient Informations !--->" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+
+        Dim PatientDataDiv As Global.System.Web.UI.HtmlControls.HtmlGenericControl = Me.__BuildControlPatientDataDiv()
+
+        __parser.AddParsedSubObject(PatientDataDiv)
+
+        __parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(14594, 907, True))
+
+        Dim lblNetAmt As Global.System.Web.UI.HtmlControls.HtmlGenericControl = Me.__BuildControllblNetAmt()
+
+        __parser.AddParsedSubObject(lblNetAmt)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+
+        Dim lblPatientPayable As Global.System.Web.UI.HtmlControls.HtmlGenericControl = Me.__BuildControllblPatientPayable()
+
+        __parser.AddParsedSubObject(lblPatientPayable)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </tr>                                       " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        "))
+
+        Dim Tr1 As Global.System.Web.UI.HtmlControls.HtmlTableRow = Me.__BuildControl__control89()
+
+        __parser.AddParsedSubObject(Tr1)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("                                     " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        "))
+
+        Dim Tr2 As Global.System.Web.UI.HtmlControls.HtmlTableRow = Me.__BuildControl__control92()
+
+        __parser.AddParsedSubObject(Tr2)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("                                 " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        "))
+
+        Dim Tr11 As Global.System.Web.UI.HtmlControls.HtmlTableRow = Me.__BuildControlTr1()
+
+        __parser.AddParsedSubObject(Tr11)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("                                     " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        "))
+
+        Dim Tr22 As Global.System.Web.UI.HtmlControls.HtmlTableRow = Me.__BuildControlTr2()
+
+        __parser.AddParsedSubObject(Tr22)
+
+        __parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(15501, 1273, True))
+
+        Dim lblPartial As Global.System.Web.UI.WebControls.Label = Me.__BuildControllblPartial()
+
+        __parser.AddParsedSubObject(lblPartial)
+
+        __parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(16774, 1100, True))
+
+        Dim lblTaxtitle As Global.System.Web.UI.HtmlControls.HtmlTableCell = Me.__BuildControllblTaxtitle()
+
+        __parser.AddParsedSubObject(lblTaxtitle)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("                         " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    "))
+
+        Dim lblCesstitle As Global.System.Web.UI.HtmlControls.HtmlTableCell = Me.__BuildControllblCesstitle()
+
+        __parser.AddParsedSubObject(lblCesstitle)
+
+        __parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(17874, 924, True))
+
+        Dim lblGross As Global.System.Web.UI.HtmlControls.HtmlGenericControl = Me.__BuildControllblGross()
+
+        __parser.AddParsedSubObject(lblGross)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    <td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        "))
+
+        Dim lblDiscount As Global.System.Web.UI.HtmlControls.HtmlGenericControl = Me.__BuildControllblDiscount()
+
+        __parser.AddParsedSubObject(lblDiscount)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    </td>  " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    <td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        "))
+
+        Dim lblNet As Global.System.Web.UI.HtmlControls.HtmlGenericControl = Me.__BuildControllblNet()
+
+        __parser.AddParsedSubObject(lblNet)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    </td>                                  " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    "))
+
+        Dim lbltdtax As Global.System.Web.UI.HtmlControls.HtmlTableCell = Me.__BuildControllbltdtax()
+
+        __parser.AddParsedSubObject(lbltdtax)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    "))
+
+        Dim lbltdcess As Global.System.Web.UI.HtmlControls.HtmlTableCell = Me.__BuildControllbltdcess()
+
+        __parser.AddParsedSubObject(lbltdcess)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    <td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        "))
+
+        Dim lblFinalAmt As Global.System.Web.UI.HtmlControls.HtmlGenericControl = Me.__BuildControllblFinalAmt()
+
+        __parser.AddParsedSubObject(lblFinalAmt)
+
+        __parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(18798, 338, False))
+
+        Dim lblNonInsured As Global.System.Web.UI.HtmlControls.HtmlGenericControl = Me.__BuildControllblNonInsured()
+
+        __parser.AddParsedSubObject(lblNonInsured)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    <td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        "))
+
+        Dim lblDuduct As Global.System.Web.UI.HtmlControls.HtmlGenericControl = Me.__BuildControllblDuduct()
+
+        __parser.AddParsedSubObject(lblDuduct)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    <td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        "))
+
+        Dim lblCoPayment As Global.System.Web.UI.HtmlControls.HtmlGenericControl = Me.__BuildControllblCoPayment()
+
+        __parser.AddParsedSubObject(lblCoPayment)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    <td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        "))
+
+        Dim lblAdvance As Global.System.Web.UI.HtmlControls.HtmlGenericControl = Me.__BuildControllblAdvance()
+
+        __parser.AddParsedSubObject(lblAdvance)
+
+        __parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(19136, 337, True))
+
+        Dim lblPatientPay As Global.System.Web.UI.HtmlControls.HtmlGenericControl = Me.__BuildControllblPatientPay()
+
+        __parser.AddParsedSubObject(lblPatientPay)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    <td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        "))
+
+        Dim lblCreditAmount As Global.System.Web.UI.HtmlControls.HtmlGenericControl = Me.__BuildControllblCreditAmount()
+
+        __parser.AddParsedSubObject(lblCreditAmount)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            </table>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        </div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        <!-- Billing Grid Information !--->" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim BillingGridDiv As Global.System.Web.UI.HtmlControls.HtmlGenericControl = Me.__BuildControlBillingGridDiv()
+
+        __parser.AddParsedSubObject(BillingGridDiv)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("  " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        <!---start --->" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim divPatientBillSerach As Global.System.Web.UI.HtmlControls.HtmlGenericControl = Me.__BuildControldivPatientBillSerach()
+
+        __parser.AddParsedSubObject(divPatientBillSerach)
+
+        __parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(19473, 432, True))
+
+        Dim txtreason As Global.System.Web.UI.WebControls.TextBox = Me.__BuildControltxtreason()
+
+        __parser.AddParsedSubObject(txtreason)
+
+        __parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(19905, 310, True))
+
+        Dim DdlAuthority As Global.System.Web.UI.WebControls.DropDownList = Me.__BuildControlDdlAuthority()
+
+        __parser.AddParsedSubObject(DdlAuthority)
+
+        __parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(20215, 356, True))
+
+        Dim trTpa As Global.System.Web.UI.HtmlControls.HtmlTableRow = Me.__BuildControltrTpa()
+
+        __parser.AddParsedSubObject(trTpa)
+
+        __parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(20571, 337, True))
+
+        Dim lblInsurance As Global.System.Web.UI.WebControls.Label = Me.__BuildControllblInsurance()
+
+        __parser.AddParsedSubObject(lblInsurance)
+
+        __parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(20908, 339, True))
+
+        Dim lblPolicy As Global.System.Web.UI.WebControls.Label = Me.__BuildControllblPolicy()
+
+        __parser.AddParsedSubObject(lblPolicy)
+
+        __parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(21247, 381, True))
+
+        Dim lblScheme As Global.System.Web.UI.WebControls.Label = Me.__BuildControllblScheme()
+
+        __parser.AddParsedSubObject(lblScheme)
+
+        __parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(21628, 312, True))
+
+        Dim lblPolicyNo As Global.System.Web.UI.WebControls.Label = Me.__BuildControllblPolicyNo()
+
+        __parser.AddParsedSubObject(lblPolicyNo)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            </table>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        </div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim divInsuranceOpen As Global.System.Web.UI.HtmlControls.HtmlGenericControl = Me.__BuildControldivInsuranceOpen()
+
+        __parser.AddParsedSubObject(divInsuranceOpen)
+
+        __parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(21940, 343, True))
+
+        Dim hdnChanged As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhdnChanged()
+
+        __parser.AddParsedSubObject(hdnChanged)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hdnNetAmount As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhdnNetAmount()
+
+        __parser.AddParsedSubObject(hdnNetAmount)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hfuserCode As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfuserCode()
+
+        __parser.AddParsedSubObject(hfuserCode)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hidinsslno As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhidinsslno()
+
+        __parser.AddParsedSubObject(hidinsslno)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hidrefund As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhidrefund()
+
+        __parser.AddParsedSubObject(hidrefund)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hidrateedit As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhidrateedit()
+
+        __parser.AddParsedSubObject(hidrateedit)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hidacceptCategory As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhidacceptCategory()
+
+        __parser.AddParsedSubObject(hidacceptCategory)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hidacceptAthority As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhidacceptAthority()
+
+        __parser.AddParsedSubObject(hidacceptAthority)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hidaliasbased As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhidaliasbased()
+
+        __parser.AddParsedSubObject(hidaliasbased)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hidcatselectstatatus As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhidcatselectstatatus()
+
+        __parser.AddParsedSubObject(hidcatselectstatatus)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hidnameedit As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhidnameedit()
+
+        __parser.AddParsedSubObject(hidnameedit)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hfprevbmcslno As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfprevbmcslno()
+
+        __parser.AddParsedSubObject(hfprevbmcslno)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hfcopay As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfcopay()
+
+        __parser.AddParsedSubObject(hfcopay)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hfdeductperc As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfdeductperc()
+
+        __parser.AddParsedSubObject(hfdeductperc)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hfcopabased As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfcopabased()
+
+        __parser.AddParsedSubObject(hfcopabased)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hfschemeitemonly As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfschemeitemonly()
+
+        __parser.AddParsedSubObject(hfschemeitemonly)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hfschemename As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfschemename()
+
+        __parser.AddParsedSubObject(hfschemename)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hfoutletwiseitem As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfoutletwiseitem()
+
+        __parser.AddParsedSubObject(hfoutletwiseitem)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hfisconsolidated As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfisconsolidated()
+
+        __parser.AddParsedSubObject(hfisconsolidated)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hfRoundFigure As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfRoundFigure()
+
+        __parser.AddParsedSubObject(hfRoundFigure)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hfBalanceRounded As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfBalanceRounded()
+
+        __parser.AddParsedSubObject(hfBalanceRounded)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hfifsepbill As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfifsepbill()
+
+        __parser.AddParsedSubObject(hfifsepbill)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hffinalptpayable As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhffinalptpayable()
+
+        __parser.AddParsedSubObject(hffinalptpayable)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hfbmncredit As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfbmncredit()
+
+        __parser.AddParsedSubObject(hfbmncredit)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hfbmncash As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfbmncash()
+
+        __parser.AddParsedSubObject(hfbmncash)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hfbmncolcash As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfbmncolcash()
+
+        __parser.AddParsedSubObject(hfbmncolcash)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hfbmncheque As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfbmncheque()
+
+        __parser.AddParsedSubObject(hfbmncheque)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hfbmncard As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfbmncard()
+
+        __parser.AddParsedSubObject(hfbmncard)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hfbmnchequeno As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfbmnchequeno()
+
+        __parser.AddParsedSubObject(hfbmnchequeno)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hfbmdcexpiry As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfbmdcexpiry()
+
+        __parser.AddParsedSubObject(hfbmdcexpiry)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hfbmccardno As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfbmccardno()
+
+        __parser.AddParsedSubObject(hfbmccardno)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hfbmccardname As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfbmccardname()
+
+        __parser.AddParsedSubObject(hfbmccardname)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hfbmncollectedcash As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfbmncollectedcash()
+
+        __parser.AddParsedSubObject(hfbmncollectedcash)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hfbalancecashreturn As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfbalancecashreturn()
+
+        __parser.AddParsedSubObject(hfbalancecashreturn)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hfccauthcode As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfccauthcode()
+
+        __parser.AddParsedSubObject(hfccauthcode)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hfbmccardappcode As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfbmccardappcode()
+
+        __parser.AddParsedSubObject(hfbmccardappcode)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hfaccountno As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfaccountno()
+
+        __parser.AddParsedSubObject(hfaccountno)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hfbank As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfbank()
+
+        __parser.AddParsedSubObject(hfbank)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hfcardexpiry As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfcardexpiry()
+
+        __parser.AddParsedSubObject(hfcardexpiry)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hfPendingSelection As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfPendingSelection()
+
+        __parser.AddParsedSubObject(hfPendingSelection)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hdbillno As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhdbillno()
+
+        __parser.AddParsedSubObject(hdbillno)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hdoucode As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhdoucode()
+
+        __parser.AddParsedSubObject(hdoucode)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hfAutoPackage As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfAutoPackage()
+
+        __parser.AddParsedSubObject(hfAutoPackage)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hfIsCancelled As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfIsCancelled()
+
+        __parser.AddParsedSubObject(hfIsCancelled)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hfDayClose As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfDayClose()
+
+        __parser.AddParsedSubObject(hfDayClose)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hfeditDiscAmt As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfeditDiscAmt()
+
+        __parser.AddParsedSubObject(hfeditDiscAmt)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hfeditapprovalcode As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfeditapprovalcode()
+
+        __parser.AddParsedSubObject(hfeditapprovalcode)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hfdeleteDiscAmt As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfdeleteDiscAmt()
+
+        __parser.AddParsedSubObject(hfdeleteDiscAmt)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hfreason As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfreason()
+
+        __parser.AddParsedSubObject(hfreason)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hfID As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfID()
+
+        __parser.AddParsedSubObject(hfID)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hidVisit As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhidVisit()
+
+        __parser.AddParsedSubObject(hidVisit)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hidVisitDate As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhidVisitDate()
+
+        __parser.AddParsedSubObject(hidVisitDate)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hfopcslno As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfopcslno()
+
+        __parser.AddParsedSubObject(hfopcslno)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hfdmcslno As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfdmcslno()
+
+        __parser.AddParsedSubObject(hfdmcslno)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hfPcCode As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfPcCode()
+
+        __parser.AddParsedSubObject(hfPcCode)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hfRegPatientOnly As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfRegPatientOnly()
+
+        __parser.AddParsedSubObject(hfRegPatientOnly)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hidPartialpay As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhidPartialpay()
+
+        __parser.AddParsedSubObject(hidPartialpay)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hfPccType As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfPccType()
+
+        __parser.AddParsedSubObject(hfPccType)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hfcreditlimiamt As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfcreditlimiamt()
+
+        __parser.AddParsedSubObject(hfcreditlimiamt)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hfOpCreditColl As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfOpCreditColl()
+
+        __parser.AddParsedSubObject(hfOpCreditColl)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hfPartial As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfPartial()
+
+        __parser.AddParsedSubObject(hfPartial)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hfisSettled As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfisSettled()
+
+        __parser.AddParsedSubObject(hfisSettled)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hfptPymentType As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfptPymentType()
+
+        __parser.AddParsedSubObject(hfptPymentType)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hfshw_Discount As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfshw_Discount()
+
+        __parser.AddParsedSubObject(hfshw_Discount)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hdPatientPayable As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhdPatientPayable()
+
+        __parser.AddParsedSubObject(hdPatientPayable)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hfSwcode As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfSwcode()
+
+        __parser.AddParsedSubObject(hfSwcode)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hfSwbkcode As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfSwbkcode()
+
+        __parser.AddParsedSubObject(hfSwbkcode)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hfBpcode As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfBpcode()
+
+        __parser.AddParsedSubObject(hfBpcode)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hfBkccode As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfBkccode()
+
+        __parser.AddParsedSubObject(hfBkccode)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hfBanktrantype As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfBanktrantype()
+
+        __parser.AddParsedSubObject(hfBanktrantype)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hfcardappcode As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfcardappcode()
+
+        __parser.AddParsedSubObject(hfcardappcode)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hfProRateEdit As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfProRateEdit()
+
+        __parser.AddParsedSubObject(hfProRateEdit)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hfDeadcons As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfDeadcons()
+
+        __parser.AddParsedSubObject(hfDeadcons)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hfDeductamt As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfDeductamt()
+
+        __parser.AddParsedSubObject(hfDeductamt)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hfSplitBill As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfSplitBill()
+
+        __parser.AddParsedSubObject(hfSplitBill)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hdnBillDate As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhdnBillDate()
+
+        __parser.AddParsedSubObject(hdnBillDate)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hdnManRefDoCode As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhdnManRefDoCode()
+
+        __parser.AddParsedSubObject(hdnManRefDoCode)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hdnManRefHosCode As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhdnManRefHosCode()
+
+        __parser.AddParsedSubObject(hdnManRefHosCode)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("  " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hidBillUser As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhidBillUser()
+
+        __parser.AddParsedSubObject(hidBillUser)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("    " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hfbmccardexpdate As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfbmccardexpdate()
+
+        __parser.AddParsedSubObject(hfbmccardexpdate)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(" " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hdnDueAlert As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhdnDueAlert()
+
+        __parser.AddParsedSubObject(hdnDueAlert)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("    " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hdnPrevCash As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhdnPrevCash()
+
+        __parser.AddParsedSubObject(hdnPrevCash)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("     " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hdnDuplicateItem As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhdnDuplicateItem()
+
+        __parser.AddParsedSubObject(hdnDuplicateItem)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("  " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hdnUserShift As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhdnUserShift()
+
+        __parser.AddParsedSubObject(hdnUserShift)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("    " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hdnBlockCreditbillNonRegPat As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhdnBlockCreditbillNonRegPat()
+
+        __parser.AddParsedSubObject(hdnBlockCreditbillNonRegPat)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("  " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hidBillMode As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhidBillMode()
+
+        __parser.AddParsedSubObject(hidBillMode)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("   " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hfCrRoundFigure As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhfCrRoundFigure()
+
+        __parser.AddParsedSubObject(hfCrRoundFigure)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        <div id=""divLablegend""style=""width: 35%; float: left;text-align:left;word-spacing:0px"">                           " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <div style=""margin-top:4px"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                "))
+
+        Dim lblRejected As Global.System.Web.UI.WebControls.Label = Me.__BuildControllblRejected()
+
+        __parser.AddParsedSubObject(lblRejected)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("                                    " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                "))
+
+        Dim lblInsured As Global.System.Web.UI.WebControls.Label = Me.__BuildControllblInsured()
+
+        __parser.AddParsedSubObject(lblInsured)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("                                    " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                "))
+
+        Dim lblApprovalReqd As Global.System.Web.UI.WebControls.Label = Me.__BuildControllblApprovalReqd()
+
+        __parser.AddParsedSubObject(lblApprovalReqd)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("                                " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                "))
+
+        Dim lblDoctorSetting As Global.System.Web.UI.WebControls.Label = Me.__BuildControllblDoctorSetting()
+
+        __parser.AddParsedSubObject(lblDoctorSetting)
+
+        __parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(22283, 266, True))
+
+        Dim btEdit As Global.System.Web.UI.WebControls.Button = Me.__BuildControlbtEdit()
+
+        __parser.AddParsedSubObject(btEdit)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+
+        Dim btDelete As Global.System.Web.UI.WebControls.Button = Me.__BuildControlbtDelete()
+
+        __parser.AddParsedSubObject(btDelete)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+
+        Dim btnUnhold As Global.System.Web.UI.HtmlControls.HtmlButton = Me.__BuildControlbtnUnhold()
+
+        __parser.AddParsedSubObject(btnUnhold)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+
+        Dim btnHold As Global.System.Web.UI.HtmlControls.HtmlButton = Me.__BuildControlbtnHold()
+
+        __parser.AddParsedSubObject(btnHold)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+
+        Dim btnlnkdpatient As Global.System.Web.UI.WebControls.Button = Me.__BuildControlbtnlnkdpatient()
+
+        __parser.AddParsedSubObject(btnlnkdpatient)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+
+        Dim btnSearchPatient As Global.System.Web.UI.WebControls.Button = Me.__BuildControlbtnSearchPatient()
+
+        __parser.AddParsedSubObject(btnSearchPatient)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+
+        Dim btCancel As Global.System.Web.UI.WebControls.Button = Me.__BuildControlbtCancel()
+
+        __parser.AddParsedSubObject(btCancel)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+
+        Dim btnPrint As Global.System.Web.UI.WebControls.Button = Me.__BuildControlbtnPrint()
+
+        __parser.AddParsedSubObject(btnPrint)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+
+        Dim btSave As Global.System.Web.UI.WebControls.Button = Me.__BuildControlbtSave()
+
+        __parser.AddParsedSubObject(btSave)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+
+        Dim btNew As Global.System.Web.UI.WebControls.Button = Me.__BuildControlbtNew()
+
+        __parser.AddParsedSubObject(btNew)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+
+        Dim CloseButton As Global.System.Web.UI.WebControls.Button = Me.__BuildControlCloseButton()
+
+        __parser.AddParsedSubObject(CloseButton)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        </div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim btSearchByPack As Global.System.Web.UI.HtmlControls.HtmlInputButton = Me.__BuildControlbtSearchByPack()
+
+        __parser.AddParsedSubObject(btSearchByPack)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim btnReleaseLock As Global.System.Web.UI.HtmlControls.HtmlInputButton = Me.__BuildControlbtnReleaseLock()
+
+        __parser.AddParsedSubObject(btnReleaseLock)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim btAmount As Global.System.Web.UI.HtmlControls.HtmlInputButton = Me.__BuildControlbtAmount()
+
+        __parser.AddParsedSubObject(btAmount)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim btRecalculate As Global.System.Web.UI.HtmlControls.HtmlInputButton = Me.__BuildControlbtRecalculate()
+
+        __parser.AddParsedSubObject(btRecalculate)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim btGetTax As Global.System.Web.UI.HtmlControls.HtmlInputButton = Me.__BuildControlbtGetTax()
+
+        __parser.AddParsedSubObject(btGetTax)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim btnScheme As Global.System.Web.UI.HtmlControls.HtmlInputButton = Me.__BuildControlbtnScheme()
+
+        __parser.AddParsedSubObject(btnScheme)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("       " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim btSplitQty As Global.System.Web.UI.HtmlControls.HtmlInputButton = Me.__BuildControlbtSplitQty()
+
+        __parser.AddParsedSubObject(btSplitQty)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim btValidate As Global.System.Web.UI.HtmlControls.HtmlInputButton = Me.__BuildControlbtValidate()
+
+        __parser.AddParsedSubObject(btValidate)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim btBillSave As Global.System.Web.UI.WebControls.Button = Me.__BuildControlbtBillSave()
+
+        __parser.AddParsedSubObject(btBillSave)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim btCreditlimit As Global.System.Web.UI.WebControls.Button = Me.__BuildControlbtCreditlimit()
+
+        __parser.AddParsedSubObject(btCreditlimit)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim hdnDuplicateSaveBool As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhdnDuplicateSaveBool()
+
+        __parser.AddParsedSubObject(hdnDuplicateSaveBool)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim btnContinueSave As Global.System.Web.UI.HtmlControls.HtmlInputButton = Me.__BuildControlbtnContinueSave()
+
+        __parser.AddParsedSubObject(btnContinueSave)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim btDeleteBill As Global.System.Web.UI.HtmlControls.HtmlInputButton = Me.__BuildControlbtDeleteBill()
+
+        __parser.AddParsedSubObject(btDeleteBill)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim btSchemeDetails As Global.System.Web.UI.HtmlControls.HtmlInputButton = Me.__BuildControlbtSchemeDetails()
+
+        __parser.AddParsedSubObject(btSchemeDetails)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim btCheckInsurance As Global.System.Web.UI.HtmlControls.HtmlInputButton = Me.__BuildControlbtCheckInsurance()
+
+        __parser.AddParsedSubObject(btCheckInsurance)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim btlinked As Global.System.Web.UI.HtmlControls.HtmlInputButton = Me.__BuildControlbtlinked()
+
+        __parser.AddParsedSubObject(btlinked)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim btClearGrid As Global.System.Web.UI.HtmlControls.HtmlInputButton = Me.__BuildControlbtClearGrid()
+
+        __parser.AddParsedSubObject(btClearGrid)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim btSchemeApproval As Global.System.Web.UI.HtmlControls.HtmlInputButton = Me.__BuildControlbtSchemeApproval()
+
+        __parser.AddParsedSubObject(btSchemeApproval)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim btDeleteBillDetl As Global.System.Web.UI.HtmlControls.HtmlInputButton = Me.__BuildControlbtDeleteBillDetl()
+
+        __parser.AddParsedSubObject(btDeleteBillDetl)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim btGenerateVisit As Global.System.Web.UI.HtmlControls.HtmlInputButton = Me.__BuildControlbtGenerateVisit()
+
+        __parser.AddParsedSubObject(btGenerateVisit)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim btnHoldSave As Global.System.Web.UI.HtmlControls.HtmlInputButton = Me.__BuildControlbtnHoldSave()
+
+        __parser.AddParsedSubObject(btnHoldSave)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim btnHoldDetails As Global.System.Web.UI.HtmlControls.HtmlInputButton = Me.__BuildControlbtnHoldDetails()
+
+        __parser.AddParsedSubObject(btnHoldDetails)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+
+        Dim btnChangeScheme As Global.System.Web.UI.HtmlControls.HtmlInputButton = Me.__BuildControlbtnChangeScheme()
+
+        __parser.AddParsedSubObject(btnChangeScheme)
+
+        __parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(22549, 388, True))
+
+        Dim DuplicateMsgContianer As Global.System.Web.UI.HtmlControls.HtmlGenericControl = Me.__BuildControlDuplicateMsgContianer()
+
+        __parser.AddParsedSubObject(DuplicateMsgContianer)
+
+        __parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(22937, 1246, True))
+
+        Dim txtProcremark As Global.System.Web.UI.WebControls.TextBox = Me.__BuildControltxtProcremark()
+
+        __parser.AddParsedSubObject(txtProcremark)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        "))
+
+        Dim applyBTN As Global.System.Web.UI.HtmlControls.HtmlInputButton = Me.__BuildControlapplyBTN()
+
+        __parser.AddParsedSubObject(applyBTN)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            </table>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        </div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    </div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                       " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    "))
+
+        Dim divEmpDepMain As Global.System.Web.UI.HtmlControls.HtmlGenericControl = Me.__BuildControldivEmpDepMain()
+
+        __parser.AddParsedSubObject(divEmpDepMain)
+
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                "))
+    End Sub
+
+End Class
+End Namespace
