@@ -254,20 +254,20 @@ Partial Public Class billing_billing_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Sub __BuildControl__control446(ByVal __ctrl As DataControlFieldCollection)
-        Dim column1 As BoundField = __BuildControl__control447()
+        Dim column1 As BoundField = BuildPriorityColumn()
         __ctrl.Add(column1)
         Dim packageField, selectField As TemplateField
-        Dim column2 As TemplateField = __BuildControl__control449()
+        Dim column2 As TemplateField = BuildSerialColumn()
         __ctrl.Add(column2)
-        Dim column3 As BoundField = __BuildControl__control454()
+        Dim column3 As BoundField = BuildDateColumn()
         __ctrl.Add(column3)
-        Dim column4 As TemplateField = __BuildControl__control457()
+        Dim column4 As TemplateField = BuildTypeColumn()
         __ctrl.Add(column4)
-        Dim column5 As BoundField = __BuildControl__control464()
+        Dim column5 As BoundField = BuildPatientIdColumn()
         __ctrl.Add(column5)
-        Dim column6 As TemplateField = __BuildControl__control467()
+        Dim column6 As TemplateField = BuildPatientNameColumn()
         __ctrl.Add(column6)
-        Dim column7 As BoundField = __BuildControl__control473()
+        Dim column7 As BoundField = BuildDoctorColumn()
         __ctrl.Add(column7)
         Dim requestFromField As BoundField = __BuildControl__control476()
         __ctrl.Add(requestFromField)
@@ -294,8 +294,8 @@ Partial Public Class billing_billing_aspx
         grid.AllowPaging = False
         grid.GridLines = GridLines.None
         grid.Width = New Unit(100.0R, UnitType.Percentage)
-        __BuildControl__control444(grid.PagerSettings)
-        __BuildControl__control445(grid.PagerStyle)
+        BuildPatientGridPagerSettings(grid.PagerSettings)
+        BuildPatientGridPagerStyle(grid.PagerStyle)
         __BuildControl__control446(grid.Columns)
         Return grid
     End Function
