@@ -18,6 +18,7 @@ Namespace ASP
 
 Partial Public Class billing_billing_aspx
     Inherits Global.BL_Billing
+    Implements System.Web.SessionState.IRequiresSessionState
 
     ''' <summary>
     ''' These three fields are Shared, so one value serves every instance of the page in the
