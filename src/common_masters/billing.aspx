@@ -296,7 +296,7 @@
             <div style="text-align: left; float: left; width: 10%">
                 <input type="checkbox" id="chkReceiptChange" />
             </div>
-            <div id="Div1" runat="server" style="float: left; text-align: left; width: 12%; font-weight: bold;
+            <div id="Div1" style="float: left; text-align: left; width: 12%; font-weight: bold;
                 color: #006AFF;">
                 <input type="checkbox" id="chkAppoint" onchange="appoin(this)"/><label id="Label1">Doctor Appointment</label>
             </div>
@@ -1135,7 +1135,7 @@
         </div>
         <div style="float: left; display: none; width: 15%">
     <div style="float: left; width: 70%">
-       <select id="selectNew" onclick="grdComplete();" runat="server" style="width:100%;font-size:13px;float:left">
+       <select id="selectNew" onclick="grdComplete();" style="width:100%;font-size:13px;float:left">
                    
                         </select>
             </div>
@@ -1243,7 +1243,7 @@
         </div>
     </div>
     <button id="SplitPopupOpen" onclick="SplitPopupOpenClick()" type="button" style="display: none;
-        height: 29px; float: right; display: none" class="NewButton" runat="server">
+        height: 29px; float: right" class="NewButton" runat="server">
         <img class="" src="../Billing/img/Discount.png" alt="Split" />Split
     </button>
     <button id="contBtn" onclick="contBtnClick();return false" type="button" style="display: none;
@@ -1264,7 +1264,7 @@
     </button>
     <asp:TextBox ID="txtProcremark" runat="server" class="input_allocate4 Mandatory"
         TextMode="MultiLine" Rows="50" autocomplete="off"
-        Style="width: 83%; height: 150px; text-align: left; width: 335px" MaxLength="1000"></asp:TextBox>
+        Style="height: 150px; text-align: left; width: 335px" MaxLength="1000"></asp:TextBox>
     <input type="button" value="Apply" style="display:none" id="applyBTN" runat="server" />
     <br />
     <div style="font-size: 12pt; font-weight: bold; float: left; margin-left: -455px;

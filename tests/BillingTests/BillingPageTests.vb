@@ -52,4 +52,15 @@ Public Class BillingPageTests
         Assert.Contains("HttpRequestValidationException", response.Content.ReadAsStringAsync().Result)
         Assert.Equal(HttpStatusCode.OK, Client.GetAsync("Billing/Billing.aspx").Result.StatusCode)
     End Sub
+
+    <Fact>
+    Public Sub CommonMastersPageRendersInsideTheMasterForm()
+        Dim response = Client.GetAsync("common_masters/billing.aspx").Result
+        Dim html = response.Content.ReadAsStringAsync().Result
+        Assert.Equal(HttpStatusCode.OK, response.StatusCode)
+        Dim form = html.Substring(html.IndexOf("<form method=""post"" action=""billing.aspx"" id=""ctl00_form1"">"))
+        Assert.Matches("id=""ctl00_ContentPlaceHolder1_lblDoctorSetting""[^>]*>F2 -> Procedure Wise Doctor Selection</span>", form)
+        Assert.Matches("value=""Search \[Alt\+R\]"" id=""ctl00_ContentPlaceHolder1_btnSearchPatient""", form)
+        Assert.Matches("<textarea [^>]*id=""ctl00_ContentPlaceHolder1_txtProcremark""", form)
+    End Sub
 End Class
