@@ -29,7 +29,6 @@ http {
 CONF
 trap 'kill $(jobs -p) 2>/dev/null; wait; rm -rf "$tmp"' EXIT
 trap 'exit 0' INT TERM
-export MONO_IOMAP=all
 PATH="$here/stubs:$PATH" fastcgi-mono-server4 "/applications=/:$here/src/" "/socket=unix:$tmp/fcgi.sock" &
 nginx -p "$tmp" -e "$tmp/error.log" -c "$tmp/nginx.conf" -g 'daemon off;' &
 echo "serving http://127.0.0.1:$port/Billing/Billing.aspx"

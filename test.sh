@@ -8,7 +8,7 @@ done
 log=$(mktemp)
 "$here/serve.sh" "$port" > "$log" 2>&1 &
 server=$!
-trap 'kill $server 2>/dev/null; wait $server' EXIT
+trap 'rc=$?; kill $server 2>/dev/null; wait $server; exit $rc' EXIT
 for _ in $(seq 120); do
   [ "$(curl -s -o /dev/null -w '%{http_code}' "http://127.0.0.1:$port/Billing/Billing.aspx")" = 200 ] && break
   kill -0 $server 2>/dev/null || { cat "$log"; exit 1; }
