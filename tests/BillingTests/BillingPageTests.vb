@@ -29,6 +29,9 @@ Public Class BillingPageTests
         Assert.Contains("<select name=""ddlBill""", html)
         Assert.Contains("ptno = 'P123", html)
         Assert.Contains("""&ptno="" + 'P123'", html)
+        ' A quote in a query value stays inside the script's string literal.
+        Dim quoted = Client.GetStringAsync("Billing/Billing.aspx?from=op&docname=D%27Souza").Result
+        Assert.Contains("""&docname="" + 'D\u0027Souza'", quoted)
     End Sub
 
     <Fact>
