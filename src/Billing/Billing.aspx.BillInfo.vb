@@ -8,19 +8,16 @@ Partial Public Class billing_billing_aspx
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlhdptno() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hdptno = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hdptno"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControltxtPatientID() As HtmlInputText
-        Dim result As HtmlInputText
         Dim ctrl As HtmlInputText = New HtmlInputText()
         txtPatientID = ctrl
         ctrl.TemplateControl = Me
@@ -30,38 +27,32 @@ Partial Public Class billing_billing_aspx
         CType(ctrl, IAttributeAccessor).SetAttribute("style", "width:115px; height: 16px;")
         CType(ctrl, IAttributeAccessor).SetAttribute("autofocus", "")
         CType(ctrl, IAttributeAccessor).SetAttribute("autocomplete", "off")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlhidPatientID() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hidPatientID = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hidPatientID"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlbtSearch() As HtmlInputButton
-        Dim result As HtmlInputButton
         Dim ctrl As HtmlInputButton = New HtmlInputButton()
         btSearch = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "button")
         ctrl.ID = "btSearch"
         CType(ctrl, IAttributeAccessor).SetAttribute("style", "display: none;")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlsrchregbtn() As HtmlImage
-        Dim result As HtmlImage
         Dim ctrl As HtmlImage = New HtmlImage()
         srchregbtn = ctrl
         ctrl.TemplateControl = Me
@@ -71,13 +62,11 @@ Partial Public Class billing_billing_aspx
         CType(ctrl, IAttributeAccessor).SetAttribute("class", "NewButton clsDiagnostic")
         CType(ctrl, IAttributeAccessor).SetAttribute("style", "vertical-align: middle; width: 14px; height: 14px; ")
         CType(ctrl, IAttributeAccessor).SetAttribute("title", "Patient Searching(Press F6)")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlpateditbtn() As HtmlImage
-        Dim result As HtmlImage
         Dim ctrl As HtmlImage = New HtmlImage()
         pateditbtn = ctrl
         ctrl.TemplateControl = Me
@@ -87,13 +76,11 @@ Partial Public Class billing_billing_aspx
         CType(ctrl, IAttributeAccessor).SetAttribute("class", "NewButton clsDiagnostic")
         CType(ctrl, IAttributeAccessor).SetAttribute("style", "vertical-align: middle; width: 14px; height: 14px; ")
         CType(ctrl, IAttributeAccessor).SetAttribute("title", "New Registration(press F8)")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControllblBillNo() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("label")
         lblBillNo = ctrl
         ctrl.TemplateControl = Me
@@ -102,129 +89,109 @@ Partial Public Class billing_billing_aspx
         CType(ctrl, IAttributeAccessor).SetAttribute("style", "text-align: right;")
         Dim parser As IParserAccessor = ctrl
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                        "))
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlhdbmcslno() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hdbmcslno = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hdbmcslno"
         ctrl.Value = ""
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlhdfrom() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hdfrom = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hdfrom"
         ctrl.Value = ""
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlhdvisitslno() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hdvisitslno = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hdvisitslno"
         ctrl.Value = ""
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlhdnopcslno() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hdnopcslno = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hdnopcslno"
         ctrl.Value = ""
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlhdnopno() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hdnopno = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hdnopno"
         ctrl.Value = ""
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlhdnconsoleedit() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hdnconsoleedit = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hdnconsoleedit"
         ctrl.Value = ""
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlhdnupdated() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hdnupdated = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hdnupdated"
         ctrl.Value = "0"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlhdnarcancel() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hdnarcancel = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hdnarcancel"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlhdnDonor() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hdnDonor = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hdnDonor"
         ctrl.Value = ""
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControllblBillDate() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("label")
         lblBillDate = ctrl
         ctrl.TemplateControl = Me
@@ -232,13 +199,11 @@ Partial Public Class billing_billing_aspx
         CType(ctrl, IAttributeAccessor).SetAttribute("class", "HValue")
         Dim parser As IParserAccessor = ctrl
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                        "))
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControllblLabToken() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("label")
         lblLabToken = ctrl
         ctrl.TemplateControl = Me
@@ -248,104 +213,88 @@ Partial Public Class billing_billing_aspx
         CType(ctrl, IAttributeAccessor).SetAttribute("title", "Token Number")
         Dim parser As IParserAccessor = ctrl
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                            "))
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlhfindex() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hfindex = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hfindex"
         CType(ctrl, IAttributeAccessor).SetAttribute("style", "width:10px")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlhidCtrl() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hidCtrl = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hidCtrl"
         CType(ctrl, IAttributeAccessor).SetAttribute("style", "width:10px")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlhidStopSave() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hidStopSave = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hidStopSave"
         CType(ctrl, IAttributeAccessor).SetAttribute("style", "width:10px")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlhidFromSave() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hidFromSave = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hidFromSave"
         CType(ctrl, IAttributeAccessor).SetAttribute("style", "width:10px")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlhidFrom() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hidFrom = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hidFrom"
         CType(ctrl, IAttributeAccessor).SetAttribute("style", "width:10px")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlhfCounter() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hfCounter = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hfCounter"
         CType(ctrl, IAttributeAccessor).SetAttribute("style", "width:100px")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlhdnScrolltop() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hdnScrolltop = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hdnScrolltop"
         CType(ctrl, IAttributeAccessor).SetAttribute("style", "width:10px")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControllblMLC() As Label
-        Dim result As Label
         Dim ctrl As Label = New Label()
         lblMLC = ctrl
         ctrl.TemplateControl = Me
@@ -355,13 +304,11 @@ Partial Public Class billing_billing_aspx
         ctrl.BackColor = System.Drawing.Color.FromArgb(153, 51, 102)
         ctrl.ForeColor = System.Drawing.Color.White
         ctrl.Visible = False
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControllblCancel() As Label
-        Dim result As Label
         Dim ctrl As Label = New Label()
         lblCancel = ctrl
         ctrl.TemplateControl = Me
@@ -374,13 +321,11 @@ Partial Public Class billing_billing_aspx
         fontInfo.Size = fontSize
         CType(ctrl, IAttributeAccessor).SetAttribute("style", "color:Red;background-color:White;padding:2px;")
         ctrl.Visible = False
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlbtnIPPackage() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("div")
         btnIPPackage = ctrl
         ctrl.TemplateControl = Me
@@ -390,13 +335,11 @@ Partial Public Class billing_billing_aspx
         ctrl.Visible = False
         Dim parser As IParserAccessor = ctrl
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                    IP Package" & vbCrLf & "                                "))
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlbtnAdvance() As HtmlButton
-        Dim result As HtmlButton
         Dim ctrl As HtmlButton = New HtmlButton()
         btnAdvance = ctrl
         ctrl.TemplateControl = Me
@@ -407,26 +350,22 @@ Partial Public Class billing_billing_aspx
         CType(ctrl, IAttributeAccessor).SetAttribute("style", "cursor: pointer; width: 100px")
         Dim parser As IParserAccessor = ctrl
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                        Advance" & vbCrLf & "                                    "))
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlbtnAdvanceSplit() As HtmlInputButton
-        Dim result As HtmlInputButton
         Dim ctrl As HtmlInputButton = New HtmlInputButton()
         btnAdvanceSplit = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "button")
         ctrl.ID = "btnAdvanceSplit"
         CType(ctrl, IAttributeAccessor).SetAttribute("style", "display:none")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlbtnDiscount() As HtmlButton
-        Dim result As HtmlButton
         Dim ctrl As HtmlButton = New HtmlButton()
         btnDiscount = ctrl
         ctrl.TemplateControl = Me
@@ -437,13 +376,11 @@ Partial Public Class billing_billing_aspx
         CType(ctrl, IAttributeAccessor).SetAttribute("style", "cursor: pointer; width: 100px")
         Dim parser As IParserAccessor = ctrl
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                        Apply Discount" & vbCrLf & "                                    "))
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlbtnCommonProcedure() As HtmlButton
-        Dim result As HtmlButton
         Dim ctrl As HtmlButton = New HtmlButton()
         btnCommonProcedure = ctrl
         ctrl.TemplateControl = Me
@@ -454,152 +391,127 @@ Partial Public Class billing_billing_aspx
         CType(ctrl, IAttributeAccessor).SetAttribute("style", "cursor: pointer; width: 100px;")
         Dim parser As IParserAccessor = ctrl
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                        Template" & vbCrLf & "                                    "))
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlhdnMode() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hdnMode = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hdnMode"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlHidPrevReqNo() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         HidPrevReqNo = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "HidPrevReqNo"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlhdnErx() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hdnErx = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hdnErx"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlhdnInpatNo() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hdnInpatNo = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hdnInpatNo"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlhfoucode() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hfoucode = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hfoucode"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlhfmhcode() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hfmhcode = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hfmhcode"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlhidnetamt() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hidnetamt = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hidnetamt"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlhiddiscamt() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hiddiscamt = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hiddiscamt"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlhiddeduct() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hiddeduct = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hiddeduct"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlhidcopayamt() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hidcopayamt = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hidcopayamt"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlhidadvance() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hidadvance = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hidadvance"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlhidOrgAdvance() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hidOrgAdvance = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hidOrgAdvance"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 End Class
 End Namespace

@@ -11,7 +11,6 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControllblDoctorSetting() As Label
-            Dim result As Label
             Dim ctrl As Label = New Label()
             lblDoctorSetting = ctrl
             ctrl.TemplateControl = Me
@@ -20,13 +19,11 @@ Namespace ASP
             ctrl.Text = "F2 -> Procedure Wise Doctor Selection"
             ctrl.ToolTip = "Procedure Wise Doctor Selection"
             CType(ctrl, IAttributeAccessor).SetAttribute("class", "DoctorSetting")
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlbtEdit() As Button
-            Dim result As Button
             Dim ctrl As Button = New Button()
             btEdit = ctrl
             ctrl.TemplateControl = Me
@@ -37,13 +34,11 @@ Namespace ASP
             ctrl.ToolTip = "Edit Bill"
             CType(ctrl, IAttributeAccessor).SetAttribute("Style", "margin-right: 5px; min-width: 100px;height:30px")
             ctrl.Visible = False
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlbtDelete() As Button
-            Dim result As Button
             Dim ctrl As Button = New Button()
             btDelete = ctrl
             ctrl.TemplateControl = Me
@@ -55,13 +50,11 @@ Namespace ASP
             ctrl.AccessKey = "N"
             CType(ctrl, IAttributeAccessor).SetAttribute("Style", "min-width: 100px;height:30px")
             ctrl.Visible = False
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlbtnUnhold() As HtmlButton
-            Dim result As HtmlButton
             Dim ctrl As HtmlButton = New HtmlButton()
             btnUnhold = ctrl
             ctrl.TemplateControl = Me
@@ -72,13 +65,11 @@ Namespace ASP
             CType(ctrl, IAttributeAccessor).SetAttribute("style", "cursor: pointer;min-width: 12%;height:30px")
             Dim parser As IParserAccessor = ctrl
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                <img class="""" src=""../img/Unhold.png"" style="""" alt=""Unhold"" />Unhold" & vbCrLf & "                            "))
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlbtnHold() As HtmlButton
-            Dim result As HtmlButton
             Dim ctrl As HtmlButton = New HtmlButton()
             btnHold = ctrl
             ctrl.TemplateControl = Me
@@ -90,13 +81,11 @@ Namespace ASP
             ctrl.Visible = False
             Dim parser As IParserAccessor = ctrl
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                <img class="""" src=""../img/Hold.png"" style="""" alt=""Hold"" />Hold" & vbCrLf & "                            "))
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlbtnlnkdpatient() As Button
-            Dim result As Button
             Dim ctrl As Button = New Button()
             btnlnkdpatient = ctrl
             ctrl.TemplateControl = Me
@@ -106,13 +95,11 @@ Namespace ASP
             ctrl.Text = "Linked Patient"
             ctrl.ToolTip = "Linked Patient"
             CType(ctrl, IAttributeAccessor).SetAttribute("Style", "min-width: 100px;height:30px")
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlbtnSearchPatient() As Button
-            Dim result As Button
             Dim ctrl As Button = New Button()
             btnSearchPatient = ctrl
             ctrl.TemplateControl = Me
@@ -123,13 +110,11 @@ Namespace ASP
             ctrl.ToolTip = "Search [Alt+R]"
             ctrl.AccessKey = "R"
             CType(ctrl, IAttributeAccessor).SetAttribute("Style", "min-width: 100px;height:30px")
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlbtCancel() As Button
-            Dim result As Button
             Dim ctrl As Button = New Button()
             btCancel = ctrl
             ctrl.TemplateControl = Me
@@ -141,13 +126,11 @@ Namespace ASP
             ctrl.AccessKey = "L"
             CType(ctrl, IAttributeAccessor).SetAttribute("Style", "min-width: 100px;height:30px")
             ctrl.Visible = False
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlbtnPrint() As Button
-            Dim result As Button
             Dim ctrl As Button = New Button()
             btnPrint = ctrl
             ctrl.TemplateControl = Me
@@ -158,13 +141,11 @@ Namespace ASP
             ctrl.ToolTip = "Print [Alt+P]"
             ctrl.AccessKey = "P"
             CType(ctrl, IAttributeAccessor).SetAttribute("Style", "min-width: 100px;height:30px")
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlbtSave() As Button
-            Dim result As Button
             Dim ctrl As Button = New Button()
             btSave = ctrl
             ctrl.TemplateControl = Me
@@ -174,13 +155,11 @@ Namespace ASP
             ctrl.Text = "Save [Alt+S]"
             ctrl.ToolTip = "Save [Alt+S]"
             CType(ctrl, IAttributeAccessor).SetAttribute("Style", "min-width: 100px;height:30px")
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlbtNew() As Button
-            Dim result As Button
             Dim ctrl As Button = New Button()
             btNew = ctrl
             ctrl.TemplateControl = Me
@@ -191,13 +170,11 @@ Namespace ASP
             ctrl.ToolTip = "New Bill"
             ctrl.AccessKey = "c"
             CType(ctrl, IAttributeAccessor).SetAttribute("Style", "min-width: 100px;height:30px")
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlCloseButton() As Button
-            Dim result As Button
             Dim ctrl As Button = New Button()
             CloseButton = ctrl
             ctrl.TemplateControl = Me
@@ -208,13 +185,11 @@ Namespace ASP
             ctrl.ToolTip = "Close [Alt+O]"
             ctrl.AccessKey = "O"
             CType(ctrl, IAttributeAccessor).SetAttribute("Style", "min-width: 100px;height:30px")
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlbtSearchByPack() As HtmlInputButton
-            Dim result As HtmlInputButton
             Dim ctrl As HtmlInputButton = New HtmlInputButton()
             btSearchByPack = ctrl
             ctrl.TemplateControl = Me
@@ -223,13 +198,11 @@ Namespace ASP
             ctrl.Value = "Select"
             CType(ctrl, IAttributeAccessor).SetAttribute("class", "NewButton")
             CType(ctrl, IAttributeAccessor).SetAttribute("style", "display: none")
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlbtnReleaseLock() As HtmlInputButton
-            Dim result As HtmlInputButton
             Dim ctrl As HtmlInputButton = New HtmlInputButton()
             btnReleaseLock = ctrl
             ctrl.TemplateControl = Me
@@ -238,13 +211,11 @@ Namespace ASP
             ctrl.Value = "Select"
             CType(ctrl, IAttributeAccessor).SetAttribute("class", "NewButton")
             CType(ctrl, IAttributeAccessor).SetAttribute("style", "display: none")
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlbtAmount() As HtmlInputButton
-            Dim result As HtmlInputButton
             Dim ctrl As HtmlInputButton = New HtmlInputButton()
             btAmount = ctrl
             ctrl.TemplateControl = Me
@@ -253,13 +224,11 @@ Namespace ASP
             ctrl.Value = "Select"
             CType(ctrl, IAttributeAccessor).SetAttribute("class", "NewButton")
             CType(ctrl, IAttributeAccessor).SetAttribute("style", "display: none")
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlbtRecalculate() As HtmlInputButton
-            Dim result As HtmlInputButton
             Dim ctrl As HtmlInputButton = New HtmlInputButton()
             btRecalculate = ctrl
             ctrl.TemplateControl = Me
@@ -268,13 +237,11 @@ Namespace ASP
             ctrl.Value = "Select"
             CType(ctrl, IAttributeAccessor).SetAttribute("class", "NewButton")
             CType(ctrl, IAttributeAccessor).SetAttribute("style", "display: none")
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlbtGetTax() As HtmlInputButton
-            Dim result As HtmlInputButton
             Dim ctrl As HtmlInputButton = New HtmlInputButton()
             btGetTax = ctrl
             ctrl.TemplateControl = Me
@@ -283,13 +250,11 @@ Namespace ASP
             ctrl.Value = "Select"
             CType(ctrl, IAttributeAccessor).SetAttribute("class", "NewButton")
             CType(ctrl, IAttributeAccessor).SetAttribute("style", "display: none")
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlbtnScheme() As HtmlInputButton
-            Dim result As HtmlInputButton
             Dim ctrl As HtmlInputButton = New HtmlInputButton()
             btnScheme = ctrl
             ctrl.TemplateControl = Me
@@ -298,13 +263,11 @@ Namespace ASP
             ctrl.Value = "Select"
             CType(ctrl, IAttributeAccessor).SetAttribute("class", "NewButton")
             CType(ctrl, IAttributeAccessor).SetAttribute("style", "display: none")
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlbtSplitQty() As HtmlInputButton
-            Dim result As HtmlInputButton
             Dim ctrl As HtmlInputButton = New HtmlInputButton()
             btSplitQty = ctrl
             ctrl.TemplateControl = Me
@@ -313,13 +276,11 @@ Namespace ASP
             ctrl.Value = "Select"
             CType(ctrl, IAttributeAccessor).SetAttribute("class", "NewButton")
             CType(ctrl, IAttributeAccessor).SetAttribute("style", "display: none")
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlbtValidate() As HtmlInputButton
-            Dim result As HtmlInputButton
             Dim ctrl As HtmlInputButton = New HtmlInputButton()
             btValidate = ctrl
             ctrl.TemplateControl = Me
@@ -328,13 +289,11 @@ Namespace ASP
             ctrl.Value = "Select"
             CType(ctrl, IAttributeAccessor).SetAttribute("class", "NewButton")
             CType(ctrl, IAttributeAccessor).SetAttribute("style", "display: none")
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlbtBillSave() As Button
-            Dim result As Button
             Dim ctrl As Button = New Button()
             btBillSave = ctrl
             ctrl.TemplateControl = Me
@@ -342,13 +301,11 @@ Namespace ASP
             ctrl.ID = "btBillSave"
             ctrl.CssClass = "NewButton"
             CType(ctrl, IAttributeAccessor).SetAttribute("Style", "margin-right: 5px; width: 100px; display: none")
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlbtCreditlimit() As Button
-            Dim result As Button
             Dim ctrl As Button = New Button()
             btCreditlimit = ctrl
             ctrl.TemplateControl = Me
@@ -356,38 +313,32 @@ Namespace ASP
             ctrl.ID = "btCreditlimit"
             ctrl.CssClass = "NewButton"
             CType(ctrl, IAttributeAccessor).SetAttribute("Style", "margin-right: 5px; width: 100px; display: none")
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlhdnDuplicateSaveBool() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
             hdnDuplicateSaveBool = ctrl
             ctrl.TemplateControl = Me
             CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
             ctrl.ID = "hdnDuplicateSaveBool"
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlbtnContinueSave() As HtmlInputButton
-            Dim result As HtmlInputButton
             Dim ctrl As HtmlInputButton = New HtmlInputButton()
             btnContinueSave = ctrl
             ctrl.TemplateControl = Me
             CType(ctrl, IAttributeAccessor).SetAttribute("type", "button")
             ctrl.ID = "btnContinueSave"
             CType(ctrl, IAttributeAccessor).SetAttribute("style", "display: none")
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlbtDeleteBill() As HtmlInputButton
-            Dim result As HtmlInputButton
             Dim ctrl As HtmlInputButton = New HtmlInputButton()
             btDeleteBill = ctrl
             ctrl.TemplateControl = Me
@@ -395,13 +346,11 @@ Namespace ASP
             CType(ctrl, IAttributeAccessor).SetAttribute("type", "button")
             ctrl.Value = "button"
             CType(ctrl, IAttributeAccessor).SetAttribute("style", "display: none;")
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlbtSchemeDetails() As HtmlInputButton
-            Dim result As HtmlInputButton
             Dim ctrl As HtmlInputButton = New HtmlInputButton()
             btSchemeDetails = ctrl
             ctrl.TemplateControl = Me
@@ -409,13 +358,11 @@ Namespace ASP
             CType(ctrl, IAttributeAccessor).SetAttribute("type", "button")
             ctrl.Value = "button"
             CType(ctrl, IAttributeAccessor).SetAttribute("style", "display: none;")
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlbtCheckInsurance() As HtmlInputButton
-            Dim result As HtmlInputButton
             Dim ctrl As HtmlInputButton = New HtmlInputButton()
             btCheckInsurance = ctrl
             ctrl.TemplateControl = Me
@@ -423,13 +370,11 @@ Namespace ASP
             CType(ctrl, IAttributeAccessor).SetAttribute("type", "button")
             ctrl.Value = "button"
             CType(ctrl, IAttributeAccessor).SetAttribute("style", "display: none;")
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlbtlinked() As HtmlInputButton
-            Dim result As HtmlInputButton
             Dim ctrl As HtmlInputButton = New HtmlInputButton()
             btlinked = ctrl
             ctrl.TemplateControl = Me
@@ -437,91 +382,77 @@ Namespace ASP
             CType(ctrl, IAttributeAccessor).SetAttribute("type", "button")
             ctrl.Value = "button"
             CType(ctrl, IAttributeAccessor).SetAttribute("style", "display: none;")
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlbtClearGrid() As HtmlInputButton
-            Dim result As HtmlInputButton
             Dim ctrl As HtmlInputButton = New HtmlInputButton()
             btClearGrid = ctrl
             ctrl.TemplateControl = Me
             CType(ctrl, IAttributeAccessor).SetAttribute("type", "button")
             ctrl.ID = "btClearGrid"
             CType(ctrl, IAttributeAccessor).SetAttribute("style", "display: none;")
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlbtSchemeApproval() As HtmlInputButton
-            Dim result As HtmlInputButton
             Dim ctrl As HtmlInputButton = New HtmlInputButton()
             btSchemeApproval = ctrl
             ctrl.TemplateControl = Me
             CType(ctrl, IAttributeAccessor).SetAttribute("type", "button")
             ctrl.ID = "btSchemeApproval"
             CType(ctrl, IAttributeAccessor).SetAttribute("style", "display: none;")
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlbtDeleteBillDetl() As HtmlInputButton
-            Dim result As HtmlInputButton
             Dim ctrl As HtmlInputButton = New HtmlInputButton()
             btDeleteBillDetl = ctrl
             ctrl.TemplateControl = Me
             CType(ctrl, IAttributeAccessor).SetAttribute("type", "button")
             ctrl.ID = "btDeleteBillDetl"
             CType(ctrl, IAttributeAccessor).SetAttribute("style", "display: none;")
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlbtGenerateVisit() As HtmlInputButton
-            Dim result As HtmlInputButton
             Dim ctrl As HtmlInputButton = New HtmlInputButton()
             btGenerateVisit = ctrl
             ctrl.TemplateControl = Me
             CType(ctrl, IAttributeAccessor).SetAttribute("type", "button")
             ctrl.ID = "btGenerateVisit"
             CType(ctrl, IAttributeAccessor).SetAttribute("style", "display: none;")
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlbtnHoldSave() As HtmlInputButton
-            Dim result As HtmlInputButton
             Dim ctrl As HtmlInputButton = New HtmlInputButton()
             btnHoldSave = ctrl
             ctrl.TemplateControl = Me
             CType(ctrl, IAttributeAccessor).SetAttribute("type", "button")
             ctrl.ID = "btnHoldSave"
             CType(ctrl, IAttributeAccessor).SetAttribute("style", "display: none;")
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlbtnHoldDetails() As HtmlInputButton
-            Dim result As HtmlInputButton
             Dim ctrl As HtmlInputButton = New HtmlInputButton()
             btnHoldDetails = ctrl
             ctrl.TemplateControl = Me
             CType(ctrl, IAttributeAccessor).SetAttribute("type", "button")
             ctrl.ID = "btnHoldDetails"
             CType(ctrl, IAttributeAccessor).SetAttribute("style", "display: none;")
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlbtnChangeScheme() As HtmlInputButton
-            Dim result As HtmlInputButton
             Dim ctrl As HtmlInputButton = New HtmlInputButton()
             btnChangeScheme = ctrl
             ctrl.TemplateControl = Me
@@ -529,26 +460,22 @@ Namespace ASP
             CType(ctrl, IAttributeAccessor).SetAttribute("type", "button")
             ctrl.Value = "button"
             CType(ctrl, IAttributeAccessor).SetAttribute("style", "display: none;")
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlDuplicateMsgContianer() As HtmlGenericControl
-            Dim result As HtmlGenericControl
             Dim ctrl As HtmlGenericControl = New HtmlGenericControl("p")
             DuplicateMsgContianer = ctrl
             ctrl.TemplateControl = Me
             ctrl.ID = "DuplicateMsgContianer"
             Dim parser As IParserAccessor = ctrl
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                        "))
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControltxtProcremark() As TextBox
-            Dim result As TextBox
             Dim ctrl As TextBox = New TextBox()
             txtProcremark = ctrl
             ctrl.TemplateControl = Me
@@ -560,13 +487,11 @@ Namespace ASP
             CType(ctrl, IAttributeAccessor).SetAttribute("Style", "height: 150px; text-align: left; width: 335px")
             CType(ctrl, IAttributeAccessor).SetAttribute("autocomplete", "off")
             ctrl.MaxLength = 1000
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlapplyBTN() As HtmlInputButton
-            Dim result As HtmlInputButton
             Dim ctrl As HtmlInputButton = New HtmlInputButton()
             applyBTN = ctrl
             ctrl.TemplateControl = Me
@@ -574,26 +499,22 @@ Namespace ASP
             ctrl.ID = "applyBTN"
             ctrl.Value = "Apply"
             CType(ctrl, IAttributeAccessor).SetAttribute("style", "display:none")
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControllblEDTitle() As HtmlGenericControl
-            Dim result As HtmlGenericControl
             Dim ctrl As HtmlGenericControl = New HtmlGenericControl("label")
             lblEDTitle = ctrl
             ctrl.ID = "lblEDTitle"
             CType(ctrl, IAttributeAccessor).SetAttribute("title", "")
             Dim parser As IParserAccessor = ctrl
             parser.AddParsedSubObject(New LiteralControl("Employee Dependant Details"))
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControldivEDTitle() As HtmlGenericControl
-            Dim result As HtmlGenericControl
             Dim ctrl As HtmlGenericControl = New HtmlGenericControl("div")
             divEDTitle = ctrl
             ctrl.ID = "divEDTitle"
@@ -604,8 +525,7 @@ Namespace ASP
             titleLabel = __BuildControllblEDTitle()
             parser.AddParsedSubObject(titleLabel)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & vbTab & "                    "))
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
     End Class
 End Namespace

@@ -11,259 +11,216 @@ Partial Public Class billing_billing_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlhidpatientpayment() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hidpatientpayment = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hidpatientpayment"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlhidOrgPtpay() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hidOrgPtpay = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hidOrgPtpay"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlhidcredit() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hidcredit = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hidcredit"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlhidgross() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hidgross = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hidgross"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlhidnoninsured() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hidnoninsured = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hidnoninsured"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlhfProSlNo() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hfProSlNo = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hfProSlNo"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlhfProCode() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hfProCode = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hfProCode"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlhfSchemeCode() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hfSchemeCode = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hfSchemeCode"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlhfSlNo() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hfSlNo = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hfSlNo"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlhfinsslno() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hfinsslno = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hfinsslno"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlhfrccode() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hfrccode = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hfrccode"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlhfapprovalreqd() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hfapprovalreqd = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hfapprovalreqd"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlhfbdcode() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hfbdcode = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hfbdcode"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlhfCashType() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hfCashType = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hfCashType"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlhfIpcredittype() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hfIpcredittype = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hfIpcredittype"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlhfCompliType() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hfCompliType = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hfCompliType"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlhfOpCredit() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hfOpCredit = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hfOpCredit"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlhfCreditType() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hfCreditType = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hfCreditType"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlhidPrslno() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hidPrslno = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hidPrslno"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlhdnMaxView() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hdnMaxView = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hdnMaxView"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlhdnBlockIPCreditBL() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hdnBlockIPCreditBL = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hdnBlockIPCreditBL"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControltxtDiscountPer() As HtmlInputText
-        Dim result As HtmlInputText
         Dim ctrl As HtmlInputText = New HtmlInputText()
         txtDiscountPer = ctrl
         ctrl.Name = "txtDiscountPer"
@@ -273,13 +230,11 @@ Partial Public Class billing_billing_aspx
         ctrl.MaxLength = 6
         CType(ctrl, IAttributeAccessor).SetAttribute("autocomplete", "off")
         CType(ctrl, IAttributeAccessor).SetAttribute("onfocus", "this.select()")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControltxtDiscountAmount() As HtmlInputText
-        Dim result As HtmlInputText
         Dim ctrl As HtmlInputText = New HtmlInputText()
         txtDiscountAmount = ctrl
         ctrl.Name = "txtDiscountAmount"
@@ -289,13 +244,11 @@ Partial Public Class billing_billing_aspx
         CType(ctrl, IAttributeAccessor).SetAttribute("autocomplete", "off")
         ctrl.MaxLength = 14
         CType(ctrl, IAttributeAccessor).SetAttribute("onfocus", "this.select()")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControltxtAuthority() As HtmlInputText
-        Dim result As HtmlInputText
         Dim ctrl As HtmlInputText = New HtmlInputText()
         txtAuthority = ctrl
         ctrl.Name = "txtAuthority"
@@ -303,24 +256,20 @@ Partial Public Class billing_billing_aspx
         ctrl.ID = "txtAuthority"
         CType(ctrl, IAttributeAccessor).SetAttribute("style", "width: 100px;")
         CType(ctrl, IAttributeAccessor).SetAttribute("autocomplete", "off")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlhidAuthority() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hidAuthority = ctrl
         ctrl.ID = "hidAuthority"
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControltxtCategory() As HtmlInputText
-        Dim result As HtmlInputText
         Dim ctrl As HtmlInputText = New HtmlInputText()
         txtCategory = ctrl
         ctrl.Name = "txtCategory"
@@ -328,24 +277,20 @@ Partial Public Class billing_billing_aspx
         ctrl.ID = "txtCategory"
         CType(ctrl, IAttributeAccessor).SetAttribute("style", "width: 100px;")
         CType(ctrl, IAttributeAccessor).SetAttribute("autocomplete", "off")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlhidCategory() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hidCategory = ctrl
         ctrl.ID = "hidCategory"
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlbtnApplyDiscount() As HtmlInputButton
-        Dim result As HtmlInputButton
         Dim ctrl As HtmlInputButton = New HtmlInputButton()
         btnApplyDiscount = ctrl
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "button")
@@ -353,13 +298,11 @@ Partial Public Class billing_billing_aspx
         ctrl.Value = "Apply"
         CType(ctrl, IAttributeAccessor).SetAttribute("class", "NewButton")
         CType(ctrl, IAttributeAccessor).SetAttribute("style", "margin:4px;text-align: center; color: black; width: 100px;")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlApplyDiscountDiv() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("div")
         ApplyDiscountDiv = ctrl
         ctrl.TemplateControl = Me
@@ -394,13 +337,11 @@ Partial Public Class billing_billing_aspx
         applyButton = __BuildControlbtnApplyDiscount()
         parser.AddParsedSubObject(applyButton)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                    </div>" & vbCrLf & "                                    <div class=""Clear"">" & vbCrLf & "                                    </div>" & vbCrLf & "                                "))
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlDiv2() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("div")
         Div2 = ctrl
         ctrl.TemplateControl = Me
@@ -409,21 +350,18 @@ Partial Public Class billing_billing_aspx
         CType(ctrl, IAttributeAccessor).SetAttribute("style", "float: right; font-weight: normal; margin-right: 20px; margin-top: 10px; color: black;")
         Dim parser As IParserAccessor = ctrl
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                        Apply to Bill" & vbCrLf & "                                    "))
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control6() As HtmlTableCell
-        Dim result As HtmlTableCell
         Dim ctrl As HtmlTableCell = New HtmlTableCell("th")
         ctrl.TemplateControl = Me
         ctrl.ID = "thApproschdate"
         Dim parser As IParserAccessor = ctrl
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                                        <b>Approx.Sch.Date</b>" & vbCrLf & "                                                                    "))
         AddHandler ctrl.DataBinding, AddressOf __DataBinding__control6
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     Public Sub __DataBinding__control6(ByVal sender As Object, ByVal e As EventArgs)
@@ -445,15 +383,13 @@ Partial Public Class billing_billing_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control8() As DataBoundLiteralControl
-        Dim result As DataBoundLiteralControl
         Dim ctrl As DataBoundLiteralControl = New DataBoundLiteralControl(3, 2)
         ctrl.TemplateControl = Me
         ctrl.SetStaticString(0, vbCrLf & "                                                        <tr class=""TableData"">" & vbCrLf & "                                                            <td id=""tdslno"" style=""width: 1%;"">" & vbCrLf & "                                                                ")
         ctrl.SetStaticString(1, vbCrLf & "                                                            </td>" & vbCrLf & "                                                            <td style=""width: 50%;"">" & vbCrLf & "                                                                ")
         ctrl.SetStaticString(2, vbCrLf & "                                                                ")
         AddHandler ctrl.DataBinding, AddressOf __DataBind__control8
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     Public Sub __DataBind__control8(ByVal sender As Object, ByVal e As EventArgs)
@@ -466,14 +402,12 @@ Partial Public Class billing_billing_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control9() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hidPdCode"
         AddHandler ctrl.DataBinding, AddressOf __DataBinding__control9
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     Public Sub __DataBinding__control9(ByVal sender As Object, ByVal e As EventArgs)
@@ -485,14 +419,12 @@ Partial Public Class billing_billing_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control10() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hidSlno"
         AddHandler ctrl.DataBinding, AddressOf __DataBinding__control10
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     Public Sub __DataBinding__control10(ByVal sender As Object, ByVal e As EventArgs)
@@ -504,14 +436,12 @@ Partial Public Class billing_billing_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control11() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hdnPackdpCode"
         AddHandler ctrl.DataBinding, AddressOf __DataBinding__control11
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     Public Sub __DataBinding__control11(ByVal sender As Object, ByVal e As EventArgs)
@@ -523,14 +453,12 @@ Partial Public Class billing_billing_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control12() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hfdocode"
         AddHandler ctrl.DataBinding, AddressOf __DataBinding__control12
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     Public Sub __DataBinding__control12(ByVal sender As Object, ByVal e As EventArgs)
@@ -542,14 +470,12 @@ Partial Public Class billing_billing_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control13() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hfDoctor"
         AddHandler ctrl.DataBinding, AddressOf __DataBinding__control13
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 End Class
 End Namespace

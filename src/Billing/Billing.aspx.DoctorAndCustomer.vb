@@ -18,11 +18,9 @@ Partial Public Class billing_billing_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control15() As DataBoundLiteralControl
-        Dim result As DataBoundLiteralControl
         Dim ctrl As DataBoundLiteralControl = New DataBoundLiteralControl(1, 1)
         AddHandler ctrl.DataBinding, AddressOf __DataBind__control15
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     Public Sub __DataBind__control15(ByVal sender As Object, ByVal e As EventArgs)
@@ -34,7 +32,6 @@ Partial Public Class billing_billing_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control14() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("label")
         ctrl.TemplateControl = Me
         ctrl.ID = "lblPdCode"
@@ -42,13 +39,11 @@ Partial Public Class billing_billing_aspx
         Dim literal As DataBoundLiteralControl = __BuildControl__control15()
         Dim parser As IParserAccessor = ctrl
         parser.AddParsedSubObject(literal)
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control16() As DropDownList
-        Dim result As DropDownList
         Dim ctrl As DropDownList = New DropDownList()
         ctrl.TemplateControl = Me
         ctrl.ApplyStyleSheetSkin(Me)
@@ -56,20 +51,17 @@ Partial Public Class billing_billing_aspx
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("Style", "margin-left: 0px; margin-top: 1px;  font-weight: bold; width: 100%;")
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("name", "cmbDoctor")
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("size", "1")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control18() As HtmlInputText
-        Dim result As HtmlInputText
         Dim ctrl As HtmlInputText = New HtmlInputText()
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("type", "text")
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("class", "selector")
         ctrl.ID = "txtSche_Date"
         AddHandler ctrl.DataBinding, AddressOf __DataBinding__control18
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     Public Sub __DataBinding__control18(ByVal sender As Object, ByVal e As EventArgs)
@@ -82,13 +74,11 @@ Partial Public Class billing_billing_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control19() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hfSch_Date"
         AddHandler ctrl.DataBinding, AddressOf __DataBinding__control19
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     Public Sub __DataBinding__control19(ByVal sender As Object, ByVal e As EventArgs)
@@ -100,7 +90,6 @@ Partial Public Class billing_billing_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control17() As HtmlTableCell
-        Dim result As HtmlTableCell
         Dim ctrl As HtmlTableCell = New HtmlTableCell("td")
         ctrl.TemplateControl = Me
         ctrl.ID = "tdApproschdate"
@@ -115,8 +104,7 @@ Partial Public Class billing_billing_aspx
         parser.AddParsedSubObject(scheduleHidden)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                            "))
         AddHandler ctrl.DataBinding, AddressOf __DataBinding__control17
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     Public Sub __DataBinding__control17(ByVal sender As Object, ByVal e As EventArgs)
@@ -169,7 +157,6 @@ Partial Public Class billing_billing_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlrptPackageDoctor() As Repeater
-        Dim result As Repeater
         Dim ctrl As Repeater = New Repeater()
         rptPackageDoctor = ctrl
         ctrl.TemplateControl = Me
@@ -177,13 +164,11 @@ Partial Public Class billing_billing_aspx
         ctrl.ItemTemplate = New CompiledTemplateBuilder(New BuildTemplateMethod(AddressOf __BuildControl__control7))
         ctrl.FooterTemplate = New CompiledTemplateBuilder(New BuildTemplateMethod(AddressOf __BuildControl__control20))
         ctrl.ID = "rptPackageDoctor"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlbtnPkDoctor() As HtmlInputButton
-        Dim result As HtmlInputButton
         Dim ctrl As HtmlInputButton = New HtmlInputButton()
         btnPkDoctor = ctrl
         ctrl.TemplateControl = Me
@@ -192,8 +177,7 @@ Partial Public Class billing_billing_aspx
         ctrl.Value = ""
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("class", "NewButton")
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("style", "display: none;")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
@@ -212,12 +196,10 @@ Partial Public Class billing_billing_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control22() As AsyncPostBackTrigger
-        Dim result As AsyncPostBackTrigger
         Dim trigger As AsyncPostBackTrigger = New AsyncPostBackTrigger()
         trigger.ControlID = "btnPkDoctor"
         trigger.EventName = "ServerClick"
-        result = trigger
-        Return result
+        Return trigger
     End Function
 
     <DebuggerNonUserCode()>
@@ -228,19 +210,16 @@ Partial Public Class billing_billing_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlUpdatePanel4() As UpdatePanel
-        Dim result As UpdatePanel
         Dim ctrl As UpdatePanel = New UpdatePanel()
         UpdatePanel4 = ctrl
         ctrl.ContentTemplate = New CompiledTemplateBuilder(New BuildTemplateMethod(AddressOf __BuildControl__control4))
         ctrl.ID = "UpdatePanel4"
         __BuildControl__control21(ctrl.Triggers)
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControldivPkDoctor() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("div")
         divPkDoctor = ctrl
         ctrl.TemplateControl = Me
@@ -253,13 +232,11 @@ Partial Public Class billing_billing_aspx
         panel = __BuildControlUpdatePanel4()
         parser.AddParsedSubObject(panel)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                "))
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControltxtCommonProcedures() As HtmlInputText
-        Dim result As HtmlInputText
         Dim ctrl As HtmlInputText = New HtmlInputText()
         txtCommonProcedures = ctrl
         ctrl.TemplateControl = Me
@@ -270,25 +247,21 @@ Partial Public Class billing_billing_aspx
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("autofocus", "")
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("style", "width: 93%; text-align: left;")
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("autocomplete", "off")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlhidProced() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hidProced = ctrl
         ctrl.TemplateControl = Me
         ctrl.ID = "hidProced"
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlbtnCommon() As HtmlInputButton
-        Dim result As HtmlInputButton
         Dim ctrl As HtmlInputButton = New HtmlInputButton()
         btnCommon = ctrl
         ctrl.TemplateControl = Me
@@ -297,25 +270,21 @@ Partial Public Class billing_billing_aspx
         ctrl.Value = "Apply To Bill"
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("class", "NewButton")
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("style", "margin:4px; color: black; width: 100px;")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControllblCustomer() As Label
-        Dim result As Label
         Dim ctrl As Label = New Label()
         lblCustomer = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "lblCustomer"
         ctrl.Text = "Customer"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control26() As HtmlTableCell
-        Dim result As HtmlTableCell
         Dim ctrl As HtmlTableCell = New HtmlTableCell("td")
         Dim customerLabel As Label
         Dim parser As IParserAccessor = ctrl
@@ -323,13 +292,11 @@ Partial Public Class billing_billing_aspx
         customerLabel = __BuildControllblCustomer()
         parser.AddParsedSubObject(customerLabel)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                        "))
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControltxtCustomer() As HtmlInputText
-        Dim result As HtmlInputText
         Dim ctrl As HtmlInputText = New HtmlInputText()
         txtCustomer = ctrl
         ctrl.Name = "txtCustomer"
@@ -337,24 +304,20 @@ Partial Public Class billing_billing_aspx
         ctrl.ID = "txtCustomer"
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("style", "width: 100%; text-transform: uppercase;")
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("autocomplete", "off")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlhidCustCode() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hidCustCode = ctrl
         ctrl.ID = "hidCustCode"
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control27() As HtmlTableCell
-        Dim result As HtmlTableCell
         Dim ctrl As HtmlTableCell = New HtmlTableCell("td")
         Dim customerText As HtmlInputText
         Dim customerHidden As HtmlInputHidden
@@ -366,8 +329,7 @@ Partial Public Class billing_billing_aspx
         customerHidden = __BuildControlhidCustCode()
         parser.AddParsedSubObject(customerHidden)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                        "))
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
@@ -380,26 +342,21 @@ Partial Public Class billing_billing_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control24() As HtmlTableRow
-        Dim result As HtmlTableRow
         Dim row As HtmlTableRow = New HtmlTableRow()
         __BuildControl__control25(row.Cells)
-        result = row
-        Return result
+        Return row
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control30() As HtmlTableCell
-        Dim result As HtmlTableCell
         Dim ctrl As HtmlTableCell = New HtmlTableCell("td")
         Dim parser As IParserAccessor = ctrl
         parser.AddParsedSubObject(New LiteralControl("Doctor" & vbCrLf & "                                        "))
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControltxtDoctor() As HtmlInputText
-        Dim result As HtmlInputText
         Dim ctrl As HtmlInputText = New HtmlInputText()
         txtDoctor = ctrl
         ctrl.Name = "txtDoctor"
@@ -408,24 +365,20 @@ Partial Public Class billing_billing_aspx
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("style", "width: 99.4%; text-transform: uppercase;")
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("class", "Mandatory")
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("autocomplete", "off")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlhidDocCode() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hidDocCode = ctrl
         ctrl.ID = "hidDocCode"
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control31() As HtmlTableCell
-        Dim result As HtmlTableCell
         Dim ctrl As HtmlTableCell = New HtmlTableCell("td")
         Dim doctorText As HtmlInputText
         Dim doctorHidden As HtmlInputHidden
@@ -437,8 +390,7 @@ Partial Public Class billing_billing_aspx
         doctorHidden = __BuildControlhidDocCode()
         parser.AddParsedSubObject(doctorHidden)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                        "))
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
@@ -451,26 +403,21 @@ Partial Public Class billing_billing_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control28() As HtmlTableRow
-        Dim result As HtmlTableRow
         Dim row As HtmlTableRow = New HtmlTableRow()
         __BuildControl__control29(row.Cells)
-        result = row
-        Return result
+        Return row
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control34() As HtmlTableCell
-        Dim result As HtmlTableCell
         Dim ctrl As HtmlTableCell = New HtmlTableCell("td")
         Dim parser As IParserAccessor = ctrl
         parser.AddParsedSubObject(New LiteralControl("Ref Hospital" & vbCrLf & "                                        "))
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControltxtRefHospital() As HtmlInputText
-        Dim result As HtmlInputText
         Dim ctrl As HtmlInputText = New HtmlInputText()
         txtRefHospital = ctrl
         ctrl.Name = "txtRefHospital"
@@ -478,24 +425,20 @@ Partial Public Class billing_billing_aspx
         ctrl.ID = "txtRefHospital"
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("style", "width: 100%; text-transform: uppercase;")
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("autocomplete", "off")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlhidRefHospital() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hidRefHospital = ctrl
         ctrl.ID = "hidRefHospital"
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control35() As HtmlTableCell
-        Dim result As HtmlTableCell
         Dim ctrl As HtmlTableCell = New HtmlTableCell("td")
         Dim hospitalText As HtmlInputText
         Dim hospitalHidden As HtmlInputHidden
@@ -507,8 +450,7 @@ Partial Public Class billing_billing_aspx
         hospitalHidden = __BuildControlhidRefHospital()
         parser.AddParsedSubObject(hospitalHidden)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                        "))
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
@@ -521,26 +463,21 @@ Partial Public Class billing_billing_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control32() As HtmlTableRow
-        Dim result As HtmlTableRow
         Dim row As HtmlTableRow = New HtmlTableRow()
         __BuildControl__control33(row.Cells)
-        result = row
-        Return result
+        Return row
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control38() As HtmlTableCell
-        Dim result As HtmlTableCell
         Dim ctrl As HtmlTableCell = New HtmlTableCell("td")
         Dim parser As IParserAccessor = ctrl
         parser.AddParsedSubObject(New LiteralControl("Ref Doctor" & vbCrLf & "                                        "))
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControltxtRefDoctor() As HtmlInputText
-        Dim result As HtmlInputText
         Dim ctrl As HtmlInputText = New HtmlInputText()
         txtRefDoctor = ctrl
         ctrl.Name = "txtRefDoctor"
@@ -548,8 +485,7 @@ Partial Public Class billing_billing_aspx
         ctrl.ID = "txtRefDoctor"
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("style", "width: 100%; text-transform: uppercase;")
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("autocomplete", "off")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 End Class
 End Namespace

@@ -139,54 +139,46 @@ Partial Public Class billing_billing_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlbtDetailView() As System.Web.UI.HtmlControls.HtmlInputButton
-        Dim result As System.Web.UI.HtmlControls.HtmlInputButton
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputButton = New System.Web.UI.HtmlControls.HtmlInputButton()
         btDetailView = ctrl
         ctrl.TemplateControl = Me
         DirectCast(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "button")
         ctrl.ID = "btDetailView"
         DirectCast(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("style", "display:none")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlbtSelectItem() As System.Web.UI.HtmlControls.HtmlInputButton
-        Dim result As System.Web.UI.HtmlControls.HtmlInputButton
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputButton = New System.Web.UI.HtmlControls.HtmlInputButton()
         btSelectItem = ctrl
         ctrl.TemplateControl = Me
         DirectCast(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "button")
         ctrl.ID = "btSelectItem"
         DirectCast(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("style", "display:none")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlbtDeleteItem() As System.Web.UI.HtmlControls.HtmlInputButton
-        Dim result As System.Web.UI.HtmlControls.HtmlInputButton
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputButton = New System.Web.UI.HtmlControls.HtmlInputButton()
         btDeleteItem = ctrl
         ctrl.TemplateControl = Me
         DirectCast(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "button")
         ctrl.ID = "btDeleteItem"
         DirectCast(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("style", "display:none")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlbtDeleteRequest() As System.Web.UI.HtmlControls.HtmlInputButton
-        Dim result As System.Web.UI.HtmlControls.HtmlInputButton
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputButton = New System.Web.UI.HtmlControls.HtmlInputButton()
         btDeleteRequest = ctrl
         ctrl.TemplateControl = Me
         DirectCast(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "button")
         ctrl.ID = "btDeleteRequest"
         DirectCast(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("style", "display:none")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
@@ -214,18 +206,15 @@ Partial Public Class billing_billing_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlUpdatePanel6() As System.Web.UI.UpdatePanel
-        Dim result As System.Web.UI.UpdatePanel
         Dim ctrl As System.Web.UI.UpdatePanel = New System.Web.UI.UpdatePanel()
         UpdatePanel6 = ctrl
         ctrl.ContentTemplate = New System.Web.UI.CompiledTemplateBuilder(New System.Web.UI.BuildTemplateMethod(AddressOf __BuildControl__control509))
         ctrl.ID = "UpdatePanel6"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControldivPendingList() As System.Web.UI.HtmlControls.HtmlGenericControl
-        Dim result As System.Web.UI.HtmlControls.HtmlGenericControl
         Dim ctrl As System.Web.UI.HtmlControls.HtmlGenericControl = New System.Web.UI.HtmlControls.HtmlGenericControl("div")
         divPendingList = ctrl
         ctrl.ID = "divPendingList"
@@ -237,26 +226,22 @@ Partial Public Class billing_billing_aspx
         panel = __BuildControlUpdatePanel6()
         parser.AddParsedSubObject(panel)
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "        "))
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControllblCanctext() As System.Web.UI.WebControls.Label
-        Dim result As System.Web.UI.WebControls.Label
         Dim ctrl As System.Web.UI.WebControls.Label = New System.Web.UI.WebControls.Label()
         lblCanctext = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "lblCanctext"
         ctrl.Text = "Reason for cancellation :"
         ctrl.Font.Bold = True
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControltxtCancelRemarks() As System.Web.UI.HtmlControls.HtmlTextArea
-        Dim result As System.Web.UI.HtmlControls.HtmlTextArea
         Dim ctrl As System.Web.UI.HtmlControls.HtmlTextArea = New System.Web.UI.HtmlControls.HtmlTextArea()
         txtCancelRemarks = ctrl
         ctrl.ID = "txtCancelRemarks"
@@ -265,25 +250,21 @@ Partial Public Class billing_billing_aspx
         ctrl.Rows = 10
         DirectCast(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("maxlength", "500")
         DirectCast(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("style", "margin: 5px; width: 90%;height:80px;")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlHidden1() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim result As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
         Hidden1 = ctrl
         ctrl.ID = "Hidden1"
         DirectCast(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.Value = ""
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControltxtEmpcode() As System.Web.UI.WebControls.TextBox
-        Dim result As System.Web.UI.WebControls.TextBox
         Dim ctrl As System.Web.UI.WebControls.TextBox = New System.Web.UI.WebControls.TextBox()
         txtEmpcode = ctrl
         ctrl.TemplateControl = Me
@@ -293,13 +274,11 @@ Partial Public Class billing_billing_aspx
         ctrl.Text = ""
         ctrl.MaxLength = 10
         DirectCast(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("onkeypress", "return ValidAlphabet(event)")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControltxtEmpname() As System.Web.UI.WebControls.TextBox
-        Dim result As System.Web.UI.WebControls.TextBox
         Dim ctrl As System.Web.UI.WebControls.TextBox = New System.Web.UI.WebControls.TextBox()
         txtEmpname = ctrl
         ctrl.TemplateControl = Me
@@ -308,49 +287,40 @@ Partial Public Class billing_billing_aspx
         DirectCast(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("Style", "margin-left: 0%;width:40%")
         ctrl.Text = ""
         ctrl.MaxLength = 60
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control544() As System.Web.UI.WebControls.ListItem
-        Dim result As System.Web.UI.WebControls.ListItem
         Dim item As System.Web.UI.WebControls.ListItem = New System.Web.UI.WebControls.ListItem()
         item.Text = "Anywhere"
         item.Value = "A"
         item.Selected = True
-        result = item
-        Return result
+        Return item
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control545() As System.Web.UI.WebControls.ListItem
-        Dim result As System.Web.UI.WebControls.ListItem
         Dim item As System.Web.UI.WebControls.ListItem = New System.Web.UI.WebControls.ListItem()
         item.Text = "End"
         item.Value = "E"
-        result = item
-        Return result
+        Return item
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control546() As System.Web.UI.WebControls.ListItem
-        Dim result As System.Web.UI.WebControls.ListItem
         Dim item As System.Web.UI.WebControls.ListItem = New System.Web.UI.WebControls.ListItem()
         item.Text = "Exact"
         item.Value = "X"
-        result = item
-        Return result
+        Return item
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control547() As System.Web.UI.WebControls.ListItem
-        Dim result As System.Web.UI.WebControls.ListItem
         Dim item As System.Web.UI.WebControls.ListItem = New System.Web.UI.WebControls.ListItem()
         item.Text = "Start"
         item.Value = "S"
-        result = item
-        Return result
+        Return item
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
@@ -367,7 +337,6 @@ Partial Public Class billing_billing_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlddlSearchType() As System.Web.UI.WebControls.DropDownList
-        Dim result As System.Web.UI.WebControls.DropDownList
         Dim ctrl As System.Web.UI.WebControls.DropDownList = New System.Web.UI.WebControls.DropDownList()
         ddlSearchType = ctrl
         ctrl.TemplateControl = Me
@@ -375,13 +344,11 @@ Partial Public Class billing_billing_aspx
         ctrl.ID = "ddlSearchType"
         DirectCast(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("style", "margin-left: 0%;width:10%")
         __BuildControl__control543(ctrl.Items)
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlbtnShowEmployee() As System.Web.UI.HtmlControls.HtmlInputButton
-        Dim result As System.Web.UI.HtmlControls.HtmlInputButton
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputButton = New System.Web.UI.HtmlControls.HtmlInputButton()
         btnShowEmployee = ctrl
         ctrl.TemplateControl = Me
@@ -390,8 +357,7 @@ Partial Public Class billing_billing_aspx
         DirectCast(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("style", "margin: 1%; width: 9%;")
         ctrl.ID = "btnShowEmployee"
         ctrl.Value = "Show"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
@@ -417,18 +383,15 @@ Partial Public Class billing_billing_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlUpdatepanelMaster1() As System.Web.UI.UpdatePanel
-        Dim result As System.Web.UI.UpdatePanel
         Dim ctrl As System.Web.UI.UpdatePanel = New System.Web.UI.UpdatePanel()
         UpdatepanelMaster1 = ctrl
         ctrl.ContentTemplate = New System.Web.UI.CompiledTemplateBuilder(New System.Web.UI.BuildTemplateMethod(AddressOf __BuildControl__control542))
         ctrl.ID = "UpdatepanelMaster1"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlform1() As System.Web.UI.HtmlControls.HtmlForm
-        Dim result As System.Web.UI.HtmlControls.HtmlForm
         Dim ctrl As System.Web.UI.HtmlControls.HtmlForm = New System.Web.UI.HtmlControls.HtmlForm()
         form1 = ctrl
         ctrl.ID = "form1"
@@ -472,8 +435,7 @@ Partial Public Class billing_billing_aspx
         masterPanel = __BuildControlUpdatepanelMaster1()
         parser.AddParsedSubObject(masterPanel)
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(32106, 273, True))
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>

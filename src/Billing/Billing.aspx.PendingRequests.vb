@@ -12,7 +12,6 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control519() As HtmlTableCell
-            Dim result As HtmlTableCell
             Dim cell As HtmlTableCell = New HtmlTableCell("td")
             DirectCast(cell, IAttributeAccessor).SetAttribute("style", "width: 5%; text-align:center")
             Dim chkSelect As HtmlInputCheckBox
@@ -40,8 +39,7 @@ Namespace ASP
             hidden6 = __BuildControl__control526()
             parser.AddParsedSubObject(hidden6)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                "))
-            result = cell
-            Return result
+            Return cell
         End Function
 
         <DebuggerNonUserCode()>
@@ -54,15 +52,13 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control515() As HtmlTableRow
-            Dim result As HtmlTableRow
             Dim row As HtmlTableRow = New HtmlTableRow()
             row.TemplateControl = Me
             DirectCast(row, IAttributeAccessor).SetAttribute("class", "MedRow")
             row.ID = "trData"
             DirectCast(row, IAttributeAccessor).SetAttribute("style", "background-color: #EEEEEE")
             __BuildControl__control516(row.Cells)
-            result = row
-            Return result
+            Return row
         End Function
 
         <DebuggerNonUserCode()>
@@ -73,7 +69,6 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control530() As DataBoundLiteralControl
-            Dim result As DataBoundLiteralControl
             Dim literal As DataBoundLiteralControl = New DataBoundLiteralControl(7, 6)
             literal.TemplateControl = Me
             literal.SetStaticString(0, vbCrLf & "                                                <tr style='")
@@ -91,8 +86,7 @@ Namespace ASP
                 "                                                        ")
             literal.SetStaticString(6, vbCrLf & "                                                        ")
             AddHandler literal.DataBinding, AddressOf __DataBind__control530
-            result = literal
-            Return result
+            Return literal
         End Function
 
         Public Sub __DataBind__control530(ByVal sender As Object, ByVal e As EventArgs)
@@ -109,14 +103,12 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control531() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim hidden As HtmlInputHidden = New HtmlInputHidden()
             hidden.TemplateControl = Me
             DirectCast(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
             hidden.ID = "hdnPendingprocedure_PdCode"
             AddHandler hidden.DataBinding, AddressOf __DataBinding__control531
-            result = hidden
-            Return result
+            Return hidden
         End Function
 
         Public Sub __DataBinding__control531(ByVal sender As Object, ByVal e As EventArgs)
@@ -128,14 +120,12 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control532() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim hidden As HtmlInputHidden = New HtmlInputHidden()
             hidden.TemplateControl = Me
             DirectCast(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
             hidden.ID = "hdnPendingprocedure_PkCode"
             AddHandler hidden.DataBinding, AddressOf __DataBinding__control532
-            result = hidden
-            Return result
+            Return hidden
         End Function
 
         Public Sub __DataBinding__control532(ByVal sender As Object, ByVal e As EventArgs)
@@ -147,14 +137,12 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control533() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim hidden As HtmlInputHidden = New HtmlInputHidden()
             hidden.TemplateControl = Me
             DirectCast(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
             hidden.ID = "hdnItemPrSlno"
             AddHandler hidden.DataBinding, AddressOf __DataBinding__control533
-            result = hidden
-            Return result
+            Return hidden
         End Function
 
         Public Sub __DataBinding__control533(ByVal sender As Object, ByVal e As EventArgs)
@@ -166,14 +154,12 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control534() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim hidden As HtmlInputHidden = New HtmlInputHidden()
             hidden.TemplateControl = Me
             DirectCast(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
             hidden.ID = "hdnOrderDate"
             AddHandler hidden.DataBinding, AddressOf __DataBinding__control534
-            result = hidden
-            Return result
+            Return hidden
         End Function
 
         Public Sub __DataBinding__control534(ByVal sender As Object, ByVal e As EventArgs)
@@ -185,14 +171,12 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control535() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim hidden As HtmlInputHidden = New HtmlInputHidden()
             hidden.TemplateControl = Me
             DirectCast(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
             hidden.ID = "hidPrddate"
             AddHandler hidden.DataBinding, AddressOf __DataBinding__control535
-            result = hidden
-            Return result
+            Return hidden
         End Function
 
         Public Sub __DataBinding__control535(ByVal sender As Object, ByVal e As EventArgs)
@@ -204,14 +188,12 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control536() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim hidden As HtmlInputHidden = New HtmlInputHidden()
             hidden.TemplateControl = Me
             DirectCast(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
             hidden.ID = "hdnUserCode"
             AddHandler hidden.DataBinding, AddressOf __DataBinding__control536
-            result = hidden
-            Return result
+            Return hidden
         End Function
 
         Public Sub __DataBinding__control536(ByVal sender As Object, ByVal e As EventArgs)
@@ -223,14 +205,12 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control537() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim hidden As HtmlInputHidden = New HtmlInputHidden()
             hidden.TemplateControl = Me
             DirectCast(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
             hidden.ID = "hdnQty"
             AddHandler hidden.DataBinding, AddressOf __DataBinding__control537
-            result = hidden
-            Return result
+            Return hidden
         End Function
 
         Public Sub __DataBinding__control537(ByVal sender As Object, ByVal e As EventArgs)
@@ -242,7 +222,6 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control538() As DataBoundLiteralControl
-            Dim result As DataBoundLiteralControl
             Dim literal As DataBoundLiteralControl = New DataBoundLiteralControl(6, 5)
             literal.TemplateControl = Me
             literal.SetStaticString(0, vbCrLf &
@@ -278,8 +257,7 @@ Namespace ASP
                 "                                                        <div>" & vbCrLf &
                 "                                                            ")
             AddHandler literal.DataBinding, AddressOf __DataBind__control538
-            result = literal
-            Return result
+            Return literal
         End Function
 
         Public Sub __DataBind__control538(ByVal sender As Object, ByVal e As EventArgs)
@@ -295,14 +273,12 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control539() As HtmlInputCheckBox
-            Dim result As HtmlInputCheckBox
             Dim checkBox As HtmlInputCheckBox = New HtmlInputCheckBox()
             checkBox.TemplateControl = Me
             DirectCast(checkBox, IAttributeAccessor).SetAttribute("type", "checkbox")
             checkBox.ID = "chkIndItem"
             AddHandler checkBox.DataBinding, AddressOf __DataBinding__control539
-            result = checkBox
-            Return result
+            Return checkBox
         End Function
 
         Public Sub __DataBinding__control539(ByVal sender As Object, ByVal e As EventArgs)
@@ -362,15 +338,13 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control527() As Repeater
-            Dim result As Repeater
             Dim detailRepeater As Repeater = New Repeater()
             detailRepeater.TemplateControl = Me
             detailRepeater.HeaderTemplate = New CompiledTemplateBuilder(New BuildTemplateMethod(AddressOf __BuildControl__control528))
             detailRepeater.ItemTemplate = New CompiledTemplateBuilder(New BuildTemplateMethod(AddressOf __BuildControl__control529))
             detailRepeater.FooterTemplate = New CompiledTemplateBuilder(New BuildTemplateMethod(AddressOf __BuildControl__control540))
             detailRepeater.ID = "rptPendingDetail"
-            result = detailRepeater
-            Return result
+            Return detailRepeater
         End Function
 
         <DebuggerNonUserCode()>
@@ -405,7 +379,6 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlrptPendingHead() As Repeater
-            Dim result As Repeater
             Dim headRepeater As Repeater = New Repeater()
             rptPendingHead = headRepeater
             headRepeater.TemplateControl = Me
@@ -413,8 +386,7 @@ Namespace ASP
             headRepeater.ItemTemplate = New CompiledTemplateBuilder(New BuildTemplateMethod(AddressOf __BuildControl__control514))
             headRepeater.FooterTemplate = New CompiledTemplateBuilder(New BuildTemplateMethod(AddressOf __BuildControl__control541))
             headRepeater.ID = "rptPendingHead"
-            result = headRepeater
-            Return result
+            Return headRepeater
         End Function
     End Class
 End Namespace

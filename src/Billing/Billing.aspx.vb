@@ -61,8 +61,7 @@ Partial Public Class billing_billing_aspx
     ''' </summary>
     Protected Overrides ReadOnly Property SupportAutoEvents() As Boolean
         Get
-            Dim result As Boolean = False
-            Return result
+            Return False
         End Get
     End Property
 
@@ -72,7 +71,6 @@ Partial Public Class billing_billing_aspx
     ''' </summary>
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlDivRightCloseButton() As System.Web.UI.HtmlControls.HtmlGenericControl
-        Dim result As System.Web.UI.HtmlControls.HtmlGenericControl
         Dim ctrl As System.Web.UI.HtmlControls.HtmlGenericControl = New System.Web.UI.HtmlControls.HtmlGenericControl("div")
         ' The control is stored in the member field before its ID and attributes are set. Other
         ' code reaching the field gets this same instance.
@@ -86,8 +84,7 @@ Partial Public Class billing_billing_aspx
         ' control. Only client script can reach it by that id. The path ../Img is relative to the
         ' Billing folder, so moving the page changes which folder it points to.
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "        <img src=""../Img/whiteclose.png"" id=""btnDialogClose"" style=""margin-left: -3px;"" title=""Close"">" & vbCrLf & "    "))
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     ''' <summary>
@@ -97,12 +94,10 @@ Partial Public Class billing_billing_aspx
     ''' </summary>
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlScriptManager1() As System.Web.UI.ScriptManager
-        Dim result As System.Web.UI.ScriptManager
         Dim ctrl As System.Web.UI.ScriptManager = New System.Web.UI.ScriptManager()
         ScriptManager1 = ctrl
         ctrl.ID = "ScriptManager1"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     ''' <summary>
@@ -123,15 +118,13 @@ Partial Public Class billing_billing_aspx
     ''' </summary>
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlupdateProgress2() As System.Web.UI.UpdateProgress
-        Dim result As System.Web.UI.UpdateProgress
         Dim ctrl As System.Web.UI.UpdateProgress = New System.Web.UI.UpdateProgress()
         updateProgress2 = ctrl
         ' The template is passed as a delegate to the builder method above. Nothing is rendered
         ' until the UpdateProgress instantiates it.
         ctrl.ProgressTemplate = New System.Web.UI.CompiledTemplateBuilder(New System.Web.UI.BuildTemplateMethod(AddressOf __BuildControl__control2))
         ctrl.ID = "updateProgress2"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     ''' <summary>
@@ -141,7 +134,6 @@ Partial Public Class billing_billing_aspx
     ''' </summary>
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlhidOpnKey() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim result As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
         hidOpnKey = ctrl
         ' Setting TemplateControl to this page makes relative paths and resources inside the
@@ -149,109 +141,91 @@ Partial Public Class billing_billing_aspx
         ctrl.TemplateControl = Me
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hidOpnKey"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlhidDecimal() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim result As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
         hidDecimal = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hidDecimal"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlhidpkcode() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim result As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
         hidpkcode = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hidpkcode"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlhidMode() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim result As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
         hidMode = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hidMode"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlhideditrights() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim result As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
         hideditrights = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hideditrights"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlhiddelright() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim result As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
         hiddelright = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hiddelright"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlhidrateeditrights() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim result As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
         hidrateeditrights = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hidrateeditrights"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlhfDiscountEditable() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim result As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
         hfDiscountEditable = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hfDiscountEditable"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlhidBmnSlno() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim result As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
         hidBmnSlno = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hidBmnSlno"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlhidPayroll() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim result As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
         hidPayroll = ctrl
         ctrl.TemplateControl = Me
@@ -259,37 +233,31 @@ Partial Public Class billing_billing_aspx
         ' effect on what is rendered.
         ctrl.ID = "hidPayroll"
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlhidStaffCust() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim result As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
         hidStaffCust = ctrl
         ctrl.TemplateControl = Me
         ctrl.ID = "hidStaffCust"
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlhidStaffCucode() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim result As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
         hidStaffCucode = ctrl
         ctrl.TemplateControl = Me
         ctrl.ID = "hidStaffCucode"
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlhidTaxOnNet() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim result As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
         hidTaxOnNet = ctrl
         ctrl.TemplateControl = Me
@@ -298,13 +266,11 @@ Partial Public Class billing_billing_aspx
         ' The empty starting value is rendered only on the first request. On postback it is
         ' replaced by whatever the client posted for hidTaxOnNet.
         ctrl.Value = ""
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlhidMhcGst() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim result As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
         hidMhcGst = ctrl
         ctrl.TemplateControl = Me
@@ -312,13 +278,11 @@ Partial Public Class billing_billing_aspx
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         ' Like hidTaxOnNet, this field starts empty and takes the posted value on postback.
         ctrl.Value = ""
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlhidTaxReqd() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim result As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
         hidTaxReqd = ctrl
         ctrl.TemplateControl = Me
@@ -327,109 +291,91 @@ Partial Public Class billing_billing_aspx
         ' This field starts as Y, so the first render carries Y unless server code changes it
         ' before rendering.
         ctrl.Value = "Y"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlhidTaxchange() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim result As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
         hidTaxchange = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hidTaxchange"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlhdnRadAccepted() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim result As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
         hdnRadAccepted = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hdnRadAccepted"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlhidDuplication() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim result As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
         hidDuplication = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hidDuplication"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlhidLock() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim result As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
         hidLock = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hidLock"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlhidInhouse() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim result As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
         hidInhouse = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hidInhouse"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlhidCustBalance() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim result As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
         hidCustBalance = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hidCustBalance"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlhidPtBalance() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim result As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
         hidPtBalance = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hidPtBalance"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlhidPrevCredit() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim result As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
         hidPrevCredit = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hidPrevCredit"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlhdnDiscRound() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim result As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
         hdnDiscRound = ctrl
         ctrl.TemplateControl = Me
@@ -438,176 +384,147 @@ Partial Public Class billing_billing_aspx
         ' The value is the string 01, not a number. The leading zero is kept, so a client
         ' comparison against 1 as text would not match.
         ctrl.Value = "01"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlhdnDeleteHoldBills() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim result As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
         hdnDeleteHoldBills = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hdnDeleteHoldBills"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlhdncancelRights() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim result As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
         hdncancelRights = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hdncancelRights"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlhdnDigitalPrint() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim result As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
         hdnDigitalPrint = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hdnDigitalPrint"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlhfActiveUniqueNo() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim result As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
         hfActiveUniqueNo = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hfActiveUniqueNo"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlhfInNo() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim result As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
         hfInNo = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hfInNo"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlhfActiveCustomer() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim result As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
         hfActiveCustomer = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hfActiveCustomer"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlhdnDiagnosticCenter() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim result As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
         hdnDiagnosticCenter = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hdnDiagnosticCenter"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlhdnLabToken() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim result As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
         hdnLabToken = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hdnLabToken"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlhdnCounterwiseLabToken() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim result As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
         hdnCounterwiseLabToken = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hdnCounterwiseLabToken"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlhdnEnableScheme() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim result As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
         hdnEnableScheme = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hdnEnableScheme"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlhdnBillnoPrefix() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim result As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
         hdnBillnoPrefix = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hdnBillnoPrefix"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlhidPaymentBasedOn() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim result As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
         hidPaymentBasedOn = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hidPaymentBasedOn"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlhdnDeleteRequest() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim result As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
         hdnDeleteRequest = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hdnDeleteRequest"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlhidSepvisitconfirmation() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim result As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
         hidSepvisitconfirmation = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hidSepvisitconfirmation"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     ''' <summary>
@@ -616,7 +533,6 @@ Partial Public Class billing_billing_aspx
     ''' </summary>
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlTitle() As System.Web.UI.HtmlControls.HtmlGenericControl
-        Dim result As System.Web.UI.HtmlControls.HtmlGenericControl
         Dim ctrl As System.Web.UI.HtmlControls.HtmlGenericControl = New System.Web.UI.HtmlControls.HtmlGenericControl("div")
         Title = ctrl
         ctrl.TemplateControl = Me
@@ -629,8 +545,7 @@ Partial Public Class billing_billing_aspx
         ' The text sits inside a literal with surrounding line breaks and spaces. The browser
         ' collapses that whitespace when it renders.
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                            Lab and General Billing" & vbCrLf & "                        "))
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     ''' <summary>
@@ -639,7 +554,6 @@ Partial Public Class billing_billing_aspx
     ''' </summary>
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlddlBill() As System.Web.UI.WebControls.DropDownList
-        Dim result As System.Web.UI.WebControls.DropDownList
         Dim ctrl As System.Web.UI.WebControls.DropDownList = New System.Web.UI.WebControls.DropDownList()
         ddlBill = ctrl
         ctrl.TemplateControl = Me
@@ -661,13 +575,11 @@ Partial Public Class billing_billing_aspx
         ' The width is 12% of the containing element, so the drop-down grows and shrinks with its
         ' parent.
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("Style", "width: 12%")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControllblBillMode() As System.Web.UI.HtmlControls.HtmlGenericControl
-        Dim result As System.Web.UI.HtmlControls.HtmlGenericControl
         ' Builds a server-side label element whose starting text is OP. Because it is a server
         ' control with an ID, its content can be replaced on the server.
         Dim ctrl As System.Web.UI.HtmlControls.HtmlGenericControl = New System.Web.UI.HtmlControls.HtmlGenericControl("label")
@@ -678,8 +590,7 @@ Partial Public Class billing_billing_aspx
         ' The leading line break and spaces come before OP in the literal. Code that reads the
         ' label's text should trim it before comparing against OP.
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                            OP"))
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     ''' <summary>
@@ -688,38 +599,32 @@ Partial Public Class billing_billing_aspx
     ''' </summary>
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlhdnipop() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim result As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
         hdnipop = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hdnipop"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlhdipno() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim result As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
         hdipno = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hdipno"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlhdptype() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim result As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
         hdptype = ctrl
         ctrl.TemplateControl = Me
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hdptype"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
 End Class
