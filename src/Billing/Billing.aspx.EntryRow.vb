@@ -160,7 +160,7 @@ Partial Public Class billing_billing_aspx
 
         Dim __parser As System.Web.UI.IParserAccessor
 
-        __parser = CType(__ctrl, System.Web.UI.IParserAccessor)
+        __parser = __ctrl
 
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        "))
 
@@ -341,7 +341,7 @@ Partial Public Class billing_billing_aspx
 
         Dim __parser As System.Web.UI.IParserAccessor
 
-        __parser = CType(__ctrl, System.Web.UI.IParserAccessor)
+        __parser = __ctrl
 
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
 
@@ -523,7 +523,7 @@ Partial Public Class billing_billing_aspx
 
         Dim __parser As System.Web.UI.IParserAccessor
 
-        __parser = CType(__ctrl, System.Web.UI.IParserAccessor)
+        __parser = __ctrl
 
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
 
@@ -645,7 +645,7 @@ Partial Public Class billing_billing_aspx
 
         Dim __parser As System.Web.UI.IParserAccessor
 
-        __parser = CType(__ctrl, System.Web.UI.IParserAccessor)
+        __parser = __ctrl
 
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
 
@@ -737,7 +737,7 @@ Partial Public Class billing_billing_aspx
 
         Dim __parser As System.Web.UI.IParserAccessor
 
-        __parser = CType(__ctrl, System.Web.UI.IParserAccessor)
+        __parser = __ctrl
 
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
 
@@ -852,7 +852,7 @@ Partial Public Class billing_billing_aspx
 
         Dim __parser As System.Web.UI.IParserAccessor
 
-        __parser = CType(__ctrl, System.Web.UI.IParserAccessor)
+        __parser = __ctrl
 
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
 

@@ -52,7 +52,7 @@ Partial Public Class billing_billing_aspx
     Private Function __BuildControl__control271() As HtmlTableCell
         Dim cell As New HtmlTableCell("td")
         cell.ID = "tddiscount"
-        Dim parser As IParserAccessor = CType(cell, IParserAccessor)
+        Dim parser As IParserAccessor = cell
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & vbCrLf & "                                                "))
         Dim discPercentage As HtmlInputText = __BuildControl__control272()
         parser.AddParsedSubObject(discPercentage)
@@ -111,7 +111,7 @@ Partial Public Class billing_billing_aspx
     Private Function __BuildControl__control276() As HtmlTableCell
         Dim cell As New HtmlTableCell("td")
         cell.ID = "fDiscamt"
-        Dim parser As IParserAccessor = CType(cell, IParserAccessor)
+        Dim parser As IParserAccessor = cell
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & vbCrLf & "                                                "))
         Dim discAmount As HtmlInputText = __BuildControl__control277()
         parser.AddParsedSubObject(discAmount)
@@ -167,7 +167,7 @@ Partial Public Class billing_billing_aspx
         Dim cell As New HtmlTableCell("td")
         cell.ID = "ftdnet"
         CType(cell, IAttributeAccessor).SetAttribute("style", "width: 8%;text-align: right;")
-        Dim parser As IParserAccessor = CType(cell, IParserAccessor)
+        Dim parser As IParserAccessor = cell
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                "))
         Dim netAmount As HtmlInputText = __BuildControl__control281()
         parser.AddParsedSubObject(netAmount)
@@ -216,7 +216,7 @@ Partial Public Class billing_billing_aspx
     Private Function __BuildControl__control284() As HtmlTableCell
         Dim cell As New HtmlTableCell("td")
         cell.ID = "ftductperc"
-        Dim parser As IParserAccessor = CType(cell, IParserAccessor)
+        Dim parser As IParserAccessor = cell
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                "))
         Dim deductPerc As HtmlInputText = __BuildControl__control285()
         parser.AddParsedSubObject(deductPerc)
@@ -272,7 +272,7 @@ Partial Public Class billing_billing_aspx
     Private Function __BuildControl__control288() As HtmlTableCell
         Dim cell As New HtmlTableCell("td")
         cell.ID = "ftddeduct"
-        Dim parser As IParserAccessor = CType(cell, IParserAccessor)
+        Dim parser As IParserAccessor = cell
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                "))
         Dim deduct As HtmlInputText = __BuildControl__control289()
         parser.AddParsedSubObject(deduct)
@@ -327,7 +327,7 @@ Partial Public Class billing_billing_aspx
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control292() As HtmlTableCell
         Dim cell As New HtmlTableCell("td")
-        Dim parser As IParserAccessor = CType(cell, IParserAccessor)
+        Dim parser As IParserAccessor = cell
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & vbCrLf & "                                                "))
         Dim coPaymentPerc As HtmlInputText = __BuildControl__control293()
         parser.AddParsedSubObject(coPaymentPerc)

@@ -12,7 +12,7 @@ Partial Public Class billing_billing_aspx
         __ctrl.ID = "ftdcopamt"
 
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBinding__control296
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
 
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & vbCrLf & "                                                "))
 
@@ -181,7 +181,7 @@ Partial Public Class billing_billing_aspx
         __ctrl.ID = "Td3"
 
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBinding__control300
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
 
         __ctrl.Attributes("style") = "width: 6%;"
 
@@ -406,7 +406,7 @@ Partial Public Class billing_billing_aspx
         __ctrl.ID = "Td4"
 
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBinding__control307
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
 
         __ctrl.Attributes("style") = "width: 4%;"
 
@@ -567,7 +567,7 @@ Partial Public Class billing_billing_aspx
         __ctrl.ID = "Td5"
 
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBinding__control316
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
 
         __ctrl.Attributes("style") = "width: 4%;"
 
@@ -676,7 +676,7 @@ Partial Public Class billing_billing_aspx
 
         __ctrl = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
 
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
 
         __ctrl.Attributes("style") = "text-align: center; width: 4%;"
 
@@ -769,7 +769,7 @@ Partial Public Class billing_billing_aspx
 
         __ctrl = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
 
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
 
         __ctrl.Attributes("style") = "text-align: center; width: 2%;"
 
@@ -905,7 +905,7 @@ Partial Public Class billing_billing_aspx
         __ctrl.ID = "ftdsuthority"
 
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBinding__control329
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
 
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                                "))
 

@@ -21,7 +21,7 @@ Partial Public Class billing_billing_aspx
         Dim cell As System.Web.UI.HtmlControls.HtmlTableCell
         cell = New System.Web.UI.HtmlControls.HtmlTableCell("td")
         cell.Width = "5%"
-        Dim parser As System.Web.UI.IParserAccessor = CType(cell, System.Web.UI.IParserAccessor)
+        Dim parser As System.Web.UI.IParserAccessor = cell
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl(":" & vbCrLf & "                                    "))
         Return cell
     End Function
@@ -52,7 +52,7 @@ Partial Public Class billing_billing_aspx
         cell = New System.Web.UI.HtmlControls.HtmlTableCell("td")
         cell.Width = "30%"
         Dim label As System.Web.UI.WebControls.Label
-        Dim parser As System.Web.UI.IParserAccessor = CType(cell, System.Web.UI.IParserAccessor)
+        Dim parser As System.Web.UI.IParserAccessor = cell
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                        "))
         label = __BuildControllblTpa()
         parser.AddParsedSubObject(label)
@@ -65,7 +65,7 @@ Partial Public Class billing_billing_aspx
         Dim cell As System.Web.UI.HtmlControls.HtmlTableCell
         cell = New System.Web.UI.HtmlControls.HtmlTableCell("td")
         cell.Width = "15%"
-        Dim parser As System.Web.UI.IParserAccessor = CType(cell, System.Web.UI.IParserAccessor)
+        Dim parser As System.Web.UI.IParserAccessor = cell
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                    "))
         Return cell
     End Function
@@ -75,7 +75,7 @@ Partial Public Class billing_billing_aspx
         Dim cell As System.Web.UI.HtmlControls.HtmlTableCell
         cell = New System.Web.UI.HtmlControls.HtmlTableCell("td")
         cell.Width = "5%"
-        Dim parser As System.Web.UI.IParserAccessor = CType(cell, System.Web.UI.IParserAccessor)
+        Dim parser As System.Web.UI.IParserAccessor = cell
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                    "))
         Return cell
     End Function
@@ -85,7 +85,7 @@ Partial Public Class billing_billing_aspx
         Dim cell As System.Web.UI.HtmlControls.HtmlTableCell
         cell = New System.Web.UI.HtmlControls.HtmlTableCell("td")
         cell.Width = "30%"
-        Dim parser As System.Web.UI.IParserAccessor = CType(cell, System.Web.UI.IParserAccessor)
+        Dim parser As System.Web.UI.IParserAccessor = cell
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                    "))
         Return cell
     End Function
@@ -207,7 +207,7 @@ Partial Public Class billing_billing_aspx
     ''' </summary>
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Sub __BuildControl__control397(ByVal container As System.Web.UI.Control)
-        Dim parser As System.Web.UI.IParserAccessor = CType(container, System.Web.UI.IParserAccessor)
+        Dim parser As System.Web.UI.IParserAccessor = container
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(5939, 1634, True))
     End Sub
 
@@ -500,7 +500,7 @@ Partial Public Class billing_billing_aspx
         Dim cellsLiteral As System.Web.UI.DataBoundLiteralControl
         Dim selectCheckBox As System.Web.UI.HtmlControls.HtmlInputCheckBox
         Dim insSlnoHidden, scCodeHidden, inCodeHidden, poCodeHidden, scDescHidden, insDescHidden, cusCodeHidden, customerHidden As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim parser As System.Web.UI.IParserAccessor = CType(container, System.Web.UI.IParserAccessor)
+        Dim parser As System.Web.UI.IParserAccessor = container
         ' The row-number literal goes first because it opens the tr and the first cells that the
         ' following hidden fields render inside.
         parser.AddParsedSubObject(rowLiteral)

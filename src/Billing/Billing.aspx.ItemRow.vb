@@ -88,7 +88,7 @@ Partial Class billing_billing_aspx
 
         Dim parser As System.Web.UI.IParserAccessor
 
-        parser = CType(__ctrl, System.Web.UI.IParserAccessor)
+        parser = __ctrl
 
         parser.AddParsedSubObject(c0)
 
@@ -151,7 +151,7 @@ Partial Class billing_billing_aspx
 
         Dim parser As System.Web.UI.IParserAccessor
 
-        parser = CType(__ctrl, System.Web.UI.IParserAccessor)
+        parser = __ctrl
 
         parser.AddParsedSubObject(c0)
 
@@ -210,7 +210,7 @@ Partial Class billing_billing_aspx
 
         Dim parser As System.Web.UI.IParserAccessor
 
-        parser = CType(__ctrl, System.Web.UI.IParserAccessor)
+        parser = __ctrl
 
         ' Children render in the order they are added, so this sequence fixes the left-to-right
         ' order of the header columns.
@@ -270,7 +270,7 @@ Partial Class billing_billing_aspx
 
         Dim parser As System.Web.UI.IParserAccessor
 
-        parser = CType(__ctrl, System.Web.UI.IParserAccessor)
+        parser = __ctrl
 
         parser.AddParsedSubObject(c0)
 
@@ -384,7 +384,7 @@ Partial Class billing_billing_aspx
 
         Dim parser As System.Web.UI.IParserAccessor
 
-        parser = CType(__ctrl, System.Web.UI.IParserAccessor)
+        parser = __ctrl
 
         ' The visible text is added first and the hidden inputs after it, so the inputs sit inside
         ' the category cell of the same row they describe.
@@ -462,7 +462,7 @@ Partial Class billing_billing_aspx
 
         Dim parser As System.Web.UI.IParserAccessor
 
-        parser = CType(__ctrl, System.Web.UI.IParserAccessor)
+        parser = __ctrl
 
         parser.AddParsedSubObject(c0)
 

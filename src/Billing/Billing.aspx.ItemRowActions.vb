@@ -25,15 +25,15 @@ Partial Public Class billing_billing_aspx
         Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlTableCell
         ctrl = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
         ctrl.ID = "tditemPickUpDate"
-        Dim __ctrl As System.Web.UI.IParserAccessor
-        __ctrl = CType(ctrl,System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor
+        __parser = ctrl
         Dim __ctrl1 As Global.System.Web.UI.DataBoundLiteralControl
         __ctrl1 = Me.__BuildControl__control212
-        __ctrl.AddParsedSubObject(__ctrl1)
+        __parser.AddParsedSubObject(__ctrl1)
         Dim __ctrl2 As Global.System.Web.UI.HtmlControls.HtmlInputHidden
         __ctrl2 = Me.__BuildControl__control213
-        __ctrl.AddParsedSubObject(__ctrl2)
-        __ctrl.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                </span>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
+        __parser.AddParsedSubObject(__ctrl2)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                </span>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
         AddHandler ctrl.DataBinding, AddressOf Me.__DataBinding__control211
         Return ctrl
     End Function
@@ -235,49 +235,49 @@ Partial Public Class billing_billing_aspx
         ctrl = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
         ctrl.ID = "appcode"
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 5%; text-align: left;")
-        Dim __ctrl As System.Web.UI.IParserAccessor
-        __ctrl = CType(ctrl,System.Web.UI.IParserAccessor)
-        __ctrl.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        Dim __parser As System.Web.UI.IParserAccessor
+        __parser = ctrl
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
         Dim __ctrl1 As Global.System.Web.UI.WebControls.TextBox
         __ctrl1 = Me.__BuildControl__control215
-        __ctrl.AddParsedSubObject(__ctrl1)
-        __ctrl.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        __parser.AddParsedSubObject(__ctrl1)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
         Dim __ctrl2 As Global.System.Web.UI.HtmlControls.HtmlInputHidden
         __ctrl2 = Me.__BuildControl__control216
-        __ctrl.AddParsedSubObject(__ctrl2)
-        __ctrl.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        __parser.AddParsedSubObject(__ctrl2)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
         Dim __ctrl3 As Global.System.Web.UI.HtmlControls.HtmlInputHidden
         __ctrl3 = Me.__BuildControl__control217
-        __ctrl.AddParsedSubObject(__ctrl3)
-        __ctrl.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        __parser.AddParsedSubObject(__ctrl3)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
         Dim __ctrl4 As Global.System.Web.UI.HtmlControls.HtmlInputHidden
         __ctrl4 = Me.__BuildControl__control218
-        __ctrl.AddParsedSubObject(__ctrl4)
-        __ctrl.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        __parser.AddParsedSubObject(__ctrl4)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
         Dim __ctrl5 As Global.System.Web.UI.HtmlControls.HtmlInputHidden
         __ctrl5 = Me.__BuildControl__control219
-        __ctrl.AddParsedSubObject(__ctrl5)
-        __ctrl.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        __parser.AddParsedSubObject(__ctrl5)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
         Dim __ctrl6 As Global.System.Web.UI.HtmlControls.HtmlInputHidden
         __ctrl6 = Me.__BuildControl__control220
-        __ctrl.AddParsedSubObject(__ctrl6)
-        __ctrl.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        __parser.AddParsedSubObject(__ctrl6)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
         Dim __ctrl7 As Global.System.Web.UI.HtmlControls.HtmlInputHidden
         __ctrl7 = Me.__BuildControl__control221
-        __ctrl.AddParsedSubObject(__ctrl7)
-        __ctrl.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        __parser.AddParsedSubObject(__ctrl7)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
         Dim __ctrl8 As Global.System.Web.UI.HtmlControls.HtmlInputHidden
         __ctrl8 = Me.__BuildControl__control222
-        __ctrl.AddParsedSubObject(__ctrl8)
-        __ctrl.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        __parser.AddParsedSubObject(__ctrl8)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
         Dim __ctrl9 As Global.System.Web.UI.HtmlControls.HtmlInputHidden
         __ctrl9 = Me.__BuildControl__control223
-        __ctrl.AddParsedSubObject(__ctrl9)
-        __ctrl.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        __parser.AddParsedSubObject(__ctrl9)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
         Dim __ctrl10 As Global.System.Web.UI.HtmlControls.HtmlInputHidden
         __ctrl10 = Me.__BuildControl__control224
-        __ctrl.AddParsedSubObject(__ctrl10)
-        __ctrl.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
+        __parser.AddParsedSubObject(__ctrl10)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
         Return ctrl
     End Function
     
@@ -310,13 +310,13 @@ Partial Public Class billing_billing_aspx
         ctrl = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("class", "")
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 1%; text-align: center;")
-        Dim __ctrl As System.Web.UI.IParserAccessor
-        __ctrl = CType(ctrl,System.Web.UI.IParserAccessor)
-        __ctrl.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        Dim __parser As System.Web.UI.IParserAccessor
+        __parser = ctrl
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
         Dim __ctrl1 As Global.System.Web.UI.WebControls.ImageButton
         __ctrl1 = Me.__BuildControl__control226
-        __ctrl.AddParsedSubObject(__ctrl1)
-        __ctrl.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
+        __parser.AddParsedSubObject(__ctrl1)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
         Return ctrl
     End Function
     
@@ -351,13 +351,13 @@ Partial Public Class billing_billing_aspx
         ctrl.ID = "deleteid"
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("class", "")
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 1%; text-align: center;")
-        Dim __ctrl As System.Web.UI.IParserAccessor
-        __ctrl = CType(ctrl,System.Web.UI.IParserAccessor)
-        __ctrl.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        Dim __parser As System.Web.UI.IParserAccessor
+        __parser = ctrl
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
         Dim __ctrl1 As Global.System.Web.UI.WebControls.ImageButton
         __ctrl1 = Me.__BuildControl__control228
-        __ctrl.AddParsedSubObject(__ctrl1)
-        __ctrl.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
+        __parser.AddParsedSubObject(__ctrl1)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
         Return ctrl
     End Function
     
@@ -368,9 +368,9 @@ Partial Public Class billing_billing_aspx
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("style", "margin-top: -3px;padding: 2.3px;")
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("class", "NewButton")
         ctrl.ID = "imgDisc"
-        Dim __ctrl As System.Web.UI.IParserAccessor
-        __ctrl = CType(ctrl,System.Web.UI.IParserAccessor)
-        __ctrl.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    <img src=""../img/Remarks.png"" id=""adddisc"" style=""cursor: pointer;padding:0px;vertical-align: middle;margin-top: -5px;"" title=""Remark"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        Dim __parser As System.Web.UI.IParserAccessor
+        __parser = ctrl
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    <img src=""../img/Remarks.png"" id=""adddisc"" style=""cursor: pointer;padding:0px;vertical-align: middle;margin-top: -5px;"" title=""Remark"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
         Return ctrl
     End Function
     
@@ -381,13 +381,13 @@ Partial Public Class billing_billing_aspx
         ctrl.ID = "tdRemark"
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("class", "")
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 1%; text-align: center;")
-        Dim __ctrl As System.Web.UI.IParserAccessor
-        __ctrl = CType(ctrl,System.Web.UI.IParserAccessor)
-        __ctrl.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("                                            " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        Dim __parser As System.Web.UI.IParserAccessor
+        __parser = ctrl
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("                                            " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
         Dim __ctrl1 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
         __ctrl1 = Me.__BuildControl__control230
-        __ctrl.AddParsedSubObject(__ctrl1)
-        __ctrl.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
+        __parser.AddParsedSubObject(__ctrl1)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
         Return ctrl
     End Function
     
@@ -418,9 +418,9 @@ Partial Public Class billing_billing_aspx
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 2%;text-align:center")
         Dim __ctrl1 As Global.System.Web.UI.DataBoundLiteralControl
         __ctrl1 = Me.__BuildControl__control232
-        Dim __ctrl As System.Web.UI.IParserAccessor
-        __ctrl = CType(ctrl,System.Web.UI.IParserAccessor)
-        __ctrl.AddParsedSubObject(__ctrl1)
+        Dim __parser As System.Web.UI.IParserAccessor
+        __parser = ctrl
+        __parser.AddParsedSubObject(__ctrl1)
         AddHandler ctrl.DataBinding, AddressOf Me.__DataBinding__control231
         Return ctrl
     End Function

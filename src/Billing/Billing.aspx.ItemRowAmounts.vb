@@ -44,7 +44,7 @@ Partial Public Class billing_billing_aspx
         Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlTableCell = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
         ctrl.Attributes("style") = "width: 5%;"
         Dim ctrl1 As Global.System.Web.UI.DataBoundLiteralControl = Me.__BuildControl__control121
-        Dim parser As Global.System.Web.UI.IParserAccessor = CType(ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim parser As Global.System.Web.UI.IParserAccessor = ctrl
         parser.AddParsedSubObject(ctrl1)
 
         Return ctrl
@@ -101,7 +101,7 @@ Partial Public Class billing_billing_aspx
 
         Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlTableCell = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
         ctrl.Attributes("style") = "width: 5%; text-align: right;"
-        Dim parser As Global.System.Web.UI.IParserAccessor = CType(ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim parser As Global.System.Web.UI.IParserAccessor = ctrl
         parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
         Dim ctrl1 As Global.System.Web.UI.HtmlControls.HtmlInputText = Me.__BuildControl__control123
         parser.AddParsedSubObject(ctrl1)
@@ -184,7 +184,7 @@ Partial Public Class billing_billing_aspx
 
         Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlTableCell = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
         ctrl.Attributes("style") = "width: 7%; text-align: right;"
-        Dim parser As Global.System.Web.UI.IParserAccessor = CType(ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim parser As Global.System.Web.UI.IParserAccessor = ctrl
         parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
         Dim ctrl1 As Global.System.Web.UI.HtmlControls.HtmlInputText = Me.__BuildControl__control126
         parser.AddParsedSubObject(ctrl1)
@@ -249,7 +249,7 @@ Partial Public Class billing_billing_aspx
     Private Function __BuildControl__control129() As Global.System.Web.UI.HtmlControls.HtmlTableCell
 
         Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlTableCell = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
-        Dim parser As Global.System.Web.UI.IParserAccessor = CType(ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim parser As Global.System.Web.UI.IParserAccessor = ctrl
         parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
         Dim ctrl1 As Global.System.Web.UI.HtmlControls.HtmlInputText = Me.__BuildControl__control130
         parser.AddParsedSubObject(ctrl1)
@@ -303,7 +303,7 @@ Partial Public Class billing_billing_aspx
 
         Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlTableCell = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
         ctrl.ID = "tddiscamt"
-        Dim parser As Global.System.Web.UI.IParserAccessor = CType(ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim parser As Global.System.Web.UI.IParserAccessor = ctrl
         parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    "))
         Dim ctrl1 As Global.System.Web.UI.HtmlControls.HtmlInputText = Me.__BuildControl__control133
         parser.AddParsedSubObject(ctrl1)
@@ -350,7 +350,7 @@ Partial Public Class billing_billing_aspx
         Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlTableCell = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
         ctrl.ID = "tdnet"
         ctrl.Attributes("style") = "width: 8%; text-align: right;"
-        Dim parser As Global.System.Web.UI.IParserAccessor = CType(ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim parser As Global.System.Web.UI.IParserAccessor = ctrl
         parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
         Dim ctrl1 As Global.System.Web.UI.WebControls.Label = Me.__BuildControl__control135
         parser.AddParsedSubObject(ctrl1)
@@ -391,7 +391,7 @@ Partial Public Class billing_billing_aspx
 
         Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlTableCell = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
         ctrl.ID = "tdductperc"
-        Dim parser As Global.System.Web.UI.IParserAccessor = CType(ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim parser As Global.System.Web.UI.IParserAccessor = ctrl
         parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
         Dim ctrl1 As Global.System.Web.UI.HtmlControls.HtmlInputText = Me.__BuildControl__control137
         parser.AddParsedSubObject(ctrl1)

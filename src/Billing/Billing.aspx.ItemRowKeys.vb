@@ -201,7 +201,7 @@ Partial Class billing_billing_aspx
         Dim __parser As System.Web.UI.IParserAccessor
 
         __ctrl = New System.Web.UI.HtmlControls.HtmlTableCell("td")
-        __parser = CType(__ctrl, System.Web.UI.IParserAccessor)
+        __parser = __ctrl
         __ctrl.ID = "tdcategory"
 
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                                "))
@@ -526,7 +526,7 @@ Partial Class billing_billing_aspx
         Dim __parser As System.Web.UI.IParserAccessor
 
         __ctrl = New System.Web.UI.HtmlControls.HtmlTableCell("td")
-        __parser = CType(__ctrl, System.Web.UI.IParserAccessor)
+        __parser = __ctrl
         __ctrl.ID = "tditempickupby"
 
         Dim __ctrl1 As System.Web.UI.DataBoundLiteralControl

@@ -64,7 +64,7 @@ Partial Class billing_billing_aspx
 
         __ctrl = New System.Web.UI.HtmlControls.HtmlTableCell("td")
         __ctrl.ID = "tdductamt"
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
 
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                                    "))
 
@@ -128,7 +128,7 @@ Partial Class billing_billing_aspx
         Dim __ctrl As System.Web.UI.HtmlControls.HtmlTableCell
 
         __ctrl = New System.Web.UI.HtmlControls.HtmlTableCell("td")
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
 
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & vbCrLf & "                                                "))
 
@@ -192,7 +192,7 @@ Partial Class billing_billing_aspx
         Dim __ctrl As System.Web.UI.HtmlControls.HtmlTableCell
 
         __ctrl = New System.Web.UI.HtmlControls.HtmlTableCell("td")
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
 
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                                "))
 
@@ -372,7 +372,7 @@ Partial Class billing_billing_aspx
         ' is not rendered at all.
         __ctrl.Attributes("style") = "width: 6%;"
         __ctrl.ID = "TdTax"
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
 
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                                "))
 

@@ -26,7 +26,7 @@ Partial Public Class billing_billing_aspx
         __ctrl.TemplateControl = Me
         __ctrl.ID = "lblNetAmt"
         CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("class", "BGValue lblDecimal")
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    0.00"))
 
         Return __ctrl
@@ -47,7 +47,7 @@ Partial Public Class billing_billing_aspx
         __ctrl.TemplateControl = Me
         __ctrl.ID = "lblPatientPayable"
         CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("class", "lblDecimal")
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    0.00" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
 
         Return __ctrl
@@ -66,7 +66,7 @@ Partial Public Class billing_billing_aspx
         __ctrl = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
         TaxHead = __ctrl
         __ctrl.ID = "TaxHead"
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("Tax<label class=""clsCess""> + Cess</label>"))
 
         Return __ctrl
@@ -83,7 +83,7 @@ Partial Public Class billing_billing_aspx
         Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlTableCell
 
         __ctrl = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("Credit Amount                                              " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
 
         Return __ctrl
@@ -140,7 +140,7 @@ Partial Public Class billing_billing_aspx
         lblTaxAmt = __ctrl
         __ctrl.ID = "lblTaxAmt"
         CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("class", "BGValue lblDecimal")
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("0.00"))
 
         Return __ctrl
@@ -159,7 +159,7 @@ Partial Public Class billing_billing_aspx
         __ctrl = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
         TaxHeadAmt = __ctrl
         __ctrl.ID = "TaxHeadAmt"
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
         Dim __ctrl1 As System.Web.UI.HtmlControls.HtmlGenericControl
         __ctrl1 = Me.__BuildControllblTaxAmt
@@ -183,7 +183,7 @@ Partial Public Class billing_billing_aspx
         lblCreditAmt = __ctrl
         __ctrl.ID = "lblCreditAmt"
         CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("class", "BGValue lblDecimal")
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    0.00"))
 
         Return __ctrl
@@ -201,7 +201,7 @@ Partial Public Class billing_billing_aspx
 
         __ctrl = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
         Dim __ctrl1 As System.Web.UI.HtmlControls.HtmlGenericControl
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(" " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
         __ctrl1 = Me.__BuildControllblCreditAmt
         __parser.AddParsedSubObject(__ctrl1)
@@ -258,7 +258,7 @@ Partial Public Class billing_billing_aspx
         Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlTableCell
 
         __ctrl = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("Final Amount"))
 
         Return __ctrl
@@ -332,7 +332,7 @@ Partial Public Class billing_billing_aspx
         lblFinalAmount = __ctrl
         __ctrl.ID = "lblFinalAmount"
         CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("class", "BGValue lblDecimal")
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("0.00"))
 
         Return __ctrl
@@ -350,7 +350,7 @@ Partial Public Class billing_billing_aspx
 
         __ctrl = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
         Dim __ctrl1 As System.Web.UI.HtmlControls.HtmlGenericControl
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
         __ctrl1 = Me.__BuildControllblFinalAmount
         __parser.AddParsedSubObject(__ctrl1)
@@ -370,7 +370,7 @@ Partial Public Class billing_billing_aspx
         Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlTableCell
 
         __ctrl = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(" " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
 
         Return __ctrl
@@ -452,7 +452,7 @@ Partial Public Class billing_billing_aspx
         lblTaxtitle = __ctrl
         __ctrl.TemplateControl = Me
         __ctrl.ID = "lblTaxtitle"
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("Tax" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    "))
 
         Return __ctrl
@@ -472,7 +472,7 @@ Partial Public Class billing_billing_aspx
         lblCesstitle = __ctrl
         __ctrl.TemplateControl = Me
         __ctrl.ID = "lblCesstitle"
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("Cess" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    "))
 
         Return __ctrl
@@ -493,7 +493,7 @@ Partial Public Class billing_billing_aspx
         __ctrl.TemplateControl = Me
         __ctrl.ID = "lblGross"
         CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("class", "BBValue lblDecimal")
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            0.00"))
 
         Return __ctrl
@@ -514,7 +514,7 @@ Partial Public Class billing_billing_aspx
         __ctrl.TemplateControl = Me
         __ctrl.ID = "lblDiscount"
         CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("class", "BBValue lblDecimal")
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            0.00"))
 
         Return __ctrl
@@ -535,7 +535,7 @@ Partial Public Class billing_billing_aspx
         __ctrl.TemplateControl = Me
         __ctrl.ID = "lblNet"
         CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("class", "BBValue lblDecimal")
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            0.00"))
 
         Return __ctrl
@@ -555,7 +555,7 @@ Partial Public Class billing_billing_aspx
         lblTax = __ctrl
         __ctrl.ID = "lblTax"
         CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("class", "BBValue lblDecimal")
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            0.00"))
 
         Return __ctrl
@@ -576,7 +576,7 @@ Partial Public Class billing_billing_aspx
         __ctrl.TemplateControl = Me
         __ctrl.ID = "lbltdtax"
         Dim __ctrl1 As System.Web.UI.HtmlControls.HtmlGenericControl
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        "))
         __ctrl1 = Me.__BuildControllblTax
         __parser.AddParsedSubObject(__ctrl1)
@@ -599,7 +599,7 @@ Partial Public Class billing_billing_aspx
         lblCess = __ctrl
         __ctrl.ID = "lblCess"
         CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("class", "BBValue lblDecimal")
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            0.00"))
 
         Return __ctrl
@@ -620,7 +620,7 @@ Partial Public Class billing_billing_aspx
         __ctrl.TemplateControl = Me
         __ctrl.ID = "lbltdcess"
         Dim __ctrl1 As System.Web.UI.HtmlControls.HtmlGenericControl
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        "))
         __ctrl1 = Me.__BuildControllblCess
         __parser.AddParsedSubObject(__ctrl1)
@@ -644,7 +644,7 @@ Partial Public Class billing_billing_aspx
         __ctrl.TemplateControl = Me
         __ctrl.ID = "lblFinalAmt"
         CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("class", "BBValue lblDecimal")
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            0.00"))
 
         Return __ctrl
@@ -665,7 +665,7 @@ Partial Public Class billing_billing_aspx
         __ctrl.TemplateControl = Me
         __ctrl.ID = "lblNonInsured"
         CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("class", "BBValue lblDecimal")
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            0.00"))
 
         Return __ctrl
@@ -686,7 +686,7 @@ Partial Public Class billing_billing_aspx
         __ctrl.TemplateControl = Me
         __ctrl.ID = "lblDuduct"
         CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("class", "BBValue lblDecimal")
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            0.00"))
 
         Return __ctrl
@@ -707,7 +707,7 @@ Partial Public Class billing_billing_aspx
         __ctrl.TemplateControl = Me
         __ctrl.ID = "lblCoPayment"
         CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("class", "BBValue lblDecimal")
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            0.00"))
 
         Return __ctrl
@@ -728,7 +728,7 @@ Partial Public Class billing_billing_aspx
         __ctrl.TemplateControl = Me
         __ctrl.ID = "lblAdvance"
         CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("class", "BBValue lblDecimal")
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            0.00"))
 
         Return __ctrl
@@ -749,7 +749,7 @@ Partial Public Class billing_billing_aspx
         __ctrl.TemplateControl = Me
         __ctrl.ID = "lblPatientPay"
         CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("class", "BBValue lblDecimal")
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            0.00"))
 
         Return __ctrl
@@ -770,7 +770,7 @@ Partial Public Class billing_billing_aspx
         __ctrl.TemplateControl = Me
         __ctrl.ID = "lblCreditAmount"
         CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("class", "BBValue lblDecimal")
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            0.00"))
 
         Return __ctrl
