@@ -448,8 +448,8 @@ Partial Public Class billing_billing_aspx
 
         __parser.AddParsedSubObject(t2)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </td>" &
-                                        "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                            </td>" &
+                                        vbCrLf & "                                        </tr>" & vbCrLf & "                                    "))
 
     End Sub
 
@@ -459,8 +459,8 @@ Partial Public Class billing_billing_aspx
 
         __ctrl.TemplateControl = Me
 
-        __ctrl.SetStaticString(0, "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <tr style=""background: white;"" id='")
-        __ctrl.SetStaticString(1, "'>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <td class=''>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                ")
+        __ctrl.SetStaticString(0, vbCrLf & vbCrLf & "                                        <tr style=""background: white;"" id='")
+        __ctrl.SetStaticString(1, "'>" & vbCrLf & "                                            <td class=''>" & vbCrLf & "                                                ")
 
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBind__control437
 
@@ -511,13 +511,13 @@ Partial Public Class billing_billing_aspx
 
         __ctrl.TemplateControl = Me
 
-        __ctrl.SetStaticString(0, "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                ")
-        __ctrl.SetStaticString(1, "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <td class=''>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                ")
-        __ctrl.SetStaticString(2, "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <td class=''>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                ")
-        __ctrl.SetStaticString(3, "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <td class='TAR RecClass'>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                ")
-        __ctrl.SetStaticString(4, "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <td class='TAR SetClass'>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                ")
-        __ctrl.SetStaticString(5, "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <td class='TAR BalClass'>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                ")
-        __ctrl.SetStaticString(6, "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <td class='TAR'>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                ")
+        __ctrl.SetStaticString(0, vbCrLf & "                                                ")
+        __ctrl.SetStaticString(1, vbCrLf & "                                            </td>" & vbCrLf & "                                            <td class=''>" & vbCrLf & "                                                ")
+        __ctrl.SetStaticString(2, vbCrLf & "                                            </td>" & vbCrLf & "                                            <td class=''>" & vbCrLf & "                                                ")
+        __ctrl.SetStaticString(3, vbCrLf & "                                            </td>" & vbCrLf & "                                            <td class='TAR RecClass'>" & vbCrLf & "                                                ")
+        __ctrl.SetStaticString(4, vbCrLf & "                                            </td>" & vbCrLf & "                                            <td class='TAR SetClass'>" & vbCrLf & "                                                ")
+        __ctrl.SetStaticString(5, vbCrLf & "                                            </td>" & vbCrLf & "                                            <td class='TAR BalClass'>" & vbCrLf & "                                                ")
+        __ctrl.SetStaticString(6, vbCrLf & "                                            </td>" & vbCrLf & "                                            <td class='TAR'>" & vbCrLf & "                                                ")
 
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBind__control439
 
@@ -584,7 +584,7 @@ Partial Public Class billing_billing_aspx
 
         __parser.AddParsedSubObject(t)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("                                      " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </table>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("                                      " & vbCrLf & "                                            </td>" & vbCrLf & "                                        </tr>" & vbCrLf & "                                        </table>" & vbCrLf & "                                    "))
 
     End Sub
 
@@ -634,7 +634,7 @@ Partial Public Class billing_billing_aspx
         Dim __parser As System.Web.UI.IParserAccessor
         __parser = __ctrl
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                 <table style=""width:100%"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        <td style=""text-align:right"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                 <table style=""width:100%"">" & vbCrLf & "                    <tr>" & vbCrLf & "                        <td style=""text-align:right"">" & vbCrLf & "                            "))
 
         Dim t As System.Web.UI.WebControls.CheckBox
 
@@ -650,7 +650,7 @@ Partial Public Class billing_billing_aspx
 
         __parser.AddParsedSubObject(t0)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    </table>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                            </td>" & vbCrLf & "                        </tr>" & vbCrLf & "                    </table>" & vbCrLf & "                "))
 
         Return __ctrl
 
@@ -661,7 +661,7 @@ Partial Public Class billing_billing_aspx
         Dim __parser As System.Web.UI.IParserAccessor
         __parser = __ctrl
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("                  " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("                  " & vbCrLf & "                "))
 
         Dim t As System.Web.UI.HtmlControls.HtmlInputHidden
 
@@ -669,19 +669,19 @@ Partial Public Class billing_billing_aspx
 
         __parser.AddParsedSubObject(t)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                "))
 
         t = Me.__BuildControlhidTotalAdvance
 
         __parser.AddParsedSubObject(t)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                "))
 
         t = Me.__BuildControlhidAdvanceSettle
 
         __parser.AddParsedSubObject(t)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                "))
 
         Dim t0 As System.Web.UI.HtmlControls.HtmlGenericControl
 
@@ -689,7 +689,7 @@ Partial Public Class billing_billing_aspx
 
         __parser.AddParsedSubObject(t0)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "            "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "            "))
 
     End Sub
 

@@ -9,8 +9,8 @@ Partial Public Class billing_billing_aspx
         __ctrl = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
         __ctrl.Attributes("style") = "width:20%;text-align:left"
         Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("Relation" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & "                    "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("Relation" & vbCrLf &
+            vbTab & vbTab & vbTab & "                    "))
         Return __ctrl
     End Function
 
@@ -35,13 +35,13 @@ Partial Public Class billing_billing_aspx
         __ctrl = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
         __ctrl.Attributes("style") = "width:50%;text-align:left"
         Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & "                    "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf &
+            vbTab & vbTab & vbTab & vbTab & "                    "))
         Dim __ctrl1 As Global.System.Web.UI.WebControls.TextBox
         __ctrl1 = Me.__BuildControltxtEDRelation()
         __parser.AddParsedSubObject(__ctrl1)
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & "                    "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf &
+            vbTab & vbTab & vbTab & "                    "))
         Return __ctrl
     End Function
 
@@ -51,8 +51,8 @@ Partial Public Class billing_billing_aspx
         Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlTableCell
         __ctrl = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
         Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & "                    "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf &
+            vbTab & vbTab & vbTab & "                    "))
         Return __ctrl
     End Function
 
@@ -63,9 +63,9 @@ Partial Public Class billing_billing_aspx
         __ctrl = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
         __ctrl.Attributes("style") = "text-align:left"
         Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & "                               " &
-            Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & "                    "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbTab & vbTab & vbTab & vbTab & "                               " &
+            vbCrLf &
+            vbTab & vbTab & vbTab & "                    "))
         Return __ctrl
     End Function
 
@@ -209,7 +209,7 @@ Partial Public Class billing_billing_aspx
         __ctrl.TemplateControl = Me
         __ctrl.ID = "divEmpDepMain"
         Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                        "))
         Dim __ctrl1 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
         __ctrl1 = Me.__BuildControldivEDTitle()
         __parser.AddParsedSubObject(__ctrl1)
@@ -217,21 +217,21 @@ Partial Public Class billing_billing_aspx
         Dim __ctrl2 As Global.System.Web.UI.HtmlControls.HtmlTableRow
         __ctrl2 = Me.__BuildControltrEDRelation()
         __parser.AddParsedSubObject(__ctrl2)
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(" " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & "                    <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & "                    <td style=""width:20%;text-align:left"">Staff Code" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & "                    </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & "                    <td style=""width:50%;text-align:left"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & "                    "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(" " & vbCrLf &
+            vbTab & vbTab & "                    <tr>" & vbCrLf &
+            vbTab & vbTab & vbTab & "                    <td style=""width:20%;text-align:left"">Staff Code" & vbCrLf &
+            vbTab & vbTab & vbTab & "                    </td>" & vbCrLf &
+            vbTab & vbTab & vbTab & "                    <td style=""width:50%;text-align:left"">" & vbCrLf &
+            vbTab & vbTab & vbTab & vbTab & "                    "))
         Dim __ctrl3 As Global.System.Web.UI.WebControls.TextBox
         __ctrl3 = Me.__BuildControltxtEDStaff()
         __parser.AddParsedSubObject(__ctrl3)
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & "                    </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & "                    <td>Age" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & "                    </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & "                    <td style=""text-align:left"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & "                    "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf &
+            vbTab & vbTab & vbTab & "                    </td>" & vbCrLf &
+            vbTab & vbTab & vbTab & "                    <td>Age" & vbCrLf &
+            vbTab & vbTab & vbTab & "                    </td>" & vbCrLf &
+            vbTab & vbTab & vbTab & "                    <td style=""text-align:left"">" & vbCrLf &
+            vbTab & vbTab & vbTab & vbTab & "                    "))
         Dim __ctrl4 As Global.System.Web.UI.WebControls.TextBox
         __ctrl4 = Me.__BuildControltxtEDAge()
         __parser.AddParsedSubObject(__ctrl4)
@@ -239,12 +239,12 @@ Partial Public Class billing_billing_aspx
         Dim __ctrl5 As Global.System.Web.UI.WebControls.TextBox
         __ctrl5 = Me.__BuildControltxtEDName()
         __parser.AddParsedSubObject(__ctrl5)
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & "                    </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & "                    <td>DOJ" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & "                    </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & "                    <td style=""text-align:left"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & "                    "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf &
+            vbTab & vbTab & vbTab & "                    </td>" & vbCrLf &
+            vbTab & vbTab & vbTab & "                    <td>DOJ" & vbCrLf &
+            vbTab & vbTab & vbTab & "                    </td>" & vbCrLf &
+            vbTab & vbTab & vbTab & "                    <td style=""text-align:left"">" & vbCrLf &
+            vbTab & vbTab & vbTab & vbTab & "                    "))
         Dim __ctrl6 As Global.System.Web.UI.WebControls.TextBox
         __ctrl6 = Me.__BuildControltxtEDDoj()
         __parser.AddParsedSubObject(__ctrl6)
@@ -260,10 +260,10 @@ Partial Public Class billing_billing_aspx
         Dim __ctrl9 As Global.System.Web.UI.WebControls.TextBox
         __ctrl9 = Me.__BuildControltxtEDDepartment()
         __parser.AddParsedSubObject(__ctrl9)
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & "                    </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & "                    </tr>                                        " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            Global.Microsoft.VisualBasic.ChrW(9) & "                    </table>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf &
+            vbTab & vbTab & vbTab & "                    </td>" & vbCrLf &
+            vbTab & vbTab & "                    </tr>                                        " & vbCrLf &
+            vbTab & "                    </table>" & vbCrLf & "                    "))
         Return __ctrl
     End Function
 

@@ -162,13 +162,13 @@ Partial Public Class billing_billing_aspx
 
         __parser = __ctrl
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                        "))
 
         Dim __ctrl1 As System.Web.UI.HtmlControls.HtmlTableRow
         __ctrl1 = Me.__BuildControl__control110
         __parser.AddParsedSubObject(__ctrl1)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                    "))
     End Sub
 
     '''<summary>
@@ -343,67 +343,67 @@ Partial Public Class billing_billing_aspx
 
         __parser = __ctrl
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                                "))
 
         Dim __ctrl1 As System.Web.UI.HtmlControls.HtmlInputText
         __ctrl1 = Me.__BuildControl__control238
         __parser.AddParsedSubObject(__ctrl1)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                                "))
 
         Dim __ctrl2 As System.Web.UI.HtmlControls.HtmlInputHidden
         __ctrl2 = Me.__BuildControl__control239
         __parser.AddParsedSubObject(__ctrl2)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                                "))
 
         Dim __ctrl3 As System.Web.UI.HtmlControls.HtmlInputHidden
         __ctrl3 = Me.__BuildControl__control240
         __parser.AddParsedSubObject(__ctrl3)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                                "))
 
         Dim __ctrl4 As System.Web.UI.HtmlControls.HtmlInputHidden
         __ctrl4 = Me.__BuildControl__control241
         __parser.AddParsedSubObject(__ctrl4)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                                "))
 
         Dim __ctrl5 As System.Web.UI.HtmlControls.HtmlInputHidden
         __ctrl5 = Me.__BuildControl__control242
         __parser.AddParsedSubObject(__ctrl5)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                                "))
 
         Dim __ctrl6 As System.Web.UI.HtmlControls.HtmlInputHidden
         __ctrl6 = Me.__BuildControl__control243
         __parser.AddParsedSubObject(__ctrl6)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                                "))
 
         Dim __ctrl7 As System.Web.UI.HtmlControls.HtmlInputHidden
         __ctrl7 = Me.__BuildControl__control244
         __parser.AddParsedSubObject(__ctrl7)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                                "))
 
         Dim __ctrl8 As System.Web.UI.HtmlControls.HtmlInputHidden
         __ctrl8 = Me.__BuildControl__control245
         __parser.AddParsedSubObject(__ctrl8)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                                "))
 
         Dim __ctrl9 As System.Web.UI.HtmlControls.HtmlInputHidden
         __ctrl9 = Me.__BuildControl__control246
         __parser.AddParsedSubObject(__ctrl9)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                                "))
 
         Dim __ctrl10 As System.Web.UI.HtmlControls.HtmlInputHidden
         __ctrl10 = Me.__BuildControl__control247
         __parser.AddParsedSubObject(__ctrl10)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                            "))
 
         Return __ctrl
     End Function
@@ -525,49 +525,49 @@ Partial Public Class billing_billing_aspx
 
         __parser = __ctrl
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                                "))
 
         Dim __ctrl1 As System.Web.UI.HtmlControls.HtmlInputText
         __ctrl1 = Me.__BuildControl__control249
         __parser.AddParsedSubObject(__ctrl1)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                                "))
 
         Dim __ctrl2 As System.Web.UI.HtmlControls.HtmlInputHidden
         __ctrl2 = Me.__BuildControl__control250
         __parser.AddParsedSubObject(__ctrl2)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                                "))
 
         Dim __ctrl3 As System.Web.UI.HtmlControls.HtmlInputHidden
         __ctrl3 = Me.__BuildControl__control251
         __parser.AddParsedSubObject(__ctrl3)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                                "))
 
         Dim __ctrl4 As System.Web.UI.HtmlControls.HtmlInputHidden
         __ctrl4 = Me.__BuildControl__control252
         __parser.AddParsedSubObject(__ctrl4)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("                                            " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("                                            " & vbCrLf & "                                                "))
 
         Dim __ctrl5 As System.Web.UI.HtmlControls.HtmlInputHidden
         __ctrl5 = Me.__BuildControl__control253
         __parser.AddParsedSubObject(__ctrl5)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                                "))
 
         Dim __ctrl6 As System.Web.UI.HtmlControls.HtmlInputHidden
         __ctrl6 = Me.__BuildControl__control254
         __parser.AddParsedSubObject(__ctrl6)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                                "))
 
         Dim __ctrl7 As System.Web.UI.HtmlControls.HtmlInputHidden
         __ctrl7 = Me.__BuildControl__control255
         __parser.AddParsedSubObject(__ctrl7)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                            "))
 
         Return __ctrl
     End Function
@@ -647,31 +647,31 @@ Partial Public Class billing_billing_aspx
 
         __parser = __ctrl
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                                "))
 
         Dim __ctrl1 As System.Web.UI.HtmlControls.HtmlInputText
         __ctrl1 = Me.__BuildControl__control257
         __parser.AddParsedSubObject(__ctrl1)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                                "))
 
         Dim __ctrl2 As System.Web.UI.HtmlControls.HtmlInputHidden
         __ctrl2 = Me.__BuildControl__control258
         __parser.AddParsedSubObject(__ctrl2)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                                "))
 
         Dim __ctrl3 As System.Web.UI.HtmlControls.HtmlInputHidden
         __ctrl3 = Me.__BuildControl__control259
         __parser.AddParsedSubObject(__ctrl3)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                                "))
 
         Dim __ctrl4 As System.Web.UI.HtmlControls.HtmlInputHidden
         __ctrl4 = Me.__BuildControl__control260
         __parser.AddParsedSubObject(__ctrl4)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                            "))
 
         Return __ctrl
     End Function
@@ -739,25 +739,25 @@ Partial Public Class billing_billing_aspx
 
         __parser = __ctrl
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                                "))
 
         Dim __ctrl1 As System.Web.UI.HtmlControls.HtmlInputText
         __ctrl1 = Me.__BuildControl__control262
         __parser.AddParsedSubObject(__ctrl1)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                                "))
 
         Dim __ctrl2 As System.Web.UI.HtmlControls.HtmlInputHidden
         __ctrl2 = Me.__BuildControl__control263
         __parser.AddParsedSubObject(__ctrl2)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                                "))
 
         Dim __ctrl3 As System.Web.UI.HtmlControls.HtmlInputHidden
         __ctrl3 = Me.__BuildControl__control264
         __parser.AddParsedSubObject(__ctrl3)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                            "))
 
         Return __ctrl
     End Function
@@ -854,37 +854,37 @@ Partial Public Class billing_billing_aspx
 
         __parser = __ctrl
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                                "))
 
         Dim __ctrl1 As System.Web.UI.HtmlControls.HtmlInputText
         __ctrl1 = Me.__BuildControl__control266
         __parser.AddParsedSubObject(__ctrl1)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                                "))
 
         Dim __ctrl2 As System.Web.UI.HtmlControls.HtmlInputHidden
         __ctrl2 = Me.__BuildControl__control267
         __parser.AddParsedSubObject(__ctrl2)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                                "))
 
         Dim __ctrl3 As System.Web.UI.HtmlControls.HtmlInputHidden
         __ctrl3 = Me.__BuildControl__control268
         __parser.AddParsedSubObject(__ctrl3)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                                "))
 
         Dim __ctrl4 As System.Web.UI.HtmlControls.HtmlInputHidden
         __ctrl4 = Me.__BuildControl__control269
         __parser.AddParsedSubObject(__ctrl4)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                                "))
 
         Dim __ctrl5 As System.Web.UI.HtmlControls.HtmlInputHidden
         __ctrl5 = Me.__BuildControl__control270
         __parser.AddParsedSubObject(__ctrl5)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                            "))
 
         Return __ctrl
     End Function

@@ -48,9 +48,9 @@ Partial Class billing_billing_aspx
         ' static 1, so the bound style lands inside the quoted style attribute.
         __ctrl = New System.Web.UI.DataBoundLiteralControl(2, 1)
 
-        __ctrl.SetStaticString(0, "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                        <span style=""")
+        __ctrl.SetStaticString(0, vbCrLf & "                                                        <span style=""")
 
-        __ctrl.SetStaticString(1, """>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                            Pickup by </span>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    ")
+        __ctrl.SetStaticString(1, """>" & vbCrLf & "                                                            Pickup by </span>" & vbCrLf & "                                                    ")
 
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBind__control105
 
@@ -115,9 +115,9 @@ Partial Class billing_billing_aspx
 
         __ctrl = New System.Web.UI.DataBoundLiteralControl(2, 1)
 
-        __ctrl.SetStaticString(0, "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                        <span style=""")
+        __ctrl.SetStaticString(0, vbCrLf & vbCrLf & "                                                        <span style=""")
 
-        __ctrl.SetStaticString(1, """>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                            Pickup Date</span>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    ")
+        __ctrl.SetStaticString(1, """>" & vbCrLf & "                                                            Pickup Date</span>" & vbCrLf & "                                                    ")
 
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBind__control107
 
@@ -180,12 +180,12 @@ Partial Class billing_billing_aspx
 
         __ctrl.TemplateControl = Me
 
-        __ctrl.SetStaticString(0, "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    <th style=""width: 5%; text-align: left;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                        App. Code" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    </th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    <th style=""width: 1%;""></th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    <th style=""width: 1%;""><img src=""../img/Maximize16.png"" alt=""""" & _
-                          " id=""imgMaximize"" title=""Maximize [Alt+X]"" style=""margin-left: 3px;cursor:pointer;"" /></th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    <th style=""width: 1%;""></th>                                                    " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    <th class=""RefundDetails""  style='")
+        __ctrl.SetStaticString(0, vbCrLf & "                                                    <th style=""width: 5%; text-align: left;"">" & vbCrLf & "                                                        App. Code" & vbCrLf & "                                                    </th>" & vbCrLf & "                                                    <th style=""width: 1%;""></th>" & vbCrLf & "                                                    <th style=""width: 1%;""><img src=""../img/Maximize16.png"" alt=""""" & _
+                          " id=""imgMaximize"" title=""Maximize [Alt+X]"" style=""margin-left: 3px;cursor:pointer;"" /></th>" & vbCrLf & "                                                    <th style=""width: 1%;""></th>                                                    " & vbCrLf & "                                                    <th class=""RefundDetails""  style='")
 
         ' This closes the single-quoted style attribute that static string 0 opened. The bound
         ' value from slot 0 sits between them, so it must not contain a single quote.
-        __ctrl.SetStaticString(1, "'><b>Refund</b></th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </thead>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    ")
+        __ctrl.SetStaticString(1, "'><b>Refund</b></th>" & vbCrLf & "                                                </tr>" & vbCrLf & "                                            </thead>" & vbCrLf & "                                    ")
 
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBind__control108
 
@@ -218,7 +218,7 @@ Partial Class billing_billing_aspx
         parser.AddParsedSubObject(Me.__BuildControl__control102)
         parser.AddParsedSubObject(Me.__BuildControl__control103)
         parser.AddParsedSubObject(Me.__BuildControl__control104)
-        parser.AddParsedSubObject(New LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    "))
+        parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                    "))
         parser.AddParsedSubObject(Me.__BuildControl__control106)
         ' The header row and thead are closed in this control's trailing static text, so it must
         ' stay last in the header.
@@ -232,9 +232,9 @@ Partial Class billing_billing_aspx
 
         __ctrl = New System.Web.UI.DataBoundLiteralControl(2, 1)
 
-        __ctrl.SetStaticString(0, "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                ")
+        __ctrl.SetStaticString(0, vbCrLf & "                                                ")
 
-        __ctrl.SetStaticString(1, "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            ")
+        __ctrl.SetStaticString(1, vbCrLf & "                                            ")
 
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBind__control113
 
@@ -285,9 +285,9 @@ Partial Class billing_billing_aspx
 
         __ctrl = New System.Web.UI.DataBoundLiteralControl(2, 1)
 
-        __ctrl.SetStaticString(0, "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                <span style=""display:inline-block;width:10px"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                ")
+        __ctrl.SetStaticString(0, vbCrLf & "                                                <span style=""display:inline-block;width:10px"">" & vbCrLf & "                                                ")
 
-        __ctrl.SetStaticString(1, "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                </span>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                ")
+        __ctrl.SetStaticString(1, vbCrLf & "                                                </span>" & vbCrLf & "                                                ")
 
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBind__control115
 
@@ -394,13 +394,13 @@ Partial Class billing_billing_aspx
 
         parser.AddParsedSubObject(c1)
 
-        parser.AddParsedSubObject(New LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                "))
 
         c2 = Me.__BuildControl__control117
 
         parser.AddParsedSubObject(c2)
 
-        parser.AddParsedSubObject(New LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
+        parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                            "))
 
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBinding__control114
 
@@ -424,9 +424,9 @@ Partial Class billing_billing_aspx
 
         __ctrl = New System.Web.UI.DataBoundLiteralControl(2, 1)
 
-        __ctrl.SetStaticString(0, "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                <span class=""BillItemDesc"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                ")
+        __ctrl.SetStaticString(0, vbCrLf & "                                                <span class=""BillItemDesc"">" & vbCrLf & "                                                ")
 
-        __ctrl.SetStaticString(1, " " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                </span>                                          " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            ")
+        __ctrl.SetStaticString(1, " " & vbCrLf & "                                                </span>                                          " & vbCrLf & "                                            ")
 
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBind__control119
 

@@ -33,7 +33,7 @@ Partial Public Class billing_billing_aspx
         Dim __ctrl2 As Global.System.Web.UI.HtmlControls.HtmlInputHidden
         __ctrl2 = Me.__BuildControl__control213
         __parser.AddParsedSubObject(__ctrl2)
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                </span>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                                                </span>" & vbCrLf & "                                            "))
         AddHandler ctrl.DataBinding, AddressOf Me.__DataBinding__control211
         Return ctrl
     End Function
@@ -237,47 +237,47 @@ Partial Public Class billing_billing_aspx
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 5%; text-align: left;")
         Dim __parser As System.Web.UI.IParserAccessor
         __parser = ctrl
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                                                " & vbCrLf & "                                                "))
         Dim __ctrl1 As Global.System.Web.UI.WebControls.TextBox
         __ctrl1 = Me.__BuildControl__control215
         __parser.AddParsedSubObject(__ctrl1)
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                                                "))
         Dim __ctrl2 As Global.System.Web.UI.HtmlControls.HtmlInputHidden
         __ctrl2 = Me.__BuildControl__control216
         __parser.AddParsedSubObject(__ctrl2)
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                                                "))
         Dim __ctrl3 As Global.System.Web.UI.HtmlControls.HtmlInputHidden
         __ctrl3 = Me.__BuildControl__control217
         __parser.AddParsedSubObject(__ctrl3)
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                                                "))
         Dim __ctrl4 As Global.System.Web.UI.HtmlControls.HtmlInputHidden
         __ctrl4 = Me.__BuildControl__control218
         __parser.AddParsedSubObject(__ctrl4)
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                                                "))
         Dim __ctrl5 As Global.System.Web.UI.HtmlControls.HtmlInputHidden
         __ctrl5 = Me.__BuildControl__control219
         __parser.AddParsedSubObject(__ctrl5)
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                                                "))
         Dim __ctrl6 As Global.System.Web.UI.HtmlControls.HtmlInputHidden
         __ctrl6 = Me.__BuildControl__control220
         __parser.AddParsedSubObject(__ctrl6)
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                                                "))
         Dim __ctrl7 As Global.System.Web.UI.HtmlControls.HtmlInputHidden
         __ctrl7 = Me.__BuildControl__control221
         __parser.AddParsedSubObject(__ctrl7)
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                                                "))
         Dim __ctrl8 As Global.System.Web.UI.HtmlControls.HtmlInputHidden
         __ctrl8 = Me.__BuildControl__control222
         __parser.AddParsedSubObject(__ctrl8)
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                                                "))
         Dim __ctrl9 As Global.System.Web.UI.HtmlControls.HtmlInputHidden
         __ctrl9 = Me.__BuildControl__control223
         __parser.AddParsedSubObject(__ctrl9)
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                                                "))
         Dim __ctrl10 As Global.System.Web.UI.HtmlControls.HtmlInputHidden
         __ctrl10 = Me.__BuildControl__control224
         __parser.AddParsedSubObject(__ctrl10)
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                                            "))
         Return ctrl
     End Function
     
@@ -312,11 +312,11 @@ Partial Public Class billing_billing_aspx
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 1%; text-align: center;")
         Dim __parser As System.Web.UI.IParserAccessor
         __parser = ctrl
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                                                "))
         Dim __ctrl1 As Global.System.Web.UI.WebControls.ImageButton
         __ctrl1 = Me.__BuildControl__control226
         __parser.AddParsedSubObject(__ctrl1)
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                                            "))
         Return ctrl
     End Function
     
@@ -353,11 +353,11 @@ Partial Public Class billing_billing_aspx
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 1%; text-align: center;")
         Dim __parser As System.Web.UI.IParserAccessor
         __parser = ctrl
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                                                "))
         Dim __ctrl1 As Global.System.Web.UI.WebControls.ImageButton
         __ctrl1 = Me.__BuildControl__control228
         __parser.AddParsedSubObject(__ctrl1)
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                                            "))
         Return ctrl
     End Function
     
@@ -370,7 +370,7 @@ Partial Public Class billing_billing_aspx
         ctrl.ID = "imgDisc"
         Dim __parser As System.Web.UI.IParserAccessor
         __parser = ctrl
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    <img src=""../img/Remarks.png"" id=""adddisc"" style=""cursor: pointer;padding:0px;vertical-align: middle;margin-top: -5px;"" title=""Remark"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                                                    <img src=""../img/Remarks.png"" id=""adddisc"" style=""cursor: pointer;padding:0px;vertical-align: middle;margin-top: -5px;"" title=""Remark"">" & vbCrLf & "                                                "))
         Return ctrl
     End Function
     
@@ -383,11 +383,11 @@ Partial Public Class billing_billing_aspx
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 1%; text-align: center;")
         Dim __parser As System.Web.UI.IParserAccessor
         __parser = ctrl
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("                                            " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("                                            " & vbCrLf & "                                                "))
         Dim __ctrl1 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
         __ctrl1 = Me.__BuildControl__control230
         __parser.AddParsedSubObject(__ctrl1)
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                                            "))
         Return ctrl
     End Function
     
@@ -395,9 +395,9 @@ Partial Public Class billing_billing_aspx
     Private Function __BuildControl__control232() As Global.System.Web.UI.DataBoundLiteralControl
         Dim ctrl As Global.System.Web.UI.DataBoundLiteralControl
         ctrl = New Global.System.Web.UI.DataBoundLiteralControl(2,1)
-        ctrl.SetStaticString(0, "                                         " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                <span style=""font-weight:bold;" &
-                    "text-align:center "">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    ")
-        ctrl.SetStaticString(1, " " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                </span> " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            ")
+        ctrl.SetStaticString(0, "                                         " & vbCrLf & "                                                <span style=""font-weight:bold;" &
+                    "text-align:center "">" & vbCrLf & "                                                    ")
+        ctrl.SetStaticString(1, " " & vbCrLf & "                                                </span> " & vbCrLf & "                                            ")
         AddHandler ctrl.DataBinding, AddressOf Me.__DataBind__control232
         Return ctrl
     End Function

@@ -21,9 +21,9 @@ Partial Public Class billing_billing_aspx
         ctrl = New Global.System.Web.UI.DataBoundLiteralControl(2, 1)
 
         
-        ctrl.SetStaticString(0, Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                ")
+        ctrl.SetStaticString(0, vbCrLf & "                                                ")
         
-        ctrl.SetStaticString(1, Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            ")
+        ctrl.SetStaticString(1, vbCrLf & "                                                " & vbCrLf & "                                            ")
         AddHandler ctrl.DataBinding, AddressOf Me.__DataBind__control121
 
         Return ctrl
@@ -102,13 +102,13 @@ Partial Public Class billing_billing_aspx
         Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlTableCell = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
         ctrl.Attributes("style") = "width: 5%; text-align: right;"
         Dim parser As Global.System.Web.UI.IParserAccessor = ctrl
-        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & vbCrLf & "                                                "))
         Dim ctrl1 As Global.System.Web.UI.HtmlControls.HtmlInputText = Me.__BuildControl__control123
         parser.AddParsedSubObject(ctrl1)
-        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                                                "))
         Dim ctrl2 As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControl__control124
         parser.AddParsedSubObject(ctrl2)
-        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
+        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                                            "))
 
         Return ctrl
 
@@ -185,16 +185,16 @@ Partial Public Class billing_billing_aspx
         Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlTableCell = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
         ctrl.Attributes("style") = "width: 7%; text-align: right;"
         Dim parser As Global.System.Web.UI.IParserAccessor = ctrl
-        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                                                "))
         Dim ctrl1 As Global.System.Web.UI.HtmlControls.HtmlInputText = Me.__BuildControl__control126
         parser.AddParsedSubObject(ctrl1)
-        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                                                "))
         Dim ctrl2 As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControl__control127
         parser.AddParsedSubObject(ctrl2)
-        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                                                "))
         Dim ctrl3 As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControl__control128
         parser.AddParsedSubObject(ctrl3)
-        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
+        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & vbCrLf & "                                            "))
 
         Return ctrl
 
@@ -250,13 +250,13 @@ Partial Public Class billing_billing_aspx
 
         Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlTableCell = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
         Dim parser As Global.System.Web.UI.IParserAccessor = ctrl
-        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & vbCrLf & vbCrLf & "                                                "))
         Dim ctrl1 As Global.System.Web.UI.HtmlControls.HtmlInputText = Me.__BuildControl__control130
         parser.AddParsedSubObject(ctrl1)
-        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & vbCrLf & "                                                "))
         Dim ctrl2 As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControl__control131
         parser.AddParsedSubObject(ctrl2)
-        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
+        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                                            "))
         AddHandler ctrl.DataBinding, AddressOf Me.__DataBinding__control129
 
         Return ctrl
@@ -304,10 +304,10 @@ Partial Public Class billing_billing_aspx
         Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlTableCell = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
         ctrl.ID = "tddiscamt"
         Dim parser As Global.System.Web.UI.IParserAccessor = ctrl
-        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    "))
+        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                                                    "))
         Dim ctrl1 As Global.System.Web.UI.HtmlControls.HtmlInputText = Me.__BuildControl__control133
         parser.AddParsedSubObject(ctrl1)
-        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                               " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
+        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                                               " & vbCrLf & vbCrLf & "                                            "))
         AddHandler ctrl.DataBinding, AddressOf Me.__DataBinding__control132
 
         Return ctrl
@@ -351,10 +351,10 @@ Partial Public Class billing_billing_aspx
         ctrl.ID = "tdnet"
         ctrl.Attributes("style") = "width: 8%; text-align: right;"
         Dim parser As Global.System.Web.UI.IParserAccessor = ctrl
-        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & vbCrLf & "                                                "))
         Dim ctrl1 As Global.System.Web.UI.WebControls.Label = Me.__BuildControl__control135
         parser.AddParsedSubObject(ctrl1)
-        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
+        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                                            "))
 
         Return ctrl
 
@@ -392,10 +392,10 @@ Partial Public Class billing_billing_aspx
         Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlTableCell = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
         ctrl.ID = "tdductperc"
         Dim parser As Global.System.Web.UI.IParserAccessor = ctrl
-        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & vbCrLf & "                                                "))
         Dim ctrl1 As Global.System.Web.UI.HtmlControls.HtmlInputText = Me.__BuildControl__control137
         parser.AddParsedSubObject(ctrl1)
-        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
+        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                                            "))
         AddHandler ctrl.DataBinding, AddressOf Me.__DataBinding__control136
 
         Return ctrl

@@ -210,7 +210,7 @@ Partial Class billing_billing_aspx
         __ctrl1 = Me.__BuildControl__control172
         __parser.AddParsedSubObject(__ctrl1)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                                " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                                " & vbCrLf & "                                                "))
 
         Dim __ctrl2 As System.Web.UI.HtmlControls.HtmlInputHidden
         __ctrl2 = Me.__BuildControl__control173
@@ -432,8 +432,8 @@ Partial Class billing_billing_aspx
     Private Function __BuildControl__control207() As System.Web.UI.DataBoundLiteralControl
         Dim __ctrl As New System.Web.UI.DataBoundLiteralControl(3, 2)
         __ctrl.SetStaticString(0, vbCrLf & vbCrLf & "                                                <span style=""")
-        __ctrl.SetStaticString(1, """>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    ")
-        __ctrl.SetStaticString(2, Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    ")
+        __ctrl.SetStaticString(1, """>" & vbCrLf & "                                                    ")
+        __ctrl.SetStaticString(2, vbCrLf & "                                                    ")
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBind__control207
 
         Return __ctrl
@@ -549,7 +549,7 @@ Partial Class billing_billing_aspx
         __ctrl4 = Me.__BuildControl__control210
         __parser.AddParsedSubObject(__ctrl4)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                                </span>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                                </span>" & vbCrLf & "                                            "))
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBinding__control206
         Return __ctrl
 
@@ -567,8 +567,8 @@ Partial Class billing_billing_aspx
     Private Function __BuildControl__control212() As System.Web.UI.DataBoundLiteralControl
         Dim __ctrl As New System.Web.UI.DataBoundLiteralControl(3, 2)
         __ctrl.SetStaticString(0, vbCrLf & vbCrLf & "                                                <span style=""")
-        __ctrl.SetStaticString(1, """>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    ")
-        __ctrl.SetStaticString(2, Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    ")
+        __ctrl.SetStaticString(1, """>" & vbCrLf & "                                                    ")
+        __ctrl.SetStaticString(2, vbCrLf & "                                                    ")
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBind__control212
 
         Return __ctrl

@@ -27,7 +27,7 @@ Partial Public Class billing_billing_aspx
         __ctrl.ID = "lblNetAmt"
         CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("class", "BGValue lblDecimal")
         Dim __parser As System.Web.UI.IParserAccessor = __ctrl
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    0.00"))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                                    0.00"))
 
         Return __ctrl
     End Function
@@ -48,7 +48,7 @@ Partial Public Class billing_billing_aspx
         __ctrl.ID = "lblPatientPayable"
         CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("class", "lblDecimal")
         Dim __parser As System.Web.UI.IParserAccessor = __ctrl
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    0.00" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                                    0.00" & vbCrLf & "                                                "))
 
         Return __ctrl
     End Function
@@ -84,7 +84,7 @@ Partial Public Class billing_billing_aspx
 
         __ctrl = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
         Dim __parser As System.Web.UI.IParserAccessor = __ctrl
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("Credit Amount                                              " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("Credit Amount                                              " & vbCrLf & "                                            "))
 
         Return __ctrl
     End Function
@@ -160,11 +160,11 @@ Partial Public Class billing_billing_aspx
         TaxHeadAmt = __ctrl
         __ctrl.ID = "TaxHeadAmt"
         Dim __parser As System.Web.UI.IParserAccessor = __ctrl
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                                "))
         Dim __ctrl1 As System.Web.UI.HtmlControls.HtmlGenericControl
         __ctrl1 = Me.__BuildControllblTaxAmt
         __parser.AddParsedSubObject(__ctrl1)
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                            "))
 
         Return __ctrl
     End Function
@@ -184,7 +184,7 @@ Partial Public Class billing_billing_aspx
         __ctrl.ID = "lblCreditAmt"
         CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("class", "BGValue lblDecimal")
         Dim __parser As System.Web.UI.IParserAccessor = __ctrl
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    0.00"))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                                    0.00"))
 
         Return __ctrl
     End Function
@@ -202,10 +202,10 @@ Partial Public Class billing_billing_aspx
         __ctrl = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
         Dim __ctrl1 As System.Web.UI.HtmlControls.HtmlGenericControl
         Dim __parser As System.Web.UI.IParserAccessor = __ctrl
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(" " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(" " & vbCrLf & "                                                "))
         __ctrl1 = Me.__BuildControllblCreditAmt
         __parser.AddParsedSubObject(__ctrl1)
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                            "))
 
         Return __ctrl
     End Function
@@ -351,10 +351,10 @@ Partial Public Class billing_billing_aspx
         __ctrl = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
         Dim __ctrl1 As System.Web.UI.HtmlControls.HtmlGenericControl
         Dim __parser As System.Web.UI.IParserAccessor = __ctrl
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                                "))
         __ctrl1 = Me.__BuildControllblFinalAmount
         __parser.AddParsedSubObject(__ctrl1)
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                            "))
 
         Return __ctrl
     End Function
@@ -371,7 +371,7 @@ Partial Public Class billing_billing_aspx
 
         __ctrl = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
         Dim __parser As System.Web.UI.IParserAccessor = __ctrl
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(" " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(" " & vbCrLf & "                                            "))
 
         Return __ctrl
     End Function
@@ -453,7 +453,7 @@ Partial Public Class billing_billing_aspx
         __ctrl.TemplateControl = Me
         __ctrl.ID = "lblTaxtitle"
         Dim __parser As System.Web.UI.IParserAccessor = __ctrl
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("Tax" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("Tax" & vbCrLf & "                                    "))
 
         Return __ctrl
     End Function
@@ -473,7 +473,7 @@ Partial Public Class billing_billing_aspx
         __ctrl.TemplateControl = Me
         __ctrl.ID = "lblCesstitle"
         Dim __parser As System.Web.UI.IParserAccessor = __ctrl
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("Cess" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("Cess" & vbCrLf & "                                    "))
 
         Return __ctrl
     End Function
@@ -494,7 +494,7 @@ Partial Public Class billing_billing_aspx
         __ctrl.ID = "lblGross"
         CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("class", "BBValue lblDecimal")
         Dim __parser As System.Web.UI.IParserAccessor = __ctrl
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            0.00"))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                            0.00"))
 
         Return __ctrl
     End Function
@@ -515,7 +515,7 @@ Partial Public Class billing_billing_aspx
         __ctrl.ID = "lblDiscount"
         CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("class", "BBValue lblDecimal")
         Dim __parser As System.Web.UI.IParserAccessor = __ctrl
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            0.00"))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                            0.00"))
 
         Return __ctrl
     End Function
@@ -536,7 +536,7 @@ Partial Public Class billing_billing_aspx
         __ctrl.ID = "lblNet"
         CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("class", "BBValue lblDecimal")
         Dim __parser As System.Web.UI.IParserAccessor = __ctrl
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            0.00"))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                            0.00"))
 
         Return __ctrl
     End Function
@@ -556,7 +556,7 @@ Partial Public Class billing_billing_aspx
         __ctrl.ID = "lblTax"
         CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("class", "BBValue lblDecimal")
         Dim __parser As System.Web.UI.IParserAccessor = __ctrl
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            0.00"))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                            0.00"))
 
         Return __ctrl
     End Function
@@ -577,10 +577,10 @@ Partial Public Class billing_billing_aspx
         __ctrl.ID = "lbltdtax"
         Dim __ctrl1 As System.Web.UI.HtmlControls.HtmlGenericControl
         Dim __parser As System.Web.UI.IParserAccessor = __ctrl
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                        "))
         __ctrl1 = Me.__BuildControllblTax
         __parser.AddParsedSubObject(__ctrl1)
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                    "))
 
         Return __ctrl
     End Function
@@ -600,7 +600,7 @@ Partial Public Class billing_billing_aspx
         __ctrl.ID = "lblCess"
         CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("class", "BBValue lblDecimal")
         Dim __parser As System.Web.UI.IParserAccessor = __ctrl
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            0.00"))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                            0.00"))
 
         Return __ctrl
     End Function
@@ -621,10 +621,10 @@ Partial Public Class billing_billing_aspx
         __ctrl.ID = "lbltdcess"
         Dim __ctrl1 As System.Web.UI.HtmlControls.HtmlGenericControl
         Dim __parser As System.Web.UI.IParserAccessor = __ctrl
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                        "))
         __ctrl1 = Me.__BuildControllblCess
         __parser.AddParsedSubObject(__ctrl1)
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                    "))
 
         Return __ctrl
     End Function
@@ -645,7 +645,7 @@ Partial Public Class billing_billing_aspx
         __ctrl.ID = "lblFinalAmt"
         CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("class", "BBValue lblDecimal")
         Dim __parser As System.Web.UI.IParserAccessor = __ctrl
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            0.00"))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                            0.00"))
 
         Return __ctrl
     End Function
@@ -666,7 +666,7 @@ Partial Public Class billing_billing_aspx
         __ctrl.ID = "lblNonInsured"
         CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("class", "BBValue lblDecimal")
         Dim __parser As System.Web.UI.IParserAccessor = __ctrl
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            0.00"))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                            0.00"))
 
         Return __ctrl
     End Function
@@ -687,7 +687,7 @@ Partial Public Class billing_billing_aspx
         __ctrl.ID = "lblDuduct"
         CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("class", "BBValue lblDecimal")
         Dim __parser As System.Web.UI.IParserAccessor = __ctrl
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            0.00"))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                            0.00"))
 
         Return __ctrl
     End Function
@@ -708,7 +708,7 @@ Partial Public Class billing_billing_aspx
         __ctrl.ID = "lblCoPayment"
         CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("class", "BBValue lblDecimal")
         Dim __parser As System.Web.UI.IParserAccessor = __ctrl
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            0.00"))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                            0.00"))
 
         Return __ctrl
     End Function
@@ -729,7 +729,7 @@ Partial Public Class billing_billing_aspx
         __ctrl.ID = "lblAdvance"
         CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("class", "BBValue lblDecimal")
         Dim __parser As System.Web.UI.IParserAccessor = __ctrl
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            0.00"))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                            0.00"))
 
         Return __ctrl
     End Function
@@ -750,7 +750,7 @@ Partial Public Class billing_billing_aspx
         __ctrl.ID = "lblPatientPay"
         CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("class", "BBValue lblDecimal")
         Dim __parser As System.Web.UI.IParserAccessor = __ctrl
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            0.00"))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                            0.00"))
 
         Return __ctrl
     End Function
@@ -771,7 +771,7 @@ Partial Public Class billing_billing_aspx
         __ctrl.ID = "lblCreditAmount"
         CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("class", "BBValue lblDecimal")
         Dim __parser As System.Web.UI.IParserAccessor = __ctrl
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            0.00"))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                            0.00"))
 
         Return __ctrl
     End Function
@@ -807,20 +807,20 @@ Partial Public Class billing_billing_aspx
 
         __ctrl = New Global.System.Web.UI.DataBoundLiteralControl(12, 11)
         __ctrl.TemplateControl = Me
-        __ctrl.SetStaticString(0, "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    </th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    <th style=""width: 8%; text-align: left;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                        Description" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    </th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    <th style=""width: 5%; text-align: left;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                        Lab" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    </th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    <th style=""width: 5%; text-align: r" & _
-                "ight;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                        Units" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    </th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    <th style=""width: 7%; text-align: right;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                        Rate" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    </th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    <th style='")
-        __ctrl.SetStaticString(1, "'>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                        Disc%" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    </th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    <th style='")
-        __ctrl.SetStaticString(2, "'>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                        Discount" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    </th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    <th style=""width: 8%; text-align: right;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                        Net Amount" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    </th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    <th style='")
-        __ctrl.SetStaticString(3, "'>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                        Deduct%" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    </th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    <th style='")
-        __ctrl.SetStaticString(4, "'>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                        Deduct" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    </th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    <th style='")
-        __ctrl.SetStaticString(5, "'>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                        Co-Pay%" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    </th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    <th style='")
-        __ctrl.SetStaticString(6, "'>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                        Co-Payment" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    </th>                                                    " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    <th style='")
-        __ctrl.SetStaticString(7, "'>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                        Tax" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    </th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    <th  style='")
-        __ctrl.SetStaticString(8, "'>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                        Tax Amt" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    </th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    <th  style='")
-        __ctrl.SetStaticString(9, "'>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                        cess" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    </th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    <th style=""width: 4%; text-al" & _
-                "ign: center;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                        Covered" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    </th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    <th style=""width: 2%; text-align: center;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                        PK" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    </th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    <th style='")
-        __ctrl.SetStaticString(10, "'>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                        Disc.Auth" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    </th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    <th style='")
-        __ctrl.SetStaticString(11, "'>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                        Disc.Cat" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    </th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    ")
+        __ctrl.SetStaticString(0, vbCrLf & "                                                    </th>" & vbCrLf & "                                                    <th style=""width: 8%; text-align: left;"">" & vbCrLf & "                                                        Description" & vbCrLf & "                                                    </th>" & vbCrLf & "                                                    <th style=""width: 5%; text-align: left;"">" & vbCrLf & "                                                        Lab" & vbCrLf & "                                                    </th>" & vbCrLf & "                                                    <th style=""width: 5%; text-align: r" & _
+                "ight;"">" & vbCrLf & "                                                        Units" & vbCrLf & "                                                    </th>" & vbCrLf & "                                                    <th style=""width: 7%; text-align: right;"">" & vbCrLf & "                                                        Rate" & vbCrLf & "                                                    </th>" & vbCrLf & "                                                    <th style='")
+        __ctrl.SetStaticString(1, "'>" & vbCrLf & "                                                        Disc%" & vbCrLf & "                                                    </th>" & vbCrLf & "                                                    <th style='")
+        __ctrl.SetStaticString(2, "'>" & vbCrLf & "                                                        Discount" & vbCrLf & "                                                    </th>" & vbCrLf & "                                                    <th style=""width: 8%; text-align: right;"">" & vbCrLf & "                                                        Net Amount" & vbCrLf & "                                                    </th>" & vbCrLf & "                                                    <th style='")
+        __ctrl.SetStaticString(3, "'>" & vbCrLf & "                                                        Deduct%" & vbCrLf & "                                                    </th>" & vbCrLf & "                                                    <th style='")
+        __ctrl.SetStaticString(4, "'>" & vbCrLf & "                                                        Deduct" & vbCrLf & "                                                    </th>" & vbCrLf & "                                                    <th style='")
+        __ctrl.SetStaticString(5, "'>" & vbCrLf & "                                                        Co-Pay%" & vbCrLf & "                                                    </th>" & vbCrLf & "                                                    <th style='")
+        __ctrl.SetStaticString(6, "'>" & vbCrLf & "                                                        Co-Payment" & vbCrLf & "                                                    </th>                                                    " & vbCrLf & "                                                    <th style='")
+        __ctrl.SetStaticString(7, "'>" & vbCrLf & "                                                        Tax" & vbCrLf & "                                                    </th>" & vbCrLf & "                                                    <th  style='")
+        __ctrl.SetStaticString(8, "'>" & vbCrLf & "                                                        Tax Amt" & vbCrLf & "                                                    </th>" & vbCrLf & "                                                    <th  style='")
+        __ctrl.SetStaticString(9, "'>" & vbCrLf & "                                                        cess" & vbCrLf & "                                                    </th>" & vbCrLf & "                                                    <th style=""width: 4%; text-al" & _
+                "ign: center;"">" & vbCrLf & "                                                        Covered" & vbCrLf & "                                                    </th>" & vbCrLf & "                                                    <th style=""width: 2%; text-align: center;"">" & vbCrLf & "                                                        PK" & vbCrLf & "                                                    </th>" & vbCrLf & "                                                    <th style='")
+        __ctrl.SetStaticString(10, "'>" & vbCrLf & "                                                        Disc.Auth" & vbCrLf & "                                                    </th>" & vbCrLf & "                                                    <th style='")
+        __ctrl.SetStaticString(11, "'>" & vbCrLf & "                                                        Disc.Cat" & vbCrLf & "                                                    </th>" & vbCrLf & vbCrLf & "                                                    ")
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBind__control103
 
         Return __ctrl
