@@ -11,13 +11,11 @@ Partial Class billing_billing_aspx
         ' The cell is hidden when either the Cmodule or the module request value is NS, LR or RD.
         ' Request(...) searches the query string, form, cookies and server variables, so a value
         ' from any of them counts. A missing key compares as an empty string in VB, so it shows
-        ' the column rather than failing. This condition also appears in the cells bound at 73,
-        ' 132 and 191, and all four must change together or a row's cells shift under the wrong
-        ' columns.
+        ' the column rather than failing. This condition also appears in the cells bound by
+        ' __DataBinding__control138, 140 and 142, and all four must change together or a row's
+        ' cells shift under the wrong columns.
         target.Attributes("style") = Convert.ToString((If((Request("Cmodule") = "NS") Or (Request("module") = "NS") Or ((Request("Cmodule") = "LR") Or (Request("module") = "LR")) Or ((Request("Cmodule") = "RD") Or (Request("module") = "RD")), "Display:none", "width: 4%; text-align: right;")), System.Globalization.CultureInfo.CurrentCulture)
     End Sub
-
-#Region "System.Web.UI.HtmlControls.HtmlInputText"
 
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control139() As System.Web.UI.HtmlControls.HtmlInputText
@@ -40,8 +38,6 @@ Partial Class billing_billing_aspx
         Return __ctrl
     End Function
 
-#End Region
-
     Public Sub __DataBinding__control139(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim Container As System.Web.UI.WebControls.RepeaterItem
         Dim target As System.Web.UI.HtmlControls.HtmlInputText
@@ -55,8 +51,6 @@ Partial Class billing_billing_aspx
         ' available after the user changes the box.
         target.Attributes("data-prevValue") = Convert.ToString(Container.DataItem("Deduct"), System.Globalization.CultureInfo.CurrentCulture)
     End Sub
-
-#Region "System.Web.UI.HtmlControls.HtmlTableCell"
 
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control138() As System.Web.UI.HtmlControls.HtmlTableCell
@@ -77,18 +71,15 @@ Partial Class billing_billing_aspx
         Return __ctrl
     End Function
 
-#End Region
-
     Public Sub __DataBinding__control138(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim Container As System.Web.UI.WebControls.RepeaterItem
         Dim target As System.Web.UI.HtmlControls.HtmlTableCell
         target = CType(sender, System.Web.UI.HtmlControls.HtmlTableCell)
         Container = CType(target.BindingContainer, System.Web.UI.WebControls.RepeaterItem)
-        ' This condition must stay the same as the one at 13, 132 and 191; only the width differs.
+        ' This condition must stay the same as the one in __DataBinding__control136, 140 and 142;
+        ' only the width differs.
         target.Attributes("style") = Convert.ToString((If((Request("Cmodule") = "NS") Or (Request("module") = "NS") Or ((Request("Cmodule") = "LR") Or (Request("module") = "LR")) Or ((Request("Cmodule") = "RD") Or (Request("module") = "RD")), "Display:none", "width: 5%; text-align: right;")), System.Globalization.CultureInfo.CurrentCulture)
     End Sub
-
-#Region "System.Web.UI.HtmlControls.HtmlInputText"
 
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control141() As System.Web.UI.HtmlControls.HtmlInputText
@@ -108,8 +99,6 @@ Partial Class billing_billing_aspx
         Return __ctrl
     End Function
 
-#End Region
-
     Public Sub __DataBinding__control141(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim Container As System.Web.UI.WebControls.RepeaterItem
         Dim target As System.Web.UI.HtmlControls.HtmlInputText
@@ -120,8 +109,6 @@ Partial Class billing_billing_aspx
         target.Value = Convert.ToString(Container.DataItem("Co%"), System.Globalization.CultureInfo.CurrentCulture)
         target.Attributes("data-prevValue") = Convert.ToString(Container.DataItem("Co%"), System.Globalization.CultureInfo.CurrentCulture)
     End Sub
-
-#Region "System.Web.UI.HtmlControls.HtmlTableCell"
 
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control140() As System.Web.UI.HtmlControls.HtmlTableCell
@@ -141,20 +128,16 @@ Partial Class billing_billing_aspx
         Return __ctrl
     End Function
 
-#End Region
-
     Public Sub __DataBinding__control140(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim Container As System.Web.UI.WebControls.RepeaterItem
         Dim target As System.Web.UI.HtmlControls.HtmlTableCell
         target = CType(sender, System.Web.UI.HtmlControls.HtmlTableCell)
         Container = CType(target.BindingContainer, System.Web.UI.WebControls.RepeaterItem)
         ' IIf evaluates both branches and returns Object, which Convert.ToString turns back into
-        ' the style text. Both branches are literals, so the result matches the If used at 13 and
-        ' 73.
+        ' the style text. Both branches are literals, so the result matches the If used in
+        ' __DataBinding__control136 and 138.
         target.Attributes("style") = Convert.ToString(IIf((Request("Cmodule") = "NS") Or (Request("module") = "NS") Or ((Request("Cmodule") = "LR") Or (Request("module") = "LR")) Or ((Request("Cmodule") = "RD") Or (Request("module") = "RD")), "Display:none", "width: 4%; text-align: right;"), System.Globalization.CultureInfo.CurrentCulture)
     End Sub
-
-#Region "System.Web.UI.HtmlControls.HtmlInputText"
 
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control143() As System.Web.UI.HtmlControls.HtmlInputText
@@ -172,8 +155,6 @@ Partial Class billing_billing_aspx
         Return __ctrl
     End Function
 
-#End Region
-
     Public Sub __DataBinding__control143(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim Container As System.Web.UI.WebControls.RepeaterItem
         Dim target As System.Web.UI.HtmlControls.HtmlInputText
@@ -184,8 +165,6 @@ Partial Class billing_billing_aspx
         target.Value = Convert.ToString(Container.DataItem("CoPayAmt"), System.Globalization.CultureInfo.CurrentCulture)
         target.Attributes("data-prevValue") = Convert.ToString(Container.DataItem("CoPayAmt"), System.Globalization.CultureInfo.CurrentCulture)
     End Sub
-
-#Region "System.Web.UI.HtmlControls.HtmlTableCell"
 
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control142() As System.Web.UI.HtmlControls.HtmlTableCell
@@ -205,18 +184,14 @@ Partial Class billing_billing_aspx
         Return __ctrl
     End Function
 
-#End Region
-
     Public Sub __DataBinding__control142(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim Container As System.Web.UI.WebControls.RepeaterItem
         Dim target As System.Web.UI.HtmlControls.HtmlTableCell
         target = CType(sender, System.Web.UI.HtmlControls.HtmlTableCell)
         Container = CType(target.BindingContainer, System.Web.UI.WebControls.RepeaterItem)
-        ' This condition must stay the same as the one at 13, 73 and 132.
+        ' This condition must stay the same as the one in __DataBinding__control136, 138 and 140.
         target.Attributes("style") = Convert.ToString(IIf((Request("Cmodule") = "NS") Or (Request("module") = "NS") Or ((Request("Cmodule") = "LR") Or (Request("module") = "LR")) Or ((Request("Cmodule") = "RD") Or (Request("module") = "RD")), "Display:none", "width: 5%; text-align: right;"), System.Globalization.CultureInfo.CurrentCulture)
     End Sub
-
-#Region "System.Web.UI.HtmlControls.HtmlInputText"
 
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control145() As System.Web.UI.HtmlControls.HtmlInputText
@@ -233,19 +208,15 @@ Partial Class billing_billing_aspx
         Return __ctrl
     End Function
 
-#End Region
-
     Public Sub __DataBinding__control145(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim Container As System.Web.UI.WebControls.RepeaterItem
         Dim target As System.Web.UI.HtmlControls.HtmlInputText
         target = CType(sender, System.Web.UI.HtmlControls.HtmlInputText)
         Container = CType(target.BindingContainer, System.Web.UI.WebControls.RepeaterItem)
-        ' The same Tax column also fills hidTax at 241, so a changed visible box can still be
+        ' The same Tax column also fills hidTax, so a changed visible box can still be
         ' compared with the bound rate.
         target.Value = Convert.ToString(Container.DataItem("Tax"), System.Globalization.CultureInfo.CurrentCulture)
     End Sub
-
-#Region "System.Web.UI.HtmlControls.HtmlInputHidden"
 
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control146() As System.Web.UI.HtmlControls.HtmlInputHidden
@@ -258,8 +229,6 @@ Partial Class billing_billing_aspx
         Return __ctrl
     End Function
 
-#End Region
-
     Public Sub __DataBinding__control146(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim Container As System.Web.UI.WebControls.RepeaterItem
         Dim target As System.Web.UI.HtmlControls.HtmlInputHidden
@@ -267,8 +236,6 @@ Partial Class billing_billing_aspx
         Container = CType(target.BindingContainer, System.Web.UI.WebControls.RepeaterItem)
         target.Value = Convert.ToString(Container.DataItem("Tax"), System.Globalization.CultureInfo.CurrentCulture)
     End Sub
-
-#Region "System.Web.UI.HtmlControls.HtmlInputHidden"
 
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control147() As System.Web.UI.HtmlControls.HtmlInputHidden
@@ -281,8 +248,6 @@ Partial Class billing_billing_aspx
         Return __ctrl
     End Function
 
-#End Region
-
     Public Sub __DataBinding__control147(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim Container As System.Web.UI.WebControls.RepeaterItem
         Dim target As System.Web.UI.HtmlControls.HtmlInputHidden
@@ -290,8 +255,6 @@ Partial Class billing_billing_aspx
         Container = CType(target.BindingContainer, System.Web.UI.WebControls.RepeaterItem)
         target.Value = Convert.ToString(Container.DataItem("TaxCode"), System.Globalization.CultureInfo.CurrentCulture)
     End Sub
-
-#Region "System.Web.UI.HtmlControls.HtmlInputHidden"
 
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control148() As System.Web.UI.HtmlControls.HtmlInputHidden
@@ -304,8 +267,6 @@ Partial Class billing_billing_aspx
         Return __ctrl
     End Function
 
-#End Region
-
     Public Sub __DataBinding__control148(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim Container As System.Web.UI.WebControls.RepeaterItem
         Dim target As System.Web.UI.HtmlControls.HtmlInputHidden
@@ -313,8 +274,6 @@ Partial Class billing_billing_aspx
         Container = CType(target.BindingContainer, System.Web.UI.WebControls.RepeaterItem)
         target.Value = Convert.ToString(Container.DataItem("TaxSalePer"), System.Globalization.CultureInfo.CurrentCulture)
     End Sub
-
-#Region "System.Web.UI.HtmlControls.HtmlInputHidden"
 
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control149() As System.Web.UI.HtmlControls.HtmlInputHidden
@@ -327,8 +286,6 @@ Partial Class billing_billing_aspx
         Return __ctrl
     End Function
 
-#End Region
-
     Public Sub __DataBinding__control149(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim Container As System.Web.UI.WebControls.RepeaterItem
         Dim target As System.Web.UI.HtmlControls.HtmlInputHidden
@@ -336,8 +293,6 @@ Partial Class billing_billing_aspx
         Container = CType(target.BindingContainer, System.Web.UI.WebControls.RepeaterItem)
         target.Value = Convert.ToString(Container.DataItem("Sgstper"), System.Globalization.CultureInfo.CurrentCulture)
     End Sub
-
-#Region "System.Web.UI.HtmlControls.HtmlInputHidden"
 
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control150() As System.Web.UI.HtmlControls.HtmlInputHidden
@@ -351,8 +306,6 @@ Partial Class billing_billing_aspx
         Return __ctrl
     End Function
 
-#End Region
-
     Public Sub __DataBinding__control150(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim Container As System.Web.UI.WebControls.RepeaterItem
         Dim target As System.Web.UI.HtmlControls.HtmlInputHidden
@@ -360,8 +313,6 @@ Partial Class billing_billing_aspx
         Container = CType(target.BindingContainer, System.Web.UI.WebControls.RepeaterItem)
         target.Value = Convert.ToString(Container.DataItem("Cessper"), System.Globalization.CultureInfo.CurrentCulture)
     End Sub
-
-#Region "System.Web.UI.HtmlControls.HtmlTableCell"
 
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control144() As System.Web.UI.HtmlControls.HtmlTableCell
@@ -417,8 +368,6 @@ Partial Class billing_billing_aspx
         Return __ctrl
     End Function
 
-#End Region
-
     Public Sub __DataBinding__control144(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim Container As System.Web.UI.WebControls.RepeaterItem
         Dim target As System.Web.UI.HtmlControls.HtmlTableCell
@@ -429,8 +378,6 @@ Partial Class billing_billing_aspx
         ' Only "N" hides the cell; any other value, including empty, shows it.
         target.Visible = CBool(IIf((hidMhcGst.Value = "N"), False, True))
     End Sub
-
-#Region "System.Web.UI.WebControls.Label"
 
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control152() As System.Web.UI.WebControls.Label
@@ -445,19 +392,15 @@ Partial Class billing_billing_aspx
         Return __ctrl
     End Function
 
-#End Region
-
     Public Sub __DataBinding__control152(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim Container As System.Web.UI.WebControls.RepeaterItem
         Dim target As System.Web.UI.WebControls.Label
         target = CType(sender, System.Web.UI.WebControls.Label)
         Container = CType(target.BindingContainer, System.Web.UI.WebControls.RepeaterItem)
         ' A Label renders as a span and is not posted back, so TaxAmt is bound again into
-        ' hidtaxamt at 443 to carry it with the form.
+        ' hidtaxamt to carry it with the form.
         target.Text = Convert.ToString(Container.DataItem("TaxAmt"), System.Globalization.CultureInfo.CurrentCulture)
     End Sub
-
-#Region "System.Web.UI.HtmlControls.HtmlInputHidden"
 
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control153() As System.Web.UI.HtmlControls.HtmlInputHidden
@@ -471,8 +414,6 @@ Partial Class billing_billing_aspx
         Return __ctrl
     End Function
 
-#End Region
-
     Public Sub __DataBinding__control153(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim Container As System.Web.UI.WebControls.RepeaterItem
         Dim target As System.Web.UI.HtmlControls.HtmlInputHidden
@@ -482,8 +423,6 @@ Partial Class billing_billing_aspx
         ' column.
         target.Value = Convert.ToString(Container.DataItem("TaxAmt"), System.Globalization.CultureInfo.CurrentCulture)
     End Sub
-
-#Region "System.Web.UI.HtmlControls.HtmlInputHidden"
 
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control154() As System.Web.UI.HtmlControls.HtmlInputHidden
@@ -497,8 +436,6 @@ Partial Class billing_billing_aspx
         Return __ctrl
     End Function
 
-#End Region
-
     Public Sub __DataBinding__control154(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim Container As System.Web.UI.WebControls.RepeaterItem
         Dim target As System.Web.UI.HtmlControls.HtmlInputHidden
@@ -506,8 +443,6 @@ Partial Class billing_billing_aspx
         Container = CType(target.BindingContainer, System.Web.UI.WebControls.RepeaterItem)
         target.Value = Convert.ToString(Container.DataItem("ChTax"), System.Globalization.CultureInfo.CurrentCulture)
     End Sub
-
-#Region "System.Web.UI.HtmlControls.HtmlInputHidden"
 
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control155() As System.Web.UI.HtmlControls.HtmlInputHidden
@@ -520,8 +455,6 @@ Partial Class billing_billing_aspx
         AddHandler __ctrl.DataBinding, AddressOf __DataBinding__control155
         Return __ctrl
     End Function
-
-#End Region
 
 End Class
 End Namespace
